@@ -1,0 +1,54 @@
+Partial Class Account
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents E3Name As TextBox
+    Friend WithEvents E2Name As TextBox
+    Friend WithEvents E1Name As TextBox
+    Friend WithEvents E4Phone As MaskedTextBox
+    Friend WithEvents E3Phone As MaskedTextBox
+    Friend WithEvents E2Phone As MaskedTextBox
+    Friend WithEvents E1Phone As MaskedTextBox
+    Friend WithEvents btnCardNew As Button
+    Friend WithEvents CCRDate As ComboBox
+    Friend WithEvents CCRecurr As ComboBox
+    Friend WithEvents CCYear As ComboBox
+    Friend WithEvents CCMonth As ComboBox
+    Friend WithEvents CCTrail As TextBox
+    Friend WithEvents CCLName As TextBox
+    Friend WithEvents CCFName As TextBox
+    Friend WithEvents CCZip As MaskedTextBox
+    Friend WithEvents CCState As MaskedTextBox
+    Friend WithEvents CCCity As TextBox
+    Friend WithEvents CCAddress As TextBox
+    Friend WithEvents CCName As TextBox
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents CCCardNo As TextBox
+    Friend WithEvents TransGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents AcctTransBindingSource As BindingSource
+    Friend WithEvents AcctTransTableAdapter As DB_AccountTableAdapters.AcctTransTableAdapter
+    Friend WithEvents AcctTransBindingSource1 As BindingSource
+    Friend WithEvents chkDisplayDeleted As CheckBox
+    Friend WithEvents btnEnterPayment As Button
+    Friend WithEvents btnEnterRefund As Button
+    Friend WithEvents btnEnterCredit As Button
+    Friend WithEvents btnEnterCharge As Button
+    Friend WithEvents btnPrintTrans As Button
+    Friend WithEvents btnPrintRecpt As Button
+    Friend WithEvents btnPrintStmt1 As Button
+    Friend WithEvents TransBalance As Label
+    Friend WithEvents btnCardCancel As Button
+    Friend WithEvents btnCardSave As Button
+    Friend WithEvents Label56 As Label
+    Friend WithEvents AcctFee As ComboBox
+    Friend WithEvents StuTuitionTotal As Label
+    Friend WithEvents StuTimeTotal As Label
+End Class

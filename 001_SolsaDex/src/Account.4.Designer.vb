@@ -1,0 +1,57 @@
+Partial Class Account
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnViewTransactions As System.Windows.Forms.Button
+    Friend WithEvents btnInsertDate As System.Windows.Forms.Button
+    Friend WithEvents btnFindStudent As System.Windows.Forms.Button
+    Friend WithEvents btnFindAccount As System.Windows.Forms.Button
+    Friend WithEvents Privacy As System.Windows.Forms.CheckBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label0 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnAccountScreen As System.Windows.Forms.Button
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents P2Work As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P2Cell As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P2Phone As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P2Name As System.Windows.Forms.TextBox
+    Friend WithEvents P1Work As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P1Cell As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P1Phone As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents P1Name As System.Windows.Forms.TextBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents SchSession As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchUserName As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchDate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnMainMenu1 As System.Windows.Forms.Button
+    Friend WithEvents btnAcctNext As System.Windows.Forms.Button
+    Friend WithEvents btnAcctPrev As System.Windows.Forms.Button
+    Friend WithEvents btnAcctPrev1 As System.Windows.Forms.Button
+    Friend WithEvents btnAcctNext1 As System.Windows.Forms.Button
+    Friend WithEvents btnFindAccount1 As System.Windows.Forms.Button
+    Friend WithEvents btnPrintNotes As System.Windows.Forms.Button
+    Friend WithEvents btnPrintEnvelope As System.Windows.Forms.Button
+    Friend WithEvents btnAcctNote As System.Windows.Forms.Button
+    Friend WithEvents btnPrintCoupon As System.Windows.Forms.Button
+    Friend WithEvents AcctBillingBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AcctBillingTableAdapter As SolsaDex.DB_AccountTableAdapters.AcctBillingTableAdapter
+    Friend WithEvents AcctMailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AcctMailTableAdapter As SolsaDex.DB_AccountTableAdapters.AcctMailTableAdapter
+    Friend WithEvents MailCodeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MailCodeTableAdapter As SolsaDex.DB_AccountTableAdapters.MailCodeTableAdapter
+    Friend WithEvents StudentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StudentTableAdapter As SolsaDex.DB_AccountTableAdapters.StudentTableAdapter
+    Friend WithEvents AcctStuFeeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AcctStuFeeTableAdapter As SolsaDex.DB_AccountTableAdapters.AcctStuFeeTableAdapter
+    Friend WithEvents AcctAlertBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AcctAlertTableAdapter As SolsaDex.DB_AccountTableAdapters.AcctAlertTableAdapter
+    Friend WithEvents AcctSourceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AcctSourceTableAdapter As SolsaDex.DB_AccountTableAdapters.AcctSourceTableAdapter
+End Class

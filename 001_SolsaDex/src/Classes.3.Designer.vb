@@ -1,0 +1,50 @@
+Partial Class Classes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ClSong1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ClTuition As System.Windows.Forms.TextBox
+    Friend WithEvents ClMax As System.Windows.Forms.TextBox
+    Friend WithEvents ClRecitalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClRecitalTableAdapter As SolsaDex.DB_ClassTableAdapters.ClRecitalTableAdapter
+    Friend WithEvents btnMainMenu As System.Windows.Forms.Button
+    Friend WithEvents btnWaitListClear As System.Windows.Forms.Button
+    Friend WithEvents btnInsertDate As System.Windows.Forms.Button
+    Friend WithEvents AttendGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ClAttend1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClAttend1TableAdapter As SolsaDex.DB_ClassTableAdapters.ClAttend1TableAdapter
+    Friend WithEvents StuAttendGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents AttendFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Present As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAttendSave As System.Windows.Forms.Button
+    Friend WithEvents btnClassDateNext As System.Windows.Forms.Button
+    Friend WithEvents btnClassDatePrev As System.Windows.Forms.Button
+    Friend WithEvents ADate As System.Windows.Forms.Label
+    Friend WithEvents btnSetAttendDate As System.Windows.Forms.Button
+    Friend WithEvents btnDropAll As System.Windows.Forms.Button
+    Friend WithEvents btnPrintAttend As System.Windows.Forms.Button
+    Friend WithEvents btnFindClass As System.Windows.Forms.Button
+    Friend WithEvents btnPrintClassAttend As System.Windows.Forms.Button
+    Friend WithEvents btnClPrev As System.Windows.Forms.Button
+    Friend WithEvents btnClNext As System.Windows.Forms.Button
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents SchSession As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchUserName As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchDate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SchTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnPrintNotes As System.Windows.Forms.Button
+    Friend WithEvents btnWaitListAdd As System.Windows.Forms.Button
+    Friend WithEvents btnAttendMakeup As System.Windows.Forms.Button
+    Friend WithEvents btnPrintWaitList As System.Windows.Forms.Button
+    Friend WithEvents ChkRecital As System.Windows.Forms.CheckBox
+    Friend WithEvents optInactive As System.Windows.Forms.RadioButton
+    Friend WithEvents optActive As System.Windows.Forms.RadioButton
+    Friend WithEvents ClassOptionsTab As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Classes
+    Inherits System.Windows.Forms.Form
+
+End Class

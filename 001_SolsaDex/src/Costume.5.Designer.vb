@@ -1,0 +1,50 @@
+Partial Class Costume
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CostumeTab As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents btnMainMenu As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents DB_Vendor As SolsaDex.DB_Vendor
+    Friend WithEvents VendorListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VendorListTableAdapter As SolsaDex.DB_VendorTableAdapters.VendorListTableAdapter
+    Friend WithEvents btnVendorNew As System.Windows.Forms.Button
+    Friend WithEvents CostumeVendorGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents DB_Costume As SolsaDex.DB_Costume
+    Friend WithEvents CostumeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CostumeTableAdapter As SolsaDex.DB_CostumeTableAdapters.CostumeTableAdapter
+    Friend WithEvents DB_Class As SolsaDex.DB_Class
+    Friend WithEvents ClMeasurementsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClMeasurementsTableAdapter As SolsaDex.DB_ClassTableAdapters.ClMeasurementsTableAdapter
+    Friend WithEvents DB_MainMenu As SolsaDex.DB_MainMenu
+    Friend WithEvents ClassesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClassesTableAdapter As SolsaDex.DB_MainMenuTableAdapters.ClassesTableAdapter
+    Friend WithEvents ClassGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents MeasurementGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents CostumesAssignedGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ClassGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ClassCostumeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClassCostumeTableAdapter As SolsaDex.DB_CostumeTableAdapters.ClassCostumeTableAdapter
+    Friend WithEvents ClFrame0 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClSortOpt0 As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents ClFrame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClSortOpt1 As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents ReSize1 As LarcomAndYoung.Windows.Forms.ReSize
+    Friend WithEvents POCostumeGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents POReportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents POReportTableAdapter As SolsaDex.DB_CostumeTableAdapters.POReportTableAdapter
+    Friend WithEvents POStudentGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents POStudentsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents POStudentsTableAdapter As SolsaDex.DB_CostumeTableAdapters.POStudentsTableAdapter
+    Friend WithEvents CostumeFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents Quantity As System.Windows.Forms.TextBox
+    Friend WithEvents CostumeFor As System.Windows.Forms.ComboBox
+    Friend WithEvents SizeTbl As System.Windows.Forms.ComboBox
+    Friend WithEvents AllowDuplicate As System.Windows.Forms.CheckBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+End Class

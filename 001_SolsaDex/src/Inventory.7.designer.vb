@@ -1,0 +1,56 @@
+Partial Class Inventory
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents SalesGLAcct As System.Windows.Forms.TextBox
+    Friend WithEvents CostGLAcct As System.Windows.Forms.TextBox
+    Friend WithEvents InvGLAcct As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Department As System.Windows.Forms.TextBox
+    Friend WithEvents btnDepartmentCancel As System.Windows.Forms.Button
+    Friend WithEvents btnDepartmentSave As System.Windows.Forms.Button
+    Friend WithEvents DeptDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CatDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents oSize As System.Windows.Forms.Label
+    Friend WithEvents oColor As System.Windows.Forms.Label
+    Friend WithEvents oStyle As System.Windows.Forms.Label
+    Friend WithEvents btnStyleNew As System.Windows.Forms.Button
+    Friend WithEvents btnSizeNew As System.Windows.Forms.Button
+    Friend WithEvents btnColorNew As System.Windows.Forms.Button
+    Friend WithEvents btnCategoryNew As System.Windows.Forms.Button
+    Friend WithEvents btnDepartmentNew As System.Windows.Forms.Button
+    Friend WithEvents VendorGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents DB_Vendor As SolsaDex.DB_Vendor
+    Friend WithEvents VendorListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VendorListTableAdapter As SolsaDex.DB_VendorTableAdapters.VendorListTableAdapter
+    Friend WithEvents btnVendorNew As System.Windows.Forms.Button
+    Friend WithEvents btnItemNew As System.Windows.Forms.Button
+    Friend WithEvents RecIssueFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents InventoryGrid2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lblUnit As System.Windows.Forms.Label
+    Friend WithEvents Description As System.Windows.Forms.TextBox
+    Friend WithEvents ProdCode As System.Windows.Forms.TextBox
+    Friend WithEvents Reference As System.Windows.Forms.TextBox
+    Friend WithEvents RDate As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents TotalCost As System.Windows.Forms.TextBox
+    Friend WithEvents UnitCost As System.Windows.Forms.TextBox
+    Friend WithEvents Qty As System.Windows.Forms.TextBox
+    Friend WithEvents PrintLabels As System.Windows.Forms.CheckBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnReceiveIssue As System.Windows.Forms.Button
+    Friend WithEvents invID As System.Windows.Forms.Label
+    Friend WithEvents UnitPrice As System.Windows.Forms.Label
+    Friend WithEvents AvgCost As System.Windows.Forms.Label
+    Friend WithEvents ProdTransGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents OnHand As System.Windows.Forms.Label
+    Friend WithEvents DeptGrid2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+End Class

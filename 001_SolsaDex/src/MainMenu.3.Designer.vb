@@ -1,0 +1,59 @@
+Partial Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MMPostTuition As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMPostAccount As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMPostLateFees As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator0 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMProcessCCards As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DB_MainMenu As SolsaDex.DB_MainMenu
+    Friend WithEvents AccountTableAdapter As SolsaDex.DB_MainMenuTableAdapters.AccountTableAdapter
+    Friend WithEvents StudentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StudentTableAdapter As SolsaDex.DB_MainMenuTableAdapters.StudentTableAdapter
+    Friend WithEvents ClassBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClassTableAdapter As SolsaDex.DB_MainMenuTableAdapters.ClassesTableAdapter
+    Friend WithEvents StaffTableAdapter As SolsaDex.DB_MainMenuTableAdapters.StaffTableAdapter
+    Friend WithEvents StaffBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SchoolTableAdapter As SolsaDex.DB_MainMenuTableAdapters.SchoolTableAdapter
+    Friend WithEvents SchoolBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MMRegister As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMAddDeleteSession As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMChangeSession As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMClearSession As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMEMail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMQuickBooks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMCCCloseout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMSchoolStatistics As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMDailyPayments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMCompact As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMBackup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMRestore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMImportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMExportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MMExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMReports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMRecital As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMCostumes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMCalendar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMInventory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MMPOS As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAddClass As System.Windows.Forms.Button
+    Friend WithEvents CDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CDataTableAdapter As SolsaDex.DB_MainMenuTableAdapters.CDataTableAdapter
+    Friend WithEvents ClSortOpt As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents AcctKeys As System.Windows.Forms.Label
+    Friend WithEvents StuKeys As System.Windows.Forms.Label
+    Friend WithEvents ClassKeys As System.Windows.Forms.Label
+    Friend WithEvents StaffKeys As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class OnlineRegAcct
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnAcctSelect As System.Windows.Forms.Button
+    Friend WithEvents lblAcctList As System.Windows.Forms.Label
+    Friend WithEvents AccountList As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents TuitionCalc As System.Windows.Forms.ComboBox
+    Friend WithEvents AcctBilling As System.Windows.Forms.ComboBox
+    Friend WithEvents SField10 As System.Windows.Forms.TextBox
+    Friend WithEvents SField9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents btnNextStudent As System.Windows.Forms.Button
+    Friend WithEvents ClassGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents btnAcctNext As System.Windows.Forms.Button
+    Friend WithEvents btnAcctUpdate As System.Windows.Forms.Button
+    Friend WithEvents SelectStudentFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents StudentLink6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StudentLink5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StudentLink4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StudentLink3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StudentLink2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StudentLink1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents StuID As System.Windows.Forms.Label
+    Friend WithEvents SGender As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAdditionalClasses As System.Windows.Forms.Button
+    Friend WithEvents ClRosterGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents SGrade As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DB_Student As DB_Student
+    Friend WithEvents ClRosterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClRosterTableAdapter As SolsaDex.DB_StudentTableAdapters.ClRosterTableAdapter
+    Friend WithEvents DB_Account As DB_Account
+    Friend WithEvents AccountBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AccountTableAdapter As SolsaDex.DB_AccountTableAdapters.AccountTableAdapter
+    Friend WithEvents StudentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StudentTableAdapter As SolsaDex.DB_StudentTableAdapters.StudentTableAdapter
+    Friend WithEvents btnTuitCharge As System.Windows.Forms.Button
+    Friend WithEvents btnRegCharge As System.Windows.Forms.Button
+    Friend WithEvents btnChooseAccount As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lbldemo1 As System.Windows.Forms.Label
+    Friend WithEvents DiscountPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents DiscountTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents DiscountList As System.Windows.Forms.ComboBox
+    Friend WithEvents RowCount1 As System.Windows.Forms.Label
+    Friend WithEvents STuitionCalc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents btnAcctNote As System.Windows.Forms.Button
+    Friend WithEvents chkDiscount As System.Windows.Forms.CheckBox
+    Friend WithEvents btnCopy00 As System.Windows.Forms.Button
+End Class

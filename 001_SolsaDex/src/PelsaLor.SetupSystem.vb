@@ -1,0 +1,5 @@
+Partial Public Class SetupSystem
+
+    Inherits System.Windows.Forms.Form
+
+End Class

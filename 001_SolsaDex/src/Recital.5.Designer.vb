@@ -1,0 +1,54 @@
+Partial Class Recital
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RecitalGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents ScheduleGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents DB_Recital As SolsaDex.DB_Recital
+    Friend WithEvents RecHdrBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RecHdrTableAdapter As SolsaDex.DB_RecitalTableAdapters.RecHdrTableAdapter
+    Friend WithEvents RecLinesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RecLinesTableAdapter As SolsaDex.DB_RecitalTableAdapters.RecLinesTableAdapter
+    Friend WithEvents RehearsalGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents LightingGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents MenuRecital As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSchedule As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuLighting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuPicture As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuReports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecitalMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents RSetChange As System.Windows.Forms.TextBox
+    Friend WithEvents RLighting As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RehearsalDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents PictureDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RehearsalTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents PictureTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RehearsalInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents PictureInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ClassGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents lblClasses As System.Windows.Forms.Label
+    Friend WithEvents btnTestSchedule As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Conflict As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnSaveSchedule As System.Windows.Forms.Button
+    Friend WithEvents RecitalFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents RecitalName As System.Windows.Forms.TextBox
+    Friend WithEvents btnRecitalCancel As System.Windows.Forms.Button
+    Friend WithEvents btnRecitalSave As System.Windows.Forms.Button
+    Friend WithEvents RecitalDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnNewRecital As System.Windows.Forms.Button
+    Friend WithEvents btnSaveRehearsal As System.Windows.Forms.Button
+    Friend WithEvents btnSavePicture As System.Windows.Forms.Button
+    Friend WithEvents btnDisplay As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents lblRecitalList As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RecitalReports As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents RecitalTBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RecitalTTableAdapter As SolsaDex.DB_RecitalTableAdapters.RecitalTTableAdapter
+    Friend WithEvents MenuAnalysis As System.Windows.Forms.ToolStripMenuItem
+End Class

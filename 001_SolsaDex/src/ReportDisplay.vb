@@ -1,0 +1,19 @@
+Partial Public Class ReportDisplay
+
+    Private Sub ReportDisplay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' need to scale the font if screen font is scaled
+        If (OGlobal.FontScale < 1) Then
+            For Each ctrl In Me.Controls
+                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * OGlobal.FontScale)
+            Next
+        End If
+
+        ' Display failures are swallowed so the window still opens.
+        Try
+            CrystalReportViewer1.Show()
+        Catch ex As Exception
+            'UNABLE to display the Crystal Runtime Libraries are present on the client machine.
+        End Try
+
+    End Sub
+End Class

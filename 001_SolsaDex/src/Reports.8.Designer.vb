@@ -1,0 +1,57 @@
+Partial Class Reports
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AccountGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents StudentGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents StaffGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents MailCodeGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents DB_ChgCode As SolsaDex.DB_ChgCode
+    Friend WithEvents ChgCodeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ChgCodeTableAdapter As SolsaDex.DB_ChgCodeTableAdapters.ChgCodeTableAdapter
+    Friend WithEvents AcctSortOpt As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents StuSortOpt As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents MonthListBox As System.Windows.Forms.ListBox
+    Friend WithEvents DayListBox As System.Windows.Forms.ListBox
+    Friend WithEvents AcctBillingListBox As System.Windows.Forms.ListBox
+    Friend WithEvents ConfOption As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents StmtNote As System.Windows.Forms.TextBox
+    Friend WithEvents PayTerms As System.Windows.Forms.TextBox
+    Friend WithEvents lblTuitionCalc As System.Windows.Forms.Label
+    Friend WithEvents TuitionCalc As System.Windows.Forms.ComboBox
+    Friend WithEvents btnEMail As System.Windows.Forms.Button
+    Friend WithEvents lblADateFrom As System.Windows.Forms.Label
+    Friend WithEvents lblADateTo As System.Windows.Forms.Label
+    Friend WithEvents ADateFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnSelectClass As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents EmailStatus As System.Windows.Forms.Panel
+    Friend WithEvents PrintCount As System.Windows.Forms.Label
+    Friend WithEvents EMailCount As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents AcctsProcessed As System.Windows.Forms.ProgressBar
+    Friend WithEvents LabelTab As System.Windows.Forms.TabControl
+    Friend WithEvents StuidentLabels As System.Windows.Forms.TabPage
+    Friend WithEvents MLStudents As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents AccountLabels As System.Windows.Forms.TabPage
+    Friend WithEvents ReturnLabels As System.Windows.Forms.TabPage
+    Friend WithEvents MLAccounts As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents MLReturn As System.Windows.Forms.RadioButton
+    Friend WithEvents LblFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents LblCol As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LblRow As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents MLStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents MLTypeFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents MLSortFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents MLOptionsFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents MLSort As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents MLOpt2 As System.Windows.Forms.CheckBox
+    Friend WithEvents MLOpt1 As System.Windows.Forms.CheckBox
+    Friend WithEvents MLOpt0 As System.Windows.Forms.CheckBox
+    Friend WithEvents ReSize1 As LarcomAndYoung.Windows.Forms.ReSize
+    Friend WithEvents lblLoading As System.Windows.Forms.Label
+    Friend WithEvents MLType3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MLType2 As System.Windows.Forms.RadioButton
+End Class

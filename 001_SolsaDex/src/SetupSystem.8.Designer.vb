@@ -1,0 +1,54 @@
+Partial Class SetupSystem
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents DefaultZip As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DefaultState As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DefaultCity As System.Windows.Forms.TextBox
+    Friend WithEvents StmtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents StmtTypeList As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents StmtSNames As System.Windows.Forms.CheckBox
+    Friend WithEvents StmtFmtList As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkHideAcct As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkBalFwd As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LateChgAmt As System.Windows.Forms.TextBox
+    Friend WithEvents LateChgType As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents DiscAmount As System.Windows.Forms.TextBox
+    Friend WithEvents DiscType As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RegStu06 As System.Windows.Forms.TextBox
+    Friend WithEvents RegStu05 As System.Windows.Forms.TextBox
+    Friend WithEvents RegStu04 As System.Windows.Forms.TextBox
+    Friend WithEvents RegStu03 As System.Windows.Forms.TextBox
+    Friend WithEvents RegStu02 As System.Windows.Forms.TextBox
+    Friend WithEvents RegStu01 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents ClRoomGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkClassConflicts As System.Windows.Forms.CheckBox
+    Friend WithEvents ClassSizeMax As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ClassLength As System.Windows.Forms.TextBox
+    Friend WithEvents ClassTuition As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents AcctStuFeeGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents StuDoctorGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents SkillsGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents StuSchoolGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+End Class

@@ -1,0 +1,52 @@
+Partial Class Student
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnRecalcTuition As System.Windows.Forms.Button
+    Friend WithEvents StuFeeAmount As System.Windows.Forms.TextBox
+    Friend WithEvents ClassCard1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClassCard1TableAdapter As SolsaDex.DB_StudentTableAdapters.ClassCard1TableAdapter
+    Friend WithEvents ClassCard2BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClassCard2TableAdapter As SolsaDex.DB_StudentTableAdapters.ClassCard2TableAdapter
+    Friend WithEvents chkDiscount As System.Windows.Forms.CheckBox
+    Friend WithEvents ClCostumeGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents btnAccount As System.Windows.Forms.LinkLabel
+    Friend WithEvents ClRosterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClRosterTableAdapter As SolsaDex.DB_StudentTableAdapters.ClRosterTableAdapter
+    Friend WithEvents POReportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents POReportTableAdapter As SolsaDex.DB_StudentTableAdapters.POReportTableAdapter
+    Friend WithEvents ClAttendBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClAttendTableAdapter As SolsaDex.DB_StudentTableAdapters.ClAttendTableAdapter
+    Friend WithEvents StuWaitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StuWaitTableAdapter As SolsaDex.DB_StudentTableAdapters.StuWaitTableAdapter
+    Friend WithEvents StuHistoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StuHistoryTableAdapter As SolsaDex.DB_StudentTableAdapters.StuHistoryTableAdapter
+    Friend WithEvents AttendGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents SizeFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents SizeList As System.Windows.Forms.ComboBox
+    Friend WithEvents CCost As System.Windows.Forms.TextBox
+    Friend WithEvents CPrice As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btnCostumeCancel As System.Windows.Forms.Button
+    Friend WithEvents btnCostumeSave As System.Windows.Forms.Button
+    Friend WithEvents AttendFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents btnAttendCancel As System.Windows.Forms.Button
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents StuClassesList As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAttendSave As System.Windows.Forms.Button
+    Friend WithEvents btnClassDateNext As System.Windows.Forms.Button
+    Friend WithEvents btnClassDatePrev As System.Windows.Forms.Button
+    Friend WithEvents AttendDate As System.Windows.Forms.Label
+    Friend WithEvents InactiveDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Present As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAttendAdd As System.Windows.Forms.Button
+    Friend WithEvents btnCardRecordCancel As System.Windows.Forms.Button
+    Friend WithEvents btnMainMenu As System.Windows.Forms.Button
+    Friend WithEvents btnInsertDate As System.Windows.Forms.Button
+    Friend WithEvents Privacy As System.Windows.Forms.CheckBox
+    Friend WithEvents btnFindAccount As Button
+    Friend WithEvents btnFindStudent As Button
+    Friend WithEvents btnStuPrev As Button
+    Friend WithEvents btnStuNext As Button
+End Class
