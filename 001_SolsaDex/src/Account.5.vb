@@ -104,7 +104,7 @@ Partial Public Class Account
     End Sub
     Private Sub btnCardClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCardClear.Click
         ' Remove all credit card info for this account.
-        Dim CardAcct As New AccountManager, CardTrans As New TransManager
+        Dim CardAcct As New _accountManager, CardTrans As New _transManager
 
         ' If EVO, remove EVO credit card token from account.
         If oGlobal.isEVO And InStr(DB_Account.Account(0).CCToken, "-") > 0 Then
@@ -123,7 +123,7 @@ Partial Public Class Account
         Dim CCExp As String
 
         If IsNumeric(CCMonth.Text) And IsNumeric(CCYear.Text) And CCCardNo.Text.Length > 0 Then
-            Dim CardAcct As New AccountManager, CardTrans As New TransManager
+            Dim CardAcct As New _accountManager, CardTrans As New _transManager
             CCExp = CCMonth.Text & CCYear.Text ' Format required by EVO
             If oGlobal.isEVO Then
                 ' If EVO
@@ -299,7 +299,7 @@ Partial Public Class Account
             DB_Account.Account(0).CCZip = ""
             DB_Account.Account(0).CCMonthly = False
             DB_Account.Account(0).CCDate = 1
-            Dim CardAcct As New AccountManager
+            Dim CardAcct As New _accountManager
             CardAcct.SaveAcctCCard(oGlobal.AcctID, DB_Account.Account(0))
 
             CCCard.Text = "None"
@@ -320,7 +320,7 @@ Partial Public Class Account
     End Sub
     Private Sub TransGrid_AfterCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles TransGrid.AfterCellUpdate
         If TransUpdateOK Then
-            Dim TransNote As New TransManager
+            Dim TransNote As New _transManager
             TransNote.UpdateTransDesc(TransGrid.ActiveRow.Cells("TID").Value, oGlobal.AcctID, TransGrid.ActiveRow.Cells("TDesc").Value)
         End If
 
@@ -395,8 +395,8 @@ Partial Public Class Account
 
             If isrightClick Then
                 ' Pass key validation required
-                Dim AuthKey As New SchoolManager
-                Dim AdjustTrans As New TransManager
+                Dim AuthKey As New _schoolManager
+                Dim AdjustTrans As New _transManager
                 Dim RowIndex As Integer = e.Cell.Row.Index
 
                 Dim LeftEdge As Double = Left + (Width / 2) - 125

@@ -1,5 +1,5 @@
-Imports SolsaDex.ClassManager.ClassManager
-Imports SolsaDex.DBManager.DBManager
+Imports SolsaDex._classManager
+Imports SolsaDex.__DataBaseCore
 Imports Infragistics.Win.UltraWinGrid
 Imports System.Data.OleDb
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -8,7 +8,7 @@ Imports SolsaDex.DB_Class
 Imports SolsaDex.DB_ClassTableAdapters
 Imports Infragistics.Win.UltraWinEditors
 Imports SolsaDex.ToolbarManager.ToolbarManager
-Imports SolsaDex.MailManager.MailManager
+Imports SolsaDex._mailManager
 
 Partial Public Class Classes
     Inherits System.Windows.Forms.Form
@@ -24,7 +24,7 @@ Partial Public Class Classes
     ''' class switch during loading never saves a half-filled row.
     ''' </summary>
     Private Sub SaveClass()
-        Dim cm As New ClassManager.ClassManager
+        Dim cm As New _classManager
 
         If UpdateOK Then
             DB_Class._Class(0).ClSong1 = ClSong1.Text
@@ -49,14 +49,14 @@ Partial Public Class Classes
         Dim TotAge As Integer = 0
         Dim Years As Integer = 0
 
-        Dim cm As New ClassManager.ClassManager
+        Dim cm As New _classManager
         ' Before the roster is shown, each roster row's AcctID is rewritten to the student's
         ' current AcctID so the grid reflects the account the student now belongs to.
-        Dim dtr As OleDbDataReader = DBManager.DBManager.ExecQueryReturnDR("SELECT CLRID, StuID, AcctID FROM ClRoster WHERE ClID=" & oGlobal.ClID)
+        Dim dtr As OleDbDataReader = __DataBaseCore.ExecQueryReturnDR("SELECT CLRID, StuID, AcctID FROM ClRoster WHERE ClID=" & oGlobal.ClID)
         While dtr.Read
-            StuAcctID = DBManager.DBManager.ExecScalarI("SELECT AcctID FROM Student WHERE StuID=" & dtr("StuID"))
+            StuAcctID = __DataBaseCore.ExecScalarI("SELECT AcctID FROM Student WHERE StuID=" & dtr("StuID"))
             If dtr("AcctID") <> StuAcctID Then
-                DBManager.DBManager.ExecQuery("UPDATE ClRoster SET AcctID=" & StuAcctID & " WHERE CLRID=" & dtr("CLRID"))
+                __DataBaseCore.ExecQuery("UPDATE ClRoster SET AcctID=" & StuAcctID & " WHERE CLRID=" & dtr("CLRID"))
             End If
         End While
         ' Filled after the AcctID pass so the grid picks up the rows just updated.
@@ -134,7 +134,7 @@ Partial Public Class Classes
 
     Private Sub Classes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MCnt As Integer
-        Dim cm As New ClassManager.ClassManager
+        Dim cm As New _classManager
 
         ' Classes_Load runs again on every previous/next step, so the flag keeps font scaling to
         ' one pass; repeating it would shrink fonts each time, e.g. 10pt at 0.9 becomes 9pt, then
@@ -390,7 +390,7 @@ Partial Public Class Classes
     End Sub
 
     Private Sub btnClPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClPrev.Click
-        Dim cm As New ClassManager.ClassManager
+        Dim cm As New _classManager
         Dim NewID As Integer
         NewID = cm.getPrevClass(oGlobal.ClID, ClassSort)
         ' A returned ID of 0 means there is no class further in the current sort order.
@@ -408,7 +408,7 @@ Partial Public Class Classes
     End Sub
 
     Private Sub btnClNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClNext.Click
-        Dim cm As New ClassManager.ClassManager
+        Dim cm As New _classManager
         Dim NewID As Integer
         NewID = cm.getNextClass(oGlobal.ClID, ClassSort)
         If NewID = 0 Then

@@ -51,18 +51,6 @@ Partial Public Class DB_Setup
             End Get
         End Property
 
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event TuitionTimeRowChanging As TuitionTimeRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event TuitionTimeRowChanged As TuitionTimeRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event TuitionTimeRowDeleting As TuitionTimeRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event TuitionTimeRowDeleted As TuitionTimeRowChangeEventHandler
-
         <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Public Overloads Sub AddTuitionTimeRow(ByVal row As TuitionTimeRow)

@@ -26,7 +26,7 @@ Partial Public Class Student
     ''' once per student.
     ''' </summary>
     Private Sub Student_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim BL As New BL._studentManager
+        Dim BL As New _studentManager
         ' Font scaling happens only on the first call. Without this guard, each step to another
         ' student would shrink the fonts by FontScale again, for example 0.9, then 0.81, then
         ' 0.729.
@@ -418,7 +418,7 @@ Partial Public Class Student
     ''' </summary>
     Private Sub btnStuPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStuPrev.Click
         Dim RecID As Integer
-        Dim BL As New BL._studentManager
+        Dim BL As New _studentManager
         If MainMenu.StuActive.Checked = True Then
             ' The current ID and name are passed as the position to step from.
             RecID = BL.getPrevStu(oGlobal.StuID, LName.Text, FName.Text, "Status=0")
@@ -452,7 +452,7 @@ Partial Public Class Student
     ''' </summary>
     Private Sub btnStuNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStuNext.Click
         Dim RecID As Integer
-        Dim BL As New BL._studentManager
+        Dim BL As New _studentManager
         If MainMenu.StuActive.Checked = True Then
             RecID = BL.getNextStu(oGlobal.StuID, LName.Text, FName.Text, "Status=0")
         ElseIf MainMenu.StuInactive.Checked = True Then

@@ -1,0 +1,46 @@
+-- Schema of the inventory database (DBaseIN.accdb); types as in DBase.sql. Run by CreateDBase.CreateDatabase.
+
+CREATE TABLE [Inventory] (
+  SchID INT DEFAULT 0, InvID INTEGER PRIMARY KEY AUTOINCREMENT, VID INT DEFAULT 0,
+  ProdCode VARCHAR(20) COLLATE NOCASE, Description VARCHAR(60) COLLATE NOCASE,
+  Department VARCHAR(8) COLLATE NOCASE, Category VARCHAR(20) COLLATE NOCASE, Style VARCHAR(20) COLLATE NOCASE,
+  Size VARCHAR(10) COLLATE NOCASE, Color VARCHAR(20) COLLATE NOCASE, OnHand INT DEFAULT 0,
+  MinQty INT DEFAULT 0, OrderQty INT DEFAULT 0, AvgCost CURRENCY DEFAULT 0, ListPrice CURRENCY DEFAULT 0,
+  SalePrice CURRENCY DEFAULT 0, TotalSold INT DEFAULT 0, TotalRec INT DEFAULT 0, OnSale BIT DEFAULT 0,
+  Tax INT DEFAULT 0, LastSold DATETIME, LastRec DATETIME, Labels INT DEFAULT 0
+);
+
+CREATE TABLE [InvCategory] (
+  SchID INT DEFAULT 0, Category VARCHAR(20) COLLATE NOCASE, Description VARCHAR(60) COLLATE NOCASE
+);
+
+CREATE TABLE [InvColor] (
+  SchID INT DEFAULT 0, Color VARCHAR(20) COLLATE NOCASE
+);
+
+CREATE TABLE [InvDepartment] (
+  SchID INT DEFAULT 0, Department VARCHAR(8) COLLATE NOCASE, Description VARCHAR(60) COLLATE NOCASE,
+  InvGLNo VARCHAR(4) COLLATE NOCASE, CostGLNo VARCHAR(4) COLLATE NOCASE, SalesGLNo VARCHAR(4) COLLATE NOCASE,
+  Tax INT DEFAULT 0
+);
+
+CREATE TABLE [InvLabels] (
+  SchID INT DEFAULT 0, InvID INT DEFAULT 0
+);
+
+CREATE TABLE [InvReceipt] (
+  SchID INT DEFAULT 0, InvID INT DEFAULT 0, RType VARCHAR(1) COLLATE NOCASE, RDate DATETIME,
+  Quantity INT DEFAULT 0, UnitCost CURRENCY DEFAULT 0, UnitPrice CURRENCY DEFAULT 0,
+  Description VARCHAR(60) COLLATE NOCASE
+);
+
+CREATE TABLE [InvSize] (
+  SchID INT DEFAULT 0, Size VARCHAR(10) COLLATE NOCASE
+);
+
+CREATE TABLE [InvStyle] (
+  SchID INT DEFAULT 0, Style VARCHAR(20) COLLATE NOCASE
+);
+-- Rows a new inventory database starts with: department "None", which sales of a product with no
+-- department of its own fall back to.
+INSERT INTO InvDepartment (SchID, Department, Description, InvGLNo, CostGLNo, SalesGLNo, Tax) VALUES (1, 'None', 'None', '', '', '', 0);
