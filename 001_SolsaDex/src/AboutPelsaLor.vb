@@ -6,7 +6,7 @@ Public NotInheritable Class AboutPelsaLor
         ' Fonts are only ever scaled down, and only for controls placed directly on the form.
         If oGlobal.FontScale < 1 Then
             For Each ctl As Object In Me.Controls
-                ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

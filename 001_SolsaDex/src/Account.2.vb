@@ -27,7 +27,7 @@ Partial Public Class Account
             ' Rows are read in grid order and each qualifying row overwrites the previous one, so
             ' the last row whose type starts with "P" and does not end with "V" sets the last
             ' payment. If no row qualifies, both labels keep their earlier text.
-            If Left(CStr(row.Cells("TType").Value), 1) = "P" And Right(CStr(row.Cells("TType").Value), 1) <> "V" Then
+            If Strings.Left(CStr(row.Cells("TType").Value), 1) = "P" And Strings.Right(CStr(row.Cells("TType").Value), 1) <> "V" Then
                 LastPmtAmt.Text = FormatNumber(Math.Abs(row.Cells("Amount").Value), 2)
                 LastPmtDate.Text = row.Cells("TDate").Value.ToShortDateString
             End If

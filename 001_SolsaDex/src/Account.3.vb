@@ -21,7 +21,7 @@ Partial Public Class Account
                 ' Me.Controls holds only direct children, so the four grids are scaled on their
                 ' own below.
                 For Each oControl In Me.Controls
-                    oControl.font = New System.Drawing.Font(oControl.font.name, oControl.font.size * oGlobal.FontScale)
+                    oControl.font = New System.Drawing.Font(CStr(oControl.font.name), oControl.font.size * oGlobal.FontScale)
                 Next
                 StudentGrid.Font = New System.Drawing.Font(StudentGrid.Font.Name, StudentGrid.Font.Size * oGlobal.FontScale)
                 AcctMCGrid.Font = New System.Drawing.Font(AcctMCGrid.Font.Name, AcctMCGrid.Font.Size * oGlobal.FontScale)

@@ -34,7 +34,7 @@ Partial Public Class Account
         If e.Cell.Column.Key = "Apply" Then
             oGlobal.TID = lTID
             ' Only the first letter of TType is passed; the rest is dropped.
-            oGlobal.TType = Left(e.Cell.Row.Cells("TType").Value, 1)
+            oGlobal.TType = Strings.Left(e.Cell.Row.Cells("TType").Value, 1)
             oGlobal.TDate = e.Cell.Row.Cells("TDate").Value
             oGlobal.TChkNo = e.Cell.Row.Cells("ChkNo").Value
             oGlobal.TDesc = e.Cell.Row.Cells("TDesc").Value
@@ -62,7 +62,7 @@ Partial Public Class Account
                 'update the transaction balance in the table
                 lTransMgr.updateTransBalance(lTID, oGlobal.AcctID, -lVoidPmtAmt)
                 'if this is a refund check for resultant payment so message can be displayed
-                If Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
+                If Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
                     ' Example: a payment of 100.00 with a balance of 40.00 has 60.00 applied. If
                     ' voiding releases only 50.00, RemBalance becomes 90.00, not 100.00. The
                     ' remaining 10.00 is still tied to a Payment Refund, so the message is shown,
@@ -78,7 +78,7 @@ Partial Public Class Account
         ElseIf e.Cell.Column.Key = "Delete" Then
             Dim lCCCharge As Boolean = False
 
-            If Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then  'if a payment
+            If Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then  'if a payment
                 'if credit card number, display a message and exit sub 
                 If Not IsDBNull(e.Cell.Row.Cells("ccRecNo").Value) Then
                     ' Either a positive ccRecNo or an EVOTransID other than "." marks a card
@@ -108,14 +108,14 @@ Partial Public Class Account
                 ChkPassword.Dispose()
                 If Not oGlobal.AccessOK Then Exit Sub
             End If
-            If Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
+            If Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
                 oGlobal.ModuleName = "Delete Payment"
                 ChkPassword.ShowDialog()
                 ChkPassword.Dispose()
                 If Not oGlobal.AccessOK Then Exit Sub
             End If
             'Confirm deletion of transaction
-            Dim lTType As String = Left(e.Cell.Row.Cells("TType").Value, 1)
+            Dim lTType As String = Strings.Left(e.Cell.Row.Cells("TType").Value, 1)
             Dim lTWord As String
             Select Case lTType
                 Case "C"
@@ -134,11 +134,11 @@ Partial Public Class Account
             If RemBalance <> lUnappliedAmount Then
                 ' Pairs are voided only when part of the row is applied. Charges and refunds are
                 ' released through voidTPairByChg, payments and credits through voidTPairByPmt.
-                If Left(e.Cell.Row.Cells("TType").Value, 1) = "C" Then
+                If Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "C" Then
                     lVoidPmtAmt = lTransMgr.voidTPairByChg(lTID, oGlobal.AcctID)
                     'add the voided payment amount or the charge amount
                     RemBalance += Math.Abs(lVoidPmtAmt)
-                ElseIf Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
+                ElseIf Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "P" Then
                     lVoidPmtAmt = lTransMgr.voidTPairByPmt(lTID, oGlobal.AcctID)
                     RemBalance += Math.Abs(lVoidPmtAmt)
                     ' When a payment is still tied to a Payment Refund, the message is shown and
@@ -148,12 +148,12 @@ Partial Public Class Account
                         MsgBox("This payment cannot be deleted until the" & Chr(13) & _
                                "'Payment Refund' it is applied to is deleted.", MsgBoxStyle.Information, "Delete Payment")
                     End If
-                ElseIf Left(e.Cell.Row.Cells("TType").Value, 1) = "M" Then
+                ElseIf Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "M" Then
                     ' Credits, charges and refunds get no message. If RemBalance still falls
                     ' short, the primary transaction is simply not voided.
                     lVoidPmtAmt = lTransMgr.voidTPairByPmt(lTID, oGlobal.AcctID)
                     RemBalance += Math.Abs(lVoidPmtAmt)
-                ElseIf Left(e.Cell.Row.Cells("TType").Value, 1) = "R" Then
+                ElseIf Strings.Left(e.Cell.Row.Cells("TType").Value, 1) = "R" Then
                     'void the associated charge
                     lVoidPmtAmt = lTransMgr.voidTPairByChg(lTID, oGlobal.AcctID)
                     'add the voided charge amount
@@ -180,7 +180,7 @@ Partial Public Class Account
     Private Sub TransGrid_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles TransGrid.InitializeRow
         If e.Row.IsDataRow Then
             ' Types ending in V get no action buttons and show the type in red.
-            If Right(e.Row.Cells("TType").Value, 1) = "V" Then
+            If Strings.Right(e.Row.Cells("TType").Value, 1) = "V" Then
                 e.Row.Cells("Apply").Hidden = True
                 e.Row.Cells("Unapply").Hidden = True
                 e.Row.Cells("Delete").Hidden = True
@@ -189,7 +189,7 @@ Partial Public Class Account
             Else
                 ' Apply appears only on payments and credits with money left to apply, that is a
                 ' negative balance. The red colour marks that amount.
-                If (Left(e.Row.Cells("TType").Value, 1) = "P" Or Left(e.Row.Cells("TType").Value, 1) = "M") And _
+                If (Strings.Left(e.Row.Cells("TType").Value, 1) = "P" Or Strings.Left(e.Row.Cells("TType").Value, 1) = "M") And _
                     e.Row.Cells("Balance").Value < 0 Then
                     e.Row.Cells("Balance").Appearance.ForeColor = Color.Red
                     e.Row.Cells("Balance").ActiveAppearance.ForeColor = Color.Red
@@ -198,17 +198,17 @@ Partial Public Class Account
                 End If
                 ' Unapply is hidden when nothing has been applied (Amount equals Balance) and
                 ' always for refunds. Charges lose it further down.
-                If e.Row.Cells("Amount").Value = e.Row.Cells("Balance").Value Or Left(e.Row.Cells("TType").Value, 1) = "R" Then e.Row.Cells("Unapply").Hidden = True
+                If e.Row.Cells("Amount").Value = e.Row.Cells("Balance").Value Or Strings.Left(e.Row.Cells("TType").Value, 1) = "R" Then e.Row.Cells("Unapply").Hidden = True
                 ' Rows flagged PosTrans cannot be deleted from here.
                 If e.Row.Cells("PosTrans").Value = True Then e.Row.Cells("Delete").Hidden = True
                 ' Any type ending in P, unless it starts with M, loses both Unapply and Delete,
                 ' whatever the checks above decided.
-                If Not Left(e.Row.Cells("TType").Value, 1) = "M" AndAlso Right(e.Row.Cells("TType").Value, 1) = "P" Then
+                If Not Strings.Left(e.Row.Cells("TType").Value, 1) = "M" AndAlso Strings.Right(e.Row.Cells("TType").Value, 1) = "P" Then
                     e.Row.Cells("Unapply").Hidden = True : e.Row.Cells("Delete").Hidden = True
                 End If
             End If
 
-            If Left(e.Row.Cells("TType").Value, 1) = "C" Then
+            If Strings.Left(e.Row.Cells("TType").Value, 1) = "C" Then
                 e.Row.Cells("Unapply").Hidden = True
                 ' RefNo shows the GL number for charges and the check number for everything else.
                 e.Row.Cells("RefNo").Value = e.Row.Cells("GlNo").Value

@@ -4,7 +4,7 @@ Public Class AddAccount
         Dim accounts As New _accountManager
         If oGlobal.FontScale < 1 Then
             For Each obj In Me.Controls
-                obj.font = New Font(obj.font.name, obj.font.size * oGlobal.FontScale)
+                obj.font = New Font(CStr(obj.font.name), obj.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

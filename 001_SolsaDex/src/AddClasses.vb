@@ -48,7 +48,7 @@ Public Class AddClasses
         ' Fonts are only ever shrunk here. A scale of 1 or more leaves them as designed.
         If oGlobal.FontScale < 1 Then
             For Each a In Me.Controls
-                a.font = New Font(a.font.name, a.font.size * oGlobal.FontScale)
+                a.font = New Font(CStr(a.font.name), a.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -42,7 +42,7 @@ Public Class AddItem
         ' inside InvStatusFrame keep their size.
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -6,7 +6,7 @@ Public Class AddStaff
         ' Fonts only shrink here; a scale of 0.8 turns size 10 into 8.
         If oGlobal.FontScale < 1.0 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -47,7 +47,7 @@ Public Class AddStudents
         If oGlobal.FontScale < 1 Then
             Dim ctrl
             For Each ctrl In Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

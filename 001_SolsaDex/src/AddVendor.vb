@@ -10,7 +10,7 @@ Public Class AddVendor
         ' binding.
         If oGlobal.FontScale < 1.0 Then
             For Each Control As Object In Me.Controls
-                Control.font = New Font(Control.font.name, Control.font.size * oGlobal.FontScale)
+                Control.font = New Font(CStr(Control.font.name), Control.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize = 1.0 Then

@@ -130,7 +130,7 @@ Public Class ApplyPayment
         ' Fonts are only ever scaled down here, never up.
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

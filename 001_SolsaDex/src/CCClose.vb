@@ -32,7 +32,7 @@ Public Class CCClose
         ' Fonts are only ever scaled down here, never up.
         If oGlobal.FontScale < 1 Then
             For Each ctl As Object In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             DetailGrid.Font = New Font(DetailGrid.Font.Name, DetailGrid.Font.Size * oGlobal.FontScale)
             HistoryGrid.Font = New Font(HistoryGrid.Font.Name, HistoryGrid.Font.Size * oGlobal.FontScale)

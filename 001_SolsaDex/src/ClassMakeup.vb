@@ -9,7 +9,7 @@ Public Class ClassMakeup
         ' Fonts are only ever scaled down, never up.
         If oGlobal.FontScale < 1.0 Then
             For Each ctl In Me.Controls
-                ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

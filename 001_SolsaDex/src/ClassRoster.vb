@@ -10,7 +10,7 @@ Public Class ClassRoster
         If oGlobal.FontScale < 1 Then
             Dim ctrl As Object
             For Each ctrl In Me.Controls
-                ctrl.font = New System.Drawing.Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New System.Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

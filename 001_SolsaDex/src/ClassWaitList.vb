@@ -12,7 +12,7 @@ Public Class ClassWaitList
         ' Only shrinks fonts; a scale of 1 or more keeps the designer sizes.
         If oGlobal.FontScale < 1 Then
             For Each _Ctrl In Me.Controls
-                _Ctrl.font = New Font(_Ctrl.font.name, _Ctrl.font.size * oGlobal.FontScale)
+                _Ctrl.font = New Font(CStr(_Ctrl.font.name), _Ctrl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -143,7 +143,7 @@ Partial Public Class Classes
             FormActivated = True
             If oGlobal.FontScale < 1 Then
                 For Each ctl In Me.Controls
-                    ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                    ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
                 Next
                 ClRosterGrid.Font = New Font(ClRosterGrid.Font.Name, ClRosterGrid.Font.Size * oGlobal.FontScale)
                 StudentGrid.Font = New Font(StudentGrid.Font.Name, StudentGrid.Font.Size * oGlobal.FontScale)

@@ -104,16 +104,16 @@ Public Class ClearDBase
         ' constructor gives Regular style, so any other style set in the designer is dropped.
         If (oGlobal.FontScale < 1.0) Then
             For Each ctrl As Object In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next ctrl
             For Each ctrl As Object In Me.GroupBox1.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next ctrl
             For Each ctrl As Object In Me.GroupBox2.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next ctrl
             For Each ctrl As Object In Me.GroupBox3.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next ctrl
         End If
 

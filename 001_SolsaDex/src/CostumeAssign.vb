@@ -8,7 +8,7 @@ Public Class CostumeAssign
             ' Only top-level controls are scaled here; StudentList sits inside StudentFrame, so it
             ' is scaled on its own below.
             For Each c As Object In Me.Controls
-                c.font = New Font(c.font.name, c.font.Size * oGlobal.fontscale)
+                c.font = New Font(CStr(c.font.name), c.font.Size * oGlobal.fontscale)
             Next
             StudentList.Font = New Font(StudentList.Font.Name, StudentList.Font.Size * oGlobal.FontScale)
         End If

@@ -36,10 +36,10 @@ Public Class DBBackup
             ' Me.Controls lists only top-level controls, so the children of GroupBox1 get their
             ' own pass below.
             For Each ctrl In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
             For Each ctrl In GroupBox1.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -27,7 +27,7 @@ Public Class DataExport
             ' inherit their font rather than setting their own. Fonts are only ever shrunk here,
             ' since the test is FontScale < 1.
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1.0 Then

@@ -4,7 +4,7 @@ Public Class DataImport
         ' Fonts are only shrunk; a scale of 1 or more leaves them as designed.
         If oGlobal.FontScale < 1 Then
             For Each control In Me.Controls
-                control.font = New Font(control.font.name, control.font.size * oGlobal.FontScale)
+                control.font = New Font(CStr(control.font.name), control.font.size * oGlobal.FontScale)
             Next
         End If
 

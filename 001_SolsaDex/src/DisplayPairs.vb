@@ -6,7 +6,7 @@ Public Class DisplayPairs
         If FontScale < 1 Then
             Dim ctrl
             For Each ctrl In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * FontScale)
             Next
         End If
 

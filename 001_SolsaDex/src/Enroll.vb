@@ -63,7 +63,7 @@ Public Class Enroll
         ' inside the frames.
         If oGlobal.FontScale < 1.0 Then
             For Each obj In Controls
-                obj.font = New Font(obj.font.name, obj.font.size * oGlobal.FontScale)
+                obj.font = New Font(CStr(obj.font.name), obj.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1.0 Then

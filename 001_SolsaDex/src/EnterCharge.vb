@@ -7,7 +7,7 @@ Public Class EnterCharge
     Private Sub EnterCharge_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

@@ -7,7 +7,7 @@ Public Class EnterCredit
 
         If oGlobal.FontScale < 1 Then
             For Each c In Me.Controls
-                c.font = New Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

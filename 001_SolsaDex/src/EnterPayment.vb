@@ -18,7 +18,7 @@ Public Class EnterPayment
         If oGlobal.FontScale < 1 Then
             ' resize controls
             For Each c In Me.Controls
-                c.font = New System.Drawing.Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New System.Drawing.Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -44,7 +44,7 @@ Public Class EnterRefund
         ' Fonts are only ever shrunk, never enlarged, by FontScale.
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

@@ -14,7 +14,7 @@ Public Class EnterRefundPmt
         ' Fonts are only scaled down, never up.
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

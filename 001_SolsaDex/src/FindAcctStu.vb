@@ -21,7 +21,7 @@ Public Class FindAcctStu
             For Each ctl In Controls
                 ' Only the form's direct controls are rescaled. New Font keeps just the name and
                 ' size, so any bold or other style is dropped.
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next ctl
         End If
         If ScreenSize <> 1 Then

@@ -18,7 +18,7 @@ Public Class FindEMail
         If oGlobal.FontScale < 1.0 Then
 
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
 
         End If

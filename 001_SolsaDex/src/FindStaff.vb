@@ -11,7 +11,7 @@ Public Class FindStaff
         If oGlobal.FontScale < 1 Then
             Dim ctrlX
             For Each ctrlX In Me.Controls
-                ctrlX.font = New Font(ctrlX.font.name, ctrlX.font.size * oGlobal.FontScale)
+                ctrlX.font = New Font(CStr(ctrlX.font.name), ctrlX.font.size * oGlobal.FontScale)
             Next
 
         End If

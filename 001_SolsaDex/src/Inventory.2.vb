@@ -19,7 +19,7 @@ Partial Public Class Inventory
             For Each ctl In Me.Controls
                 ' ctl is typed Object, so Font is reached by late binding and this line needs
                 ' Option Strict Off.
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             'Change control fonts in grids
             InventoryGrid1.Font = New Font(InventoryGrid1.Font.Name, InventoryGrid1.Font.Size * oGlobal.FontScale)

@@ -11,7 +11,7 @@ Public Class InventoryLabels
         ' Only scales below 1 are applied; fonts are never enlarged.
         If oGlobal.FontScale < 1 Then
             For Each c As Object In Me.Controls
-                c.font = New Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
         End If
 

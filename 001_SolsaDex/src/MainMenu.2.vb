@@ -305,7 +305,7 @@ Partial Public Class MainMenu
                 ' Me.Controls holds only the form's direct children, so nested controls keep their
                 ' fonts unless set explicitly, as the grids are below.
                 For Each oControl In Me.Controls
-                    oControl.font = New Font(oControl.font.name, CSng(oControl.font.size * oGlobal.FontScale))
+                    oControl.font = New Font(CStr(oControl.font.name), CSng(oControl.font.size * oGlobal.FontScale))
                 Next
                 AccountGrid.Font = New Font(AccountGrid.Font.Name, CSng(AccountGrid.Font.Size * oGlobal.FontScale))
                 StudentGrid.Font = New Font(StudentGrid.Font.Name, CSng(StudentGrid.Font.Size * oGlobal.FontScale))

@@ -11,7 +11,7 @@ Partial Public Class OnlineRegAcct
             For Each ctl In Me.Controls
                 ' Fonts are only scaled down. Me.Controls holds direct children only, so the grids
                 ' are scaled separately below.
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             AccountList.Font = New Font(AccountList.Font.Name, AccountList.Font.Size * oGlobal.FontScale)
             ClassGrid.Font = New Font(ClassGrid.Font.Name, ClassGrid.Font.Size * oGlobal.FontScale)

@@ -56,7 +56,7 @@ Partial Public Class OnlineRegistration
             ' not reached by this loop. ListBox1 and ClassGrid are scaled on their own below.
             ' Fonts are only ever scaled down here.
             For Each LeObject In Me.Controls
-                LeObject.font = New Font(LeObject.font.name, LeObject.font.size * oGlobal.FontScale)
+                LeObject.font = New Font(CStr(LeObject.font.name), LeObject.font.size * oGlobal.FontScale)
             Next
             ListBox1.Font = New Font(ListBox1.Font.Name, ListBox1.Font.Size * oGlobal.FontScale)
             Me.ClassGrid.Font = New Font(Me.ClassGrid.Font.Name, Me.ClassGrid.Font.Size * oGlobal.FontScale)

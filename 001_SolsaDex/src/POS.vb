@@ -28,7 +28,7 @@ Public Class POS
         ' Fonts are only scaled down; a FontScale of 1 or more leaves them unchanged.
         If oGlobal.FontScale < 1 Then
             For Each oForm In Me.Controls
-                oForm.font = New Font(oForm.font.name, oForm.font.size * oGlobal.FontScale)
+                oForm.font = New Font(CStr(oForm.font.name), oForm.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

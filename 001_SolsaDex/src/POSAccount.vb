@@ -37,7 +37,7 @@ Public Class POSAccount
         'adjust size for SD users
         If oGlobal.FontScale < 1 Then
             For Each ctrl As Object In Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize < 1 Then

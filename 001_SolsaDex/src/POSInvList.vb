@@ -18,7 +18,7 @@ Public Class POSInvList
         If FontScale < 1 Then
             For Each c As Object In Me.Controls
                 ' Late bound on Object; fonts are only shrunk here, never enlarged.
-                c.font = New Font(c.font.name, c.font.size * FontScale)
+                c.font = New Font(CStr(c.font.name), c.font.size * FontScale)
             Next
  
         End If

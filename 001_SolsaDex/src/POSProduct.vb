@@ -13,7 +13,7 @@ Public Class POSProduct
         'THIS CODE "RESCALES" THE FORM BASED ON THE FONTSCALE VALUE
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -4,7 +4,7 @@ Public Class POSReports
 
         If oGlobal.FontScale < 1 Then
             For Each MyControl In Me.Controls
-                MyControl.font = New Font(MyControl.font.name, MyControl.font.size * oGlobal.FontScale)
+                MyControl.font = New Font(CStr(MyControl.font.name), MyControl.font.size * oGlobal.FontScale)
             Next
             ' Label1 sits inside DateGroup and has its own 16pt font, so the loop over the form's
             ' own controls does not reach it.

@@ -27,7 +27,7 @@ Public Class PostAccount
         'Set Font Size to current Screen Resolution
         If FontScale < 1 Then
             For Each Child In Me.Controls
-                Child.font = New System.Drawing.Font(Child.font.name, Child.font.size * FontScale)
+                Child.font = New System.Drawing.Font(CStr(Child.font.name), Child.font.size * FontScale)
             Next
         End If
 

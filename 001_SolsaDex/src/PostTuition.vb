@@ -75,7 +75,7 @@ Public Class PostTuition
         ' Fonts are only ever scaled down here, never up.
         If oGlobal.FontScale < 1 Then
             For Each ctl As Object In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             ChgHistGrid.Font = New Font(ChgHistGrid.Font.Name, ChgHistGrid.Font.Size * oGlobal.FontScale)
         End If

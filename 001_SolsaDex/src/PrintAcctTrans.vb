@@ -11,7 +11,7 @@ Public Class PrintAcctTrans
             For Each oControl In Me.Controls
                 ' Every top-level control gets a smaller font, e.g. a 10pt font at scale 0.8
                 ' becomes 8pt.
-                oControl.font = New System.Drawing.Font(oControl.font.name, oControl.font.size * oGlobal.FontScale)
+                oControl.font = New System.Drawing.Font(CStr(oControl.font.name), oControl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -8,7 +8,7 @@ Public Class PrintAttend
     Private Sub PrintAttend_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize > 1 Then

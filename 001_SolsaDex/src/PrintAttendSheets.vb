@@ -7,7 +7,7 @@ Public Class PrintAttendSheets
             For Each ctl As Object In Me.Controls
                 ' Only top-level controls are set here. Controls inside the group boxes pick up
                 ' the new font from their parent because none of them sets its own.
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize < 1 Then

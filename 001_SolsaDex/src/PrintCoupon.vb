@@ -8,7 +8,7 @@ Public Class PrintCoupon
         ' at 0.8 becomes 8pt.
         If oGlobal.FontScale < 1 Then
             For Each o In Me.Controls
-                o.font = New Font(o.font.name, o.font.size * oGlobal.FontScale)
+                o.font = New Font(CStr(o.font.name), o.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -6,7 +6,7 @@ Public Class PrintRegistration
         If oGlobal.FontScale < 1 Then
             Dim ctrl As Object
             For Each ctrl In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize < 1 Then

@@ -11,7 +11,7 @@ Public Class PrintStatistics
 
             ' Decrease the font size on the form controls.
             For Each Ctl In Me.Controls
-                Ctl.font = New System.Drawing.Font(Ctl.font.name, Ctl.font.size * oGlobal.FontScale)
+                Ctl.font = New System.Drawing.Font(CStr(Ctl.font.name), Ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

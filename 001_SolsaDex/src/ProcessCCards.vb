@@ -57,7 +57,7 @@ Public Class ProcessCCards
         ' Fonts are only ever scaled down, never up.
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next ctl
         End If
 

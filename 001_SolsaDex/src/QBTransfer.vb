@@ -15,7 +15,7 @@ Public Class QBTransfer
         ' labels inside Panel1 keep their size.
         If oGlobal.FontScale < 1 Then
             For Each c In Me.Controls
-                c.font = New System.Drawing.Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New System.Drawing.Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
         End If
         If Not oGlobal.ScreenSize = 1 Then

@@ -165,7 +165,7 @@ Partial Public Class Recital
             ' Me.Controls holds only the form's direct children, so the nested grids and lists
             ' below are scaled one by one.
             For Each ctrl In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
             RecitalGrid.Font = New Font(RecitalGrid.Font.Name, RecitalGrid.Font.Size * oGlobal.FontScale)
             ClassGrid.Font = New Font(ClassGrid.Font.Name, ClassGrid.Font.Size * oGlobal.FontScale)

@@ -52,7 +52,7 @@ Public Class RecitalSong
         'Scale the fonts of the controls on this form
         If oGlobal.FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
         End If
 

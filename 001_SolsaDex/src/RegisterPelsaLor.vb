@@ -7,13 +7,13 @@ Public NotInheritable Class RegisterPelsaLor
 
         If oGlobal.FontScale < 1 Then
             For Each objControl In Me.Controls
-                objControl.font = New System.Drawing.Font(objControl.font.name, objControl.font.size * oGlobal.FontScale)
+                objControl.font = New System.Drawing.Font(CStr(objControl.font.name), objControl.font.size * oGlobal.FontScale)
             Next
             For Each objControl In RegisterBox.Controls
-                objControl.font = New System.Drawing.Font(objControl.font.name, objControl.font.size * oGlobal.FontScale)
+                objControl.font = New System.Drawing.Font(CStr(objControl.font.name), objControl.font.size * oGlobal.FontScale)
             Next
             For Each objControl In StatusBox.Controls
-                objControl.font = New System.Drawing.Font(objControl.font.name, objControl.font.size * oGlobal.FontScale)
+                objControl.font = New System.Drawing.Font(CStr(objControl.font.name), objControl.font.size * oGlobal.FontScale)
             Next
 
         End If

@@ -4,7 +4,7 @@ Partial Public Class ReportDisplay
         ' need to scale the font if screen font is scaled
         If (OGlobal.FontScale < 1) Then
             For Each ctrl In Me.Controls
-                ctrl.font = New Font(ctrl.font.name, ctrl.font.size * OGlobal.FontScale)
+                ctrl.font = New Font(CStr(ctrl.font.name), ctrl.font.size * OGlobal.FontScale)
             Next
         End If
 

@@ -33,7 +33,7 @@ Partial Public Class Reports
             ' Me.Controls holds only direct children, so the grids and Label1 are scaled by name
             ' below.
             For Each ctrl In Me.Controls
-                ctrl.font = New System.Drawing.Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New System.Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
             AccountGrid.Font = New System.Drawing.Font(AccountGrid.Font.Name, AccountGrid.Font.Size * oGlobal.FontScale)
             StudentGrid.Font = New System.Drawing.Font(StudentGrid.Font.Name, StudentGrid.Font.Size * oGlobal.FontScale)

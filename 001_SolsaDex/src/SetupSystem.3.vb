@@ -24,7 +24,7 @@ Partial Public Class SetupSystem
             ' Controls holds only the form's direct children. The grids sit inside containers, so
             ' each one is scaled by hand below.
             For Each o In Controls
-                o.font = New Font(o.font.name, o.font.size * oGlobal.FontScale)
+                o.font = New Font(CStr(o.font.name), o.font.size * oGlobal.FontScale)
             Next
             AcctBillingGrid.Font = New Font(AcctBillingGrid.Font.Name, AcctBillingGrid.Font.Size * oGlobal.FontScale)
 

@@ -15,7 +15,7 @@ Partial Public Class Staff
                 ' The FormActivated guard keeps this scaling to the first load. Without it, each
                 ' reload from Find, Prev, Next or Delete would shrink the fonts again.
                 For Each ctl In Me.Controls
-                    ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                    ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
                 Next
 
                 Me.ClassGrid.Font = New System.Drawing.Font(Me.ClassGrid.Font.Name, Me.ClassGrid.Font.Size * oGlobal.FontScale)

@@ -6,7 +6,7 @@ Public Class StaffReports
         ' Fonts and size are only ever scaled down; a value of 1 or more leaves them as designed.
         If oGlobal.FontScale < 1.0F Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
 
             StaffGrid.Font = New Font(StaffGrid.Font.Name, StaffGrid.Font.Size * oGlobal.FontScale)

@@ -9,19 +9,19 @@ Public Class Statistics
             For Each ctl In Me.Controls
                 ' This Font constructor takes only a name and size, so styles such as the
                 ' underlined headings come back regular.
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next
             For Each ctl In GroupBox1.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next
             For Each ctl In GroupBox2.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next
             For Each ctl In GroupBox3.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next
             For Each ctl In GroupBox5.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * FontScale)
             Next
             ' ListBox1 sits inside GroupBox4, which none of the loops above visit, so it is scaled
             ' on its own.

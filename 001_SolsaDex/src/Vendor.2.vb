@@ -66,7 +66,7 @@ Partial Public Class Vendor
             ' Me.Controls lists only the form's direct children, so the grids inside the tab pages
             ' are scaled separately below.
             For Each ctl In Me.Controls
-                ctl.font = New System.Drawing.Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New System.Drawing.Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next ctl
             SizeTbl0.Font = New System.Drawing.Font(SizeTbl0.Font.Name, SizeTbl0.Font.Size * oGlobal.FontScale)
             SizeTbl1.Font = New System.Drawing.Font(SizeTbl1.Font.Name, SizeTbl1.Font.Size * oGlobal.FontScale)

@@ -12,7 +12,7 @@ Public Class _snapconvertManager
 
         Dim oSnapConvert As New List(Of SnapConvert)
 
-        Dim Url As String = "https://online.service.example/ws/Service1.svc/"
+        Dim Url As String = My.Settings.SnapConvertURL
         Dim GUID As String = "YOUR-SERVICE-GUID"
         ' MID is placed into the query string as it is, so it must contain only characters allowed
         ' there.
@@ -37,7 +37,7 @@ Public Class _snapconvertManager
 
         Dim oSnapConvert As New List(Of SnapConvert)
 
-        Dim Url As String = "https://online.service.example/ws/Service1.svc/"
+        Dim Url As String = My.Settings.SnapConvertURL
         Dim GUID As String = "YOUR-SERVICE-GUID"
         Dim Method As String = String.Format("resetSnapConvertData?GUID={0}&MID={1}", GUID, MID)
 

@@ -44,7 +44,10 @@ Namespace Global.SKCLNET
         End Property
 
         ''' <summary>"M/D/YYYY", or "0/0/0" for none.</summary>
-        Public WriteOnly Property ExpireDateHard As String
+        Public Property ExpireDateHard As String
+            Get
+                Return GetValue("ExpireDateHard")
+            End Get
             Set(value As String)
                 SetValue("ExpireDateHard", value)
             End Set

@@ -27,52 +27,40 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data")> _
-        Public Property DataPath() As String
+        Public ReadOnly Property DataPath() As String
             Get
                 Return CType(Me("DataPath"), String)
             End Get
-            Set(value As String)
-                Me("DataPath") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data")> _
-        Public Property INIPath() As String
+        Public ReadOnly Property INIPath() As String
             Get
                 Return CType(Me("INIPath"), String)
             End Get
-            Set(value As String)
-                Me("INIPath") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Reports")> _
-        Public Property ReportPath() As String
+        Public ReadOnly Property ReportPath() As String
             Get
                 Return CType(Me("ReportPath"), String)
             End Get
-            Set(value As String)
-                Me("ReportPath") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Schema")> _
-        Public Property SchemaPath() As String
+        Public ReadOnly Property SchemaPath() As String
             Get
                 Return CType(Me("SchemaPath"), String)
             End Get
-            Set(value As String)
-                Me("SchemaPath") = value
-            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
@@ -81,6 +69,15 @@ Namespace My
         Public ReadOnly Property Provider() As String
             Get
                 Return CType(Me("Provider"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8732/ws/Service1.svc/")> _
+        Public ReadOnly Property SnapConvertURL() As String
+            Get
+                Return CType(Me("SnapConvertURL"), String)
             End Get
         End Property
     End Class

@@ -437,3 +437,13 @@ INSERT INTO EVOSnap (SchID, ServiceID, MerchantIDCardPresent, MerchantIDCardNotP
   applicationProfileId, merchantProfileId) VALUES (1, '', '', '', 0, '', '', '');
 INSERT INTO OLRegistration (SchID, FileName, PmtReqd, MC, VISA, AMEX, DISCOVER, CustNote, PTerms1, PTerms2, PTerms3,
   PTerms4, PTerms5, PTerms6, PTerms7, PTerms8, PTerms9) VALUES (1, '', 0, 0, 0, 0, 0, 0, '', '', '', '', '', '', '', '', '');
+
+-- Charge codes the program reads by number: 0 registration, 1 tuition, 2 late fee, 3 costume.
+INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 0, '', 'Registration', 'R', 0, 0);
+INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 1, '', 'Tuition', 'T', 0, 0);
+INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 2, '', 'Late Fee', 'L', 0, 0);
+INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 3, '', 'Costume', 'C', 0, 0);
+
+-- The first rows of the tuition tables, which setup expects to be there.
+INSERT INTO TuitionClass (SchID, ClNo, Amount, Total) VALUES (1, 1, 0, 0);
+INSERT INTO TuitionTime (SchID, Start, Stop, Amount) VALUES (1, 0, 0, 0);
