@@ -9,7 +9,7 @@ Public Class AddMailCode
         ' top-level control to expose a Font.
         If oGlobal.FontScale < 1.0 Then
             For Each cntrl As Object In Me.Controls
-                cntrl.font = New Drawing.Font(cntrl.font.name, cntrl.font.size * oGlobal.FontScale)
+                cntrl.font = New Drawing.Font(CStr(cntrl.font.name), cntrl.font.size * oGlobal.FontScale)
             Next
         End If
 

@@ -29,7 +29,7 @@ Public Class AddStudents
             Dim _trManager As New _transManager
             Dim ChgCodeRec As New ChgCode
             ' 25 characters hold "Registration- " (14) plus up to 11 characters of the first name.
-            Dim ChgDesc As String = Left("Registration- " & StuRec.FName, 25)
+            Dim ChgDesc As String = Strings.Left("Registration- " & StuRec.FName, 25)
 
             ' The charge code with id 0 supplies the GL number and tax flag for every registration
             ' charge.
@@ -253,7 +253,7 @@ Public Class AddStudents
             StuRec.Grade = ""
             StuRec.YearStarted = CStr(Now.Year)
             StuRec.YearsAtSchool = CStr(0)
-            StuRec.AcctName = Left(.FName & " " & .LName, 55)
+            StuRec.AcctName = Strings.Left(.FName & " " & .LName, 55)
             StuRec.NoClasses = 0
             StuRec.MTuition = 0
             StuRec.ClassTime = 0

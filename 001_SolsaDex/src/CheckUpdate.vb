@@ -14,7 +14,7 @@ Public Class CheckUpdate
     Private Sub CheckUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1 Then
             For Each ctrl In Controls
-                ctrl.font = New Drawing.Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         CenterToParent()

@@ -2,7 +2,7 @@ Public Class ClassDrop
     Private Sub ClassDrop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1 Then
             For Each ctrl In Controls
-                ctrl.font = New Drawing.Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         Comment.Text = ""

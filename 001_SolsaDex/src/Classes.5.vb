@@ -138,7 +138,7 @@ Partial Public Class Classes
         ' answered Yes. A No answer (7) stops the chain.
         Dim MsgAns As MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo
 
-        If School.ClassConflictChk Then
+        If oGlobal.School.ClassConflictChk Then
             Dim ConflictMsg As String
             Dim aTeach As Integer
             'build class rec to check
@@ -448,7 +448,7 @@ Partial Public Class Classes
         ' Each staff address is prefixed with EMailChr padded to two characters. When the class
         ' list is empty, the result starts with that separator, and the first two characters are
         ' removed.
-        If Microsoft.VisualBasic.Left(Addr, 2) = School.EMailChr.PadRight(2) Then Addr = Mid(Addr, 3)
+        If Microsoft.VisualBasic.Left(Addr, 2) = oGlobal.School.EMailChr.PadRight(2) Then Addr = Mid(Addr, 3)
         EMailScrn.ToList.Text = Addr
         EMailScrn.ShowDialog()
         EMailScrn.Dispose()
@@ -468,7 +468,7 @@ Partial Public Class Classes
         Dim aClass As New _classManager
         Dim Addr As String = aClass.getClassEMailAddr(ClID, True)
         Addr &= GetStaffEMailAddr()
-        If Microsoft.VisualBasic.Left(Addr, 2) = School.EMailChr.PadRight(2) Then Addr = Mid(Addr, 3)
+        If Microsoft.VisualBasic.Left(Addr, 2) = oGlobal.School.EMailChr.PadRight(2) Then Addr = Mid(Addr, 3)
         EMailScrn.ToList.Text = Addr
         EMailScrn.ShowDialog()
         EMailScrn.Dispose()
@@ -485,23 +485,23 @@ Partial Public Class Classes
         If MsgBox("Send EMail to teacher and assistants also?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Send EMail to Teacher") = MsgBoxResult.Yes Then
             aStaffEAddr = ExecScalarStr("SELECT EMail FROM Staff WHERE StaffID=" & Me.DB_Class._Class(0).ClTchID)
             If IsNothing(aStaffEAddr) = False AndAlso aStaffEAddr.Length > 0 Then
-                GetStaffEMailAddr &= School.EMailChr.PadRight(2) & aStaffEAddr
+                GetStaffEMailAddr &= oGlobal.School.EMailChr.PadRight(2) & aStaffEAddr
             End If
             aStaffEAddr = ExecScalarStr("SELECT EMail FROM Staff WHERE StaffID=" & Me.DB_Class._Class(0).ClAst1)
             If IsNothing(aStaffEAddr) = False AndAlso aStaffEAddr.Length > 0 Then
-                GetStaffEMailAddr &= School.EMailChr.PadRight(2) & aStaffEAddr
+                GetStaffEMailAddr &= oGlobal.School.EMailChr.PadRight(2) & aStaffEAddr
             End If
             aStaffEAddr = ExecScalarStr("SELECT EMail FROM Staff WHERE StaffID=" & Me.DB_Class._Class(0).ClAst2)
             If IsNothing(aStaffEAddr) = False AndAlso aStaffEAddr.Length > 0 Then
-                GetStaffEMailAddr &= School.EMailChr.PadRight(2) & aStaffEAddr
+                GetStaffEMailAddr &= oGlobal.School.EMailChr.PadRight(2) & aStaffEAddr
             End If
             aStaffEAddr = ExecScalarStr("SELECT EMail FROM Staff WHERE StaffID=" & Me.DB_Class._Class(0).ClAst3)
             If IsNothing(aStaffEAddr) = False AndAlso aStaffEAddr.Length > 0 Then
-                GetStaffEMailAddr &= School.EMailChr.PadRight(2) & aStaffEAddr
+                GetStaffEMailAddr &= oGlobal.School.EMailChr.PadRight(2) & aStaffEAddr
             End If
             aStaffEAddr = ExecScalarStr("SELECT EMail FROM Staff WHERE StaffID=" & Me.DB_Class._Class(0).ClAst4)
             If IsNothing(aStaffEAddr) = False AndAlso aStaffEAddr.Length > 0 Then
-                GetStaffEMailAddr &= School.EMailChr.PadRight(2) & aStaffEAddr
+                GetStaffEMailAddr &= oGlobal.School.EMailChr.PadRight(2) & aStaffEAddr
             End If
         End If
     End Function

@@ -10,7 +10,7 @@ Public Class CompactDBase
     If oGlobal.FontScale < 1 Then
       ' Fonts are only ever scaled down, never up.
       For Each c As Object In Me.Controls
-        c.font = New Drawing.Font(c.font.name, c.font.size * oGlobal.FontScale)
+        c.font = New Drawing.Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
       Next
     End If
     Me.CenterToParent()

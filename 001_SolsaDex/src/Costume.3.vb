@@ -1,13 +1,13 @@
 Partial Public Class Costume
     Inherits System.Windows.Forms.Form
 
-    Private Sub Costume_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Costume_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1 Then
             '_________________________________Goes through Each Control and Resizes the font
             For Each objControl In Controls
                 ' Controls holds only the form's direct children. The grids are scaled one by one
                 ' below. A FontScale of 0.8 turns a 10pt font into 8pt.
-                objControl.font = New Font(objControl.font.name, objControl.font.size * oGlobal.FontScale)
+                objControl.font = New Font(CStr(objControl.font.name), objControl.font.size * oGlobal.FontScale)
             Next
             VendorGrid.Font = New Font(VendorGrid.Font.Name, VendorGrid.Font.Size * oGlobal.FontScale)
             CostumeVendorGrid.Font = New Font(CostumeVendorGrid.Font.Name, CostumeVendorGrid.Font.Size * oGlobal.FontScale)

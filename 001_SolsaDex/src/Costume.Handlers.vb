@@ -385,12 +385,12 @@ Partial Public Class Costume
     End Sub
 
     ''' <summary>
-    ''' Marks the vendor's costumes not yet ordered as ordered today.
+    ''' Marks the vendor's costumes not yet ordered as ordered.
     ''' </summary>
     Private Sub RepVendorGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles RepVendorGrid.ClickCellButton
         If e.Cell.Column.Key = "MarkOrdered" Then
-            If MsgBox("Mark the costumes for " & e.Cell.Row.Cells("VName").Value & vbCr & "as ordered today?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Mark as Ordered") = MsgBoxResult.Yes Then
-                ExecQuery("UPDATE POReport SET Ordered=1, DateAdded=? WHERE VID=? AND Ordered=0", Now.Date, CInt(e.Cell.Row.Cells("VID").Value))
+            If MsgBox("Mark the costumes for " & e.Cell.Row.Cells("VName").Value & vbCr & "as ordered?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Mark as Ordered") = MsgBoxResult.Yes Then
+                ExecQuery("UPDATE POReport SET Ordered=1 WHERE VID=? AND Ordered=0", CInt(e.Cell.Row.Cells("VID").Value))
                 PrevVendorName = ""
                 Me.POVendorsTableAdapter.Fill(Me.DB_Costume.POVendors)
             End If

@@ -7,7 +7,7 @@ Partial Public Class Costume
     ''' <summary>
     ''' Runs after the costume screen has closed and hands control back to the main menu.
     ''' </summary>
-    Private Sub Costume_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Costume_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Select the first tab before showing the menu, so it comes back on that tab rather than
         ' on whichever tab was last open.

@@ -29,7 +29,7 @@ Partial Public Class EMailScrn
             Dim J As Integer = InStr(1, ToList, ",")
             If J > 0 Then
                 ToGrp = ToGrp & Mid(ToList, 1, J) & " "
-                ToList = Trim(Mid(ToList, J + 1))
+                ToList = Strings.Trim(Mid(ToList, J + 1))
             Else
                 ToGrp = ToGrp & ToList
                 ToList = ""

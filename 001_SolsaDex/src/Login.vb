@@ -82,6 +82,8 @@ Public Class Login
         oGlobal.DBNumber = CInt(Mid(SessionList.Text, 6, 2))
         oGlobal.DBName = "\DBase" & Format(oGlobal.DBNumber, "00") & ".accdb"
         oGlobal.ConnectionString = oGlobal.Provider & "Data Source=" & oGlobal.DBPath & oGlobal.DBName
+        ' Typed-dataset adapters open this session until a form sets their connection itself.
+        My.Settings.Item("DBase01ConnectionString1") = oGlobal.ConnectionString
         __DataBaseCore.resetConnections()
 
         'Check User Name and Password

@@ -310,7 +310,7 @@ Partial Public Class OnlineRegAcct
             If OnlineRegistration.CCardNo.Length > 0 AndAlso oGlobal.isEVO Then
                 If Not GetCCardConsent() Then
                     ' Only the last four digits are shown.
-                    MsgBox("Customer's credit card could not be saved." & Chr(13) & "Card: ****" & Right(OnlineRegistration.CCardNo, 4) & " Exp. Date: " & OnlineRegistration.CCExpDate,
+                    MsgBox("Customer's credit card could not be saved." & Chr(13) & "Card: ****" & Strings.Right(OnlineRegistration.CCardNo, 4) & " Exp. Date: " & OnlineRegistration.CCExpDate,
                            vbInformation, "Unable to save credit card")
                 End If
             End If
@@ -416,7 +416,7 @@ Partial Public Class OnlineRegAcct
 
         ' Callers must pass a non-empty card number, since an empty string can't be compared with
         ' the numeric cases. LoadAccount checks the length before calling.
-        Select Case Left(OnlineRegistration.CCardNo, 1)
+        Select Case Strings.Left(OnlineRegistration.CCardNo, 1)
             ' The first digit of the card number sets both the stored card type code and the
             ' single-letter payment kind.
             Case 3
@@ -443,7 +443,7 @@ Partial Public Class OnlineRegAcct
             If Not IsDBNull(DB_Account.Account(0).CCTrail) Then
                 ' The stored trail is compared by its last four characters against the trail from
                 ' the form.
-                If OnlineRegistration.CCTrail <> Right(DB_Account.Account(0).CCTrail, 4) Then
+                If OnlineRegistration.CCTrail <> Strings.Right(DB_Account.Account(0).CCTrail, 4) Then
                     DateMsg = "Card changed: "
                 End If
             End If

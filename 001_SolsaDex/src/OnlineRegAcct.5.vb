@@ -635,8 +635,8 @@ AddAcct:
                     ' then gets its earlier value back.
                     AcctID = OLRegAcctID
                     PrintConfirm.ToAddr.Text = AField7.Text
-                    PrintConfirm.Subject.Text = School.SName + ": Account Confirmation"
-                    PrintConfirm.Message.Text = AField0.Text + ":" + vbCrLf + vbCrLf + School.EMailCon + vbCrLf + vbCrLf + School.EMailSig + vbCrLf
+                    PrintConfirm.Subject.Text = oGlobal.School.SName + ": Account Confirmation"
+                    PrintConfirm.Message.Text = AField0.Text + ":" + vbCrLf + vbCrLf + oGlobal.School.EMailCon + vbCrLf + vbCrLf + oGlobal.School.EMailSig + vbCrLf
                     PrintConfirm.ShowDialog()
                     PrintConfirm.Dispose()
                     AcctID = saveAcctID

@@ -50,7 +50,7 @@ Partial Public Class OnlineRegAcct
 
     Private Sub chkDiscount_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDiscount.CheckedChanged
         If chkDiscount.Checked Then
-            If School.DiscType Then
+            If oGlobal.School.DiscType Then
                 ' Setting the index raises SelectedIndexChanged, which reformats the text.
                 ' Unchecking leaves the list as it is.
                 DiscountList.SelectedIndex = 1
@@ -73,7 +73,7 @@ Partial Public Class OnlineRegAcct
         ' card fields are cleared and the billing details come from the account holder.
         If isEVO And InStr(DB_Acct.CCToken, "-") > 0 Then
             CCType = DB_Acct.CCType
-            EnterPayment.CCToken = DB_Acct.CCTrail
+            EnterPayment.CCToken = DB_Acct.CCToken
             EnterPayment.CCardExp = DB_Acct.CCExpire
             ' Only the last four characters of CCTrail are shown.
             EnterPayment.CCNo.Text = "...." & Strings.Right(DB_Acct.CCTrail, 4)

@@ -4,9 +4,9 @@ Imports EasyPayDevices
 Partial Public Class OnlineRegistration
     Inherits System.Windows.Forms.Form
 
-    Const ftpHostName = "ftp.vendor.example"
-    Const ftpUserName = "regdata"
-    Const ftpPassword = "FTP_PASSWORD"
+    Private ReadOnly Property ftpHostName As String = My.Settings.OLRegFtpHost
+    Private ReadOnly Property ftpUserName As String = My.Settings.OLRegFtpUser
+    Private ReadOnly Property ftpPassword As String = My.Settings.OLRegFtpPassword
     Const ftpLogoUser = "regimage"
     Const ftpLogoPW = "FTP_LOGO_PASSWORD"
 
@@ -217,8 +217,8 @@ Partial Public Class OnlineRegistration
                 Me.UltraMessageBoxManager1.ShowMessageBox(MessageDlg)
                 ' Extra detail appears only when the upload was started with a right press.
                 If ErrorDetails = True Then
-                    MsgBox("Hostname: ftp.vendor.example " & _
-                        "Username: regdata" & Chr(13) & _
+                    MsgBox("Hostname: " & ftpHostName & " " & _
+                        "Username: " & ftpUserName & Chr(13) & _
                         ftp.LastErrorText, MsgBoxStyle.OkOnly, _
                         "ChilKat Last Error Text")
                 End If

@@ -101,12 +101,7 @@ Partial Public Class OnlineRegistration
     Public ClassNo(6, 20) As Integer
 #End Region
 #Region "FTP"
-    Private Const ftpHostName As String = "ftp.registration.example"
-    Private Const ftpUserName As String = "<FTP_USER>"
-    Private Const ftpPassword As String = "<FTP_PASSWORD>"
     Private Const RemoteDirectory As String = "/"
-    Private Const ftpLogoUser As String = "<FTP_LOGO_USER>"
-    Private Const ftpLogoPW As String = "<FTP_LOGO_PASSWORD>"
 #End Region
 
 #Region "Try-Catch Variables"

@@ -48,7 +48,7 @@ Public Class POSPayment
             For Each oControl As Object In Me.Controls
                 With oControl
                     ' Fonts are only ever scaled down. A scale of 1 or more leaves them alone.
-                    .font = New Font(.font.name, (.font.size * oGlobal.FontScale))
+                    .font = New Font(CStr(.font.name), (.font.size * oGlobal.FontScale))
                 End With
             Next
         End If

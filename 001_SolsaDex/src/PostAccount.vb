@@ -156,8 +156,8 @@ Public Class PostAccount
             Dim ClRoster As OleDb.OleDbDataReader
             Dim StuDesc As String
 
-            BaseST1 = School.ST1Rate
-            BaseST2 = School.ST2Rate
+            BaseST1 = oGlobal.School.ST1Rate
+            BaseST2 = oGlobal.School.ST2Rate
             TotAmt = 0
             StuCnt = 0
             Dim iClsRec As New ClassRec

@@ -9,7 +9,7 @@ Public Class PrintConfirm
         ' Fonts only shrink, e.g. 10 pt at a scale of 0.8 becomes 8 pt.
         If oGlobal.FontScale < 1 Then
             For Each c In Me.Controls
-                c.font = New Font(c.font.Name, c.font.Size * oGlobal.FontScale)
+                c.font = New Font(CStr(c.font.Name), c.font.Size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize < 1 Then

@@ -15,7 +15,7 @@ Public Class PrintReceipt
         If oGlobal.FontScale < 1 Then
             Dim c As Object
             For Each c In Me.Controls
-                c.font = New Drawing.Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New Drawing.Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
         End If
         If oGlobal.ScreenSize < 1 Then

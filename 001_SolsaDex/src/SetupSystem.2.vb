@@ -2,7 +2,7 @@ Partial Public Class SetupSystem
     Inherits System.Windows.Forms.Form
 
     '=============================================( SetupSystem.FormClosed )=====
-    Private Sub SetupSystem_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub SetupSystem_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         'Free Up System Resources
         Me.AcctAlertTableAdapter.Dispose()
         Me.AcctBillingTableAdapter.Dispose()

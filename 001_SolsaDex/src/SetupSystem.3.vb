@@ -16,7 +16,7 @@ Imports System.Net.Mail
 Partial Public Class SetupSystem
     Inherits System.Windows.Forms.Form
 
-    Private Sub SetupSystem_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub SetupSystem_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Fonts are only scaled down. A FontScale of 1 or more leaves them as designed.
         If oGlobal.FontScale < 1.0! Then

@@ -34,8 +34,8 @@ Public Class Statistics
         CenterToParent()
 
         Me.Text = Application.ProductName & " -School Statistics V" & Application.ProductVersion
-        lblSchool.Text = School.SName
-        lblSession.Text = School.SessionName
+        lblSchool.Text = oGlobal.School.SName
+        lblSession.Text = oGlobal.School.SessionName
 
         Dim Data As New _accountManager
         Dim rs As OleDb.OleDbDataReader = Data.getAcctBillingTbl(SchID)

@@ -36,7 +36,7 @@ Partial Public Class Student
                 ' Me.Controls holds only the form's direct children, so controls inside containers
                 ' are missed by this loop. That is why each grid is scaled by its own line below.
                 For Each ctl In Me.Controls
-                    ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                    ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
                 Next
                 ClassGrid.Font = New Font(ClassGrid.Font.Name, ClassGrid.Font.Size * oGlobal.FontScale)
                 WaitListGrid.Font = New Font(WaitListGrid.Font.Name, WaitListGrid.Font.Size * oGlobal.FontScale)
@@ -305,7 +305,7 @@ Partial Public Class Student
         Try
             ' A negative day count means the birth date is after 1/1/1900. Earlier or equal dates
             ' count as no birth date.
-            If DateDiff(DateInterval.Day, Me.DB_Student.Student(0).BirthDate, "1/1/1900") < 0 Then
+            If DateDiff(DateInterval.Day, Me.DB_Student.Student(0).BirthDate, #1/1/1900#) < 0 Then
 
                 Dim months As Integer
                 ' Whole months are split into years and months. For example, 125 months gives 10

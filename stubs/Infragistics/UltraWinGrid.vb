@@ -957,7 +957,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _props As PropertyDescriptorCollection
         Private _byKey As New Dictionary(Of Object, UltraGridRow)
         Private _active, _dirtyRow As UltraGridRow
-        Private _initializing, _rebuilding, _again, _viewPending As Boolean
+        Private _initializing, _rebuilding, _again, _viewPending, _posted As Boolean
         Private _sync, _inView As Integer
         Private ReadOnly _updating As New HashSet(Of UltraGridCell)
         Private ReadOnly _hooked As New HashSet(Of Control)
@@ -1137,7 +1137,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Select Case e.ListChangedType
                 Case ListChangedType.ItemChanged
                     Dim r As UltraGridRow = Nothing
-                    If e.NewIndex >= 0 AndAlso e.NewIndex < List.Count AndAlso _byKey.TryGetValue(RowKey(List(e.NewIndex)), r) Then
+                    Dim k = If(e.NewIndex >= 0 AndAlso e.NewIndex < List.Count, RowKey(List(e.NewIndex)), Nothing)
+                    If k IsNot Nothing AndAlso _byKey.TryGetValue(k, r) Then
                         r.ListObject = List(e.NewIndex)
                         FireInitializeRow(r, True)
                         r.Invalidate()
@@ -1295,12 +1296,22 @@ Namespace Infragistics.Win.UltraWinGrid
 #End Region
 
 #Region "View"
+        ''' <summary>Runs a view event; view updates it causes wait until the view has finished its own work.</summary>
         Private Sub InView(a As Action)
             _inView += 1
             Try
                 a()
             Finally
                 _inView -= 1
+                If _inView = 0 AndAlso _viewPending AndAlso Not _posted AndAlso IsHandleCreated Then
+                    _posted = True
+                    BeginInvoke(New MethodInvoker(Sub()
+                                                      _posted = False
+                                                      If Not _viewPending Then Return
+                                                      _viewPending = False
+                                                      SyncView()
+                                                  End Sub))
+                End If
             End Try
         End Sub
 
@@ -1388,13 +1399,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub SyncView()
             If _initializing Then Return
             If _inView > 0 Then
-                If Not _viewPending AndAlso IsHandleCreated Then
-                    _viewPending = True
-                    BeginInvoke(New MethodInvoker(Sub()
-                                                      _viewPending = False
-                                                      SyncView()
-                                                  End Sub))
-                End If
+                _viewPending = True
                 Return
             End If
             _sync += 1
@@ -1608,6 +1613,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
+            Dim context = View.BindingContext ' creates the form's binding context now, not in the middle of an edit
+            _viewPending = False
             SyncView()
         End Sub
 

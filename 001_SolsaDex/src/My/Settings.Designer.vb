@@ -80,6 +80,33 @@ Namespace My
                 Return CType(Me("SnapConvertURL"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:2121")> _
+        Public ReadOnly Property OLRegFtpHost() As String
+            Get
+                Return CType(Me("OLRegFtpHost"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("anonymous")> _
+        Public ReadOnly Property OLRegFtpUser() As String
+            Get
+                Return CType(Me("OLRegFtpUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("olreg@127.0.0.1")> _
+        Public ReadOnly Property OLRegFtpPassword() As String
+            Get
+                Return CType(Me("OLRegFtpPassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
