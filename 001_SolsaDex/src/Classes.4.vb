@@ -360,12 +360,12 @@ Partial Public Class Classes
 
         If Me.DB_Class._Class(0).Notes.Length > 0 Then
             ' Image.FromFile throws if the icon file is missing under the Icons folder.
-            ClassOptionsTab.Tabs("Notes").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\note.ico")
+            ClassOptionsTab.Tabs("Notes").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/note.ico")
         Else
             ClassOptionsTab.Tabs("Notes").Appearance.Image = Nothing
         End If
         If Me.DB_Class.ClWaitList.Rows.Count > 0 Then
-            ClassOptionsTab.Tabs("WaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\wlist.ico")
+            ClassOptionsTab.Tabs("WaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/wlist.ico")
         Else
             ClassOptionsTab.Tabs("WaitList").Appearance.Image = Nothing
         End If

@@ -114,6 +114,7 @@ Partial Public Class EMailScrn
 
 #Region "Send Email"
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        SendMessage()
     End Sub
 #End Region
 

@@ -38,7 +38,7 @@ Partial Public Class EMailScrn
         ' Any earlier sort is cleared so only one column is sorted; the type-ahead search reads
         ' the sort indicator of a single column.
         Me.StudentGrid.DisplayLayout.Bands(0).SortedColumns.Clear()
-        If Me.AcctRegSort.Checked = True Then
+        If Me.StuRegSort.Checked = True Then
             Me.StudentGrid.DisplayLayout.Bands(0).SortedColumns.Add(Me.StudentGrid.DisplayLayout.Bands(0).Columns("DateReg"), False)
         Else
             Me.StudentGrid.DisplayLayout.Bands(0).SortedColumns.Add(Me.StudentGrid.DisplayLayout.Bands(0).Columns("StuName"), False)

@@ -212,7 +212,7 @@ Public Class EnterPayment
                     Account.CCZip.Text = CCZip.Text
                     Account.CCRecurr.Enabled = True
                     Account.CCRDate.Enabled = True
-                    Account.AcctOptionsTab.Tabs.Item("CCard").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\crcard.ico")
+                    Account.AcctOptionsTab.Tabs.Item("CCard").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/crcard.ico")
                     aManage.SaveAcctCCard(oGlobal.AcctID, Account.DB_Account.Account.Item(0))
                 End If
             End If

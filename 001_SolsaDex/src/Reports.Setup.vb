@@ -179,12 +179,12 @@ Partial Public Class Reports
                 LabelKind = "R"
         End Select
 
-        If MLType0.Checked Or LabelKind = "R" And Not MLType1.Checked Then
-            myReport.FileName = oGlobal.ReportPath & "Label3" & LabelKind & ".rpt"
-            myReport.SetParameterValue("lstart", 30 - ((LblCol.Value - 1) * 10 + (LblRow.Value - 1)))
-        ElseIf MLType1.Checked Then
+        If MLType1.Checked Then
             myReport.FileName = oGlobal.ReportPath & "Label2" & LabelKind & ".rpt"
             myReport.SetParameterValue("lstart", 20 - ((LblCol.Value - 1) * 10 + (LblRow.Value - 1)))
+        ElseIf MLType0.Checked Or LabelKind = "R" Then
+            myReport.FileName = oGlobal.ReportPath & "Label3" & LabelKind & ".rpt"
+            myReport.SetParameterValue("lstart", 30 - ((LblCol.Value - 1) * 10 + (LblRow.Value - 1)))
         Else
             If LabelKind = "A" Then
                 myReport.FileName = oGlobal.ReportPath & "Envelopa.rpt"
@@ -1023,17 +1023,17 @@ Partial Public Class Reports
     ''' Adds a typed letter, digit, apostrophe, hyphen, parenthesis or space to the search text
     ''' (upper case), or takes one off for backspace; False for any other key, which is swallowed.
     ''' </summary>
-    Private Function TypeAhead(ByVal Keys As Label, ByVal e As System.Windows.Forms.KeyPressEventArgs) As Boolean
+    Private Function TypeAhead(ByVal KeyText As Label, ByVal e As System.Windows.Forms.KeyPressEventArgs) As Boolean
         If Char.IsLetterOrDigit(e.KeyChar) Or e.KeyChar = "'" Or e.KeyChar = "-" Or e.KeyChar = "(" Or e.KeyChar = ")" Or e.KeyChar = " " Then
             KeyCnt += 1
             If KeyCnt = 1 Then
-                Keys.Text = Char.ToUpper(e.KeyChar)
+                KeyText.Text = Char.ToUpper(e.KeyChar)
             Else
-                Keys.Text &= Char.ToUpper(e.KeyChar)
+                KeyText.Text &= Char.ToUpper(e.KeyChar)
             End If
         ElseIf e.KeyChar = vbBack Then
-            If Keys.Text.Length > 0 Then
-                Keys.Text = Mid(Keys.Text, 1, Keys.Text.Length - 1)
+            If KeyText.Text.Length > 0 Then
+                KeyText.Text = Mid(KeyText.Text, 1, KeyText.Text.Length - 1)
                 KeyCnt -= 1
             End If
         Else

@@ -123,7 +123,7 @@ Partial Public Class Staff
         End Try
 
         If Me.Notes.Text.Length > 0 Then
-            Me.StaffTab.Tabs("StfNotes").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\note.ico")
+            Me.StaffTab.Tabs("StfNotes").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/note.ico")
         Else
             Me.StaffTab.Tabs("StfNotes").Appearance.Image = Nothing
         End If

@@ -363,13 +363,13 @@ Partial Public Class Student
         If Notes.Text.Length > 0 Then
             ' The icons are read from the Icons folder under the startup path. A missing file
             ' throws, and nothing here catches it.
-            StudentTab.Tabs("StuNotes").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\note.ico")
+            StudentTab.Tabs("StuNotes").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/note.ico")
         Else
             StudentTab.Tabs("StuNotes").Appearance.Image = Nothing
         End If
 
         If WaitListGrid.Rows.Count > 0 Then
-            StudentTab.Tabs("StuWaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\wlist.ico")
+            StudentTab.Tabs("StuWaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/wlist.ico")
         Else
             StudentTab.Tabs("StuWaitList").Appearance.Image = Nothing
         End If
@@ -378,7 +378,7 @@ Partial Public Class Student
         ' the load.
         If Me.DB_Student.Student(0).Allergies.Length > 0 Or
                 Me.DB_Student.Student(0).OtherMed.Length > 0 Then
-            StudentTab.Tabs("StuMedical").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\medical.ico")
+            StudentTab.Tabs("StuMedical").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/medical.ico")
         Else
             StudentTab.Tabs("StuMedical").Appearance.Image = Nothing
         End If
@@ -386,7 +386,7 @@ Partial Public Class Student
         ' The card tab is flagged when either card class is above 0.
         If Me.DB_Student.Student(0).CardClass1 > 0 Or
                 Me.DB_Student.Student(0).CardClass2 > 0 Then
-            StudentTab.Tabs("StuCard").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\clcard.ico")
+            StudentTab.Tabs("StuCard").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/clcard.ico")
         Else
             StudentTab.Tabs("StuCard").Appearance.Image = Nothing
         End If

@@ -27,6 +27,10 @@ Partial Public Class Student
     ''' The class of the attendance being edited, 0 while attendance is added.
     ''' </summary>
     Dim AttendClID As Integer = 0
+    ''' <summary>
+    ''' The costume whose size is being edited.
+    ''' </summary>
+    Dim SizeCostID As Integer = 0
 #End Region
 
 #Region "Buttons"
@@ -209,6 +213,7 @@ Partial Public Class Student
 #Region "Student Info"
 
     Private Sub StudentTab_SelectedTabChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StudentTab.SelectedTabChanged
+        If StudentTab.SelectedTab Is Nothing Then Exit Sub
         ' Each tab opens in view mode, with no edit frame left open.
         Select Case StudentTab.SelectedTab.Key
             Case "StuMailCodes"
@@ -569,7 +574,7 @@ Partial Public Class Student
 
     Private Sub SetWaitListIcon()
         If WaitListGrid.Rows.Count > 0 Then
-            StudentTab.Tabs("StuWaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\wlist.ico")
+            StudentTab.Tabs("StuWaitList").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/wlist.ico")
         Else
             StudentTab.Tabs("StuWaitList").Appearance.Image = Nothing
         End If
@@ -813,19 +818,20 @@ Partial Public Class Student
             Else
                 .CardExpire = CDate(CardExpire.Value).Date
             End If
-            If chkNoClass1.Checked Or CardClass1.SelectedIndex = -1 Then
+            ' "No Class" clears the list, so the list alone tells which class a card is kept for.
+            If CardClass1.SelectedIndex = -1 Then
                 .CardClass1 = 0
             Else
                 .CardClass1 = CInt(CardClass1.SelectedValue)
             End If
-            If chkNoClass2.Checked Or CardClass2.SelectedIndex = -1 Then
+            If CardClass2.SelectedIndex = -1 Then
                 .CardClass2 = 0
             Else
                 .CardClass2 = CInt(CardClass2.SelectedValue)
             End If
             StuMgr.saveStudent1(oGlobal.StuID, Me.DB_Student.Student(0))
             If .CardClass1 > 0 Or .CardClass2 > 0 Then
-                StudentTab.Tabs("StuCard").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\clcard.ico")
+                StudentTab.Tabs("StuCard").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/clcard.ico")
             Else
                 StudentTab.Tabs("StuCard").Appearance.Image = Nothing
             End If
@@ -970,6 +976,7 @@ Partial Public Class Student
     ''' </summary>
     Private Sub ClCostumeGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles ClCostumeGrid.ClickCellButton
         If e.Cell.Column.Key = "EditSize" Then
+            SizeCostID = e.Cell.Row.Cells("CostID").Value
             SizeList.Items.Clear()
             Select Case CInt(e.Cell.Row.Cells("SizeTblNo").Value)
                 Case -1
@@ -994,9 +1001,9 @@ Partial Public Class Student
     ''' price for that size are used.
     ''' </summary>
     Private Sub btnCostumeSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCostumeSave.Click
-        If IsNothing(ClCostumeGrid.ActiveRow) Or SizeList.SelectedIndex = -1 Then Exit Sub
+        If SizeList.SelectedIndex = -1 Then Exit Sub
         Dim CostumeMgr As New _costumeManager
-        Dim CostID As Integer = ClCostumeGrid.ActiveRow.Cells("CostID").Value
+        Dim CostID As Integer = SizeCostID
         Dim Cost As Decimal
         Dim Price As Decimal
         If PriceChanged Then

@@ -257,7 +257,6 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnsCollection
-        Implements IEnumerable
         Private ReadOnly _band As UltraGridBand
         Friend ReadOnly Items As New List(Of UltraGridColumn)
 
@@ -288,14 +287,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Function Find(key As String) As UltraGridColumn
             Return Items.FirstOrDefault(Function(c) String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase))
         End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
     End Class
 
     Public Class SortedColumnsCollection
-        Implements IEnumerable
         Private ReadOnly _band As UltraGridBand
         Friend ReadOnly Items As New List(Of UltraGridColumn)
 
@@ -337,10 +331,6 @@ Namespace Infragistics.Win.UltraWinGrid
             If sorted AndAlso Not Items.Contains(c) Then Items.Add(c)
             If Not sorted Then Items.Remove(c)
         End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
     End Class
 
     Public Class UltraGridOverride
@@ -397,7 +387,6 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class BandsCollection
-        Implements IEnumerable
         Private ReadOnly _layout As UltraGridLayout
         Friend ReadOnly Items As New List(Of UltraGridBand)
 
@@ -417,10 +406,6 @@ Namespace Infragistics.Win.UltraWinGrid
             band.Layout = _layout
             Items.Add(band)
         End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
     End Class
 
     Public Class BandsSerializer
@@ -446,7 +431,6 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ValueListsCollection
-        Implements IEnumerable
         Private ReadOnly _lists As New List(Of ValueList)
 
         Default Public ReadOnly Property Item(key As String) As ValueList
@@ -463,9 +447,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim vl As New ValueList With {.Key = key}
             _lists.Add(vl)
             Return vl
-        End Function
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _lists.GetEnumerator()
         End Function
     End Class
 
@@ -693,7 +674,8 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(value As Boolean)
                 If _hidden = value Then Return
-                _hidden = value : Grid.SyncView()
+                _hidden = value
+                Grid.ShowRow(Me, False)
             End Set
         End Property
 
@@ -788,11 +770,6 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class RowsCollection
         Implements IEnumerable
         Friend Items As New List(Of UltraGridRow)
-        Private ReadOnly _grid As UltraGrid
-
-        Friend Sub New(grid As UltraGrid)
-            _grid = grid
-        End Sub
 
         Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
             Get
@@ -864,9 +841,8 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class InitializeRowEventArgs
         Inherits EventArgs
         Public ReadOnly Property Row As UltraGridRow
-        Public ReadOnly Property ReInitialize As Boolean
-        Friend Sub New(row As UltraGridRow, reInitialize As Boolean)
-            Me.Row = row : Me.ReInitialize = reInitialize
+        Friend Sub New(row As UltraGridRow)
+            Me.Row = row
         End Sub
     End Class
 
@@ -957,7 +933,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _props As PropertyDescriptorCollection
         Private _byKey As New Dictionary(Of Object, UltraGridRow)
         Private _active, _dirtyRow As UltraGridRow
-        Private _initializing, _rebuilding, _again, _viewPending, _posted As Boolean
+        Private _initializing, _rebuilding, _again, _viewPending, _posted, _viewHasHidden, _viewHasSel As Boolean
         Private _sync, _inView As Integer
         Private ReadOnly _updating As New HashSet(Of UltraGridCell)
         Private ReadOnly _hooked As New HashSet(Of Control)
@@ -988,7 +964,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public Sub New()
             _layout = New UltraGridLayout(Me)
-            _rows = New RowsCollection(Me)
+            _rows = New RowsCollection
             _selected = New Selected(Me)
             _scroll = New RowScrollRegion(Me)
             View = New GridView(Me) With {.Dock = DockStyle.Fill, .VirtualMode = True, .AllowUserToAddRows = False,
@@ -1140,7 +1116,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim k = If(e.NewIndex >= 0 AndAlso e.NewIndex < List.Count, RowKey(List(e.NewIndex)), Nothing)
                     If k IsNot Nothing AndAlso _byKey.TryGetValue(k, r) Then
                         r.ListObject = List(e.NewIndex)
-                        FireInitializeRow(r, True)
+                        FireInitializeRow(r)
                         r.Invalidate()
                     Else
                         Rebuild(False)
@@ -1185,7 +1161,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     If _dirtyRow IsNot Nothing AndAlso _dirtyRow.Removed Then _dirtyRow = Nothing
                     _selected.Rows.Items.RemoveAll(Function(r) r.Removed)
                     For Each r In rows
-                        If (fireAll OrElse fresh.Contains(r)) AndAlso Not r.Removed Then FireInitializeRow(r, Not fresh.Contains(r))
+                        If (fireAll OrElse fresh.Contains(r)) AndAlso Not r.Removed Then FireInitializeRow(r)
                     Next
                     fireAll = False
                 Loop While _again
@@ -1195,11 +1171,11 @@ Namespace Infragistics.Win.UltraWinGrid
             SortAndShow()
         End Sub
 
-        Private Sub FireInitializeRow(r As UltraGridRow, reinit As Boolean)
+        Private Sub FireInitializeRow(r As UltraGridRow)
             If r.Initializing Then Return
             r.Initializing = True
             Try
-                RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r, reinit))
+                RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(r))
             Finally
                 r.Initializing = False
             End Try
@@ -1208,15 +1184,19 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Orders the rows by the sorted columns (else by list order) and shows them.</summary>
         Friend Sub SortAndShow()
             Dim keys = Band0.SortedColumns.Items.ToArray()
-            _rows.Items.Sort(Function(a, b)
-                                 For Each c In keys
-                                     Dim x = CompareValues(a.GetValue(c), b.GetValue(c))
-                                     If x <> 0 Then Return If(c.SortIndicator = SortIndicator.Descending, -x, x)
-                                 Next
-                                 Return a.ListIndex.CompareTo(b.ListIndex)
-                             End Function)
-            For i = 0 To _rows.Items.Count - 1
-                _rows.Items(i).SetIndex(i)
+            Dim items = _rows.Items
+            Dim unordered = Enumerable.Range(1, Math.Max(0, items.Count - 1)).Any(Function(i) items(i - 1).ListIndex > items(i).ListIndex)
+            If keys.Length > 0 OrElse unordered Then
+                items.Sort(Function(a, b)
+                               For Each c In keys
+                                   Dim x = CompareValues(a.GetValue(c), b.GetValue(c))
+                                   If x <> 0 Then Return If(c.SortIndicator = SortIndicator.Descending, -x, x)
+                               Next
+                               Return a.ListIndex.CompareTo(b.ListIndex)
+                           End Function)
+            End If
+            For i = 0 To items.Count - 1
+                items(i).SetIndex(i)
             Next
             SyncView()
         End Sub
@@ -1281,7 +1261,25 @@ Namespace Infragistics.Win.UltraWinGrid
             Else
                 items.Remove(row)
             End If
-            SelectionChangedByCode()
+            ShowRow(row, Not View.MultiSelect)
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
+        End Sub
+
+        ''' <summary>Shows one row's hidden / selected state; anything more goes through SyncView.</summary>
+        Friend Sub ShowRow(row As UltraGridRow, full As Boolean)
+            If full OrElse row Is _active OrElse _inView > 0 OrElse _initializing OrElse row.Removed OrElse row.Index >= View.RowCount Then
+                SyncView()
+                Return
+            End If
+            _sync += 1
+            Try
+                View.Rows(row.Index).Visible = Not row.Hidden
+                _viewHasHidden = _viewHasHidden OrElse row.Hidden
+                If Not row.Hidden Then View.Rows(row.Index).Selected = row.Selected
+                _viewHasSel = True
+            Finally
+                _sync -= 1
+            End Try
         End Sub
 
         Friend Sub SelectionChangedByCode()
@@ -1346,9 +1344,7 @@ Namespace Infragistics.Win.UltraWinGrid
                         dc = New DataGridViewCheckBoxColumn
                     ElseIf c.ValueList IsNot Nothing Then
                         Dim cb As New DataGridViewComboBoxColumn With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton}
-                        For Each it As ValueListItem In c.ValueList.ValueListItems
-                            cb.Items.Add(it.DisplayText)
-                        Next
+                        cb.Items.AddRange(c.ValueList.ValueListItems.Items.Select(Function(it) CObj(it.DisplayText)).ToArray())
                         dc = cb
                     Else
                         dc = New DataGridViewTextBoxColumn
@@ -1406,17 +1402,23 @@ Namespace Infragistics.Win.UltraWinGrid
             Try
                 If View.Columns.Count = 0 Then Return
                 If View.RowCount <> _rows.Count Then
-                    If View.IsCurrentCellInEditMode Then View.CancelEdit()
-                    View.CurrentCell = Nothing
+                    If View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= _rows.Count Then
+                        If View.IsCurrentCellInEditMode Then View.CancelEdit()
+                        View.CurrentCell = Nothing
+                    End If
                     View.RowCount = _rows.Count
                 End If
                 Dim want = If(_active Is Nothing OrElse _active.Hidden, -1, _active.Index)
                 Dim cur = If(View.CurrentCell Is Nothing, -1, View.CurrentCell.RowIndex)
                 Dim colIdx = If(View.CurrentCell Is Nothing, -1, View.CurrentCell.ColumnIndex)
                 If cur >= 0 AndAlso cur <> want Then View.CurrentCell = Nothing
-                For i = 0 To _rows.Count - 1
-                    If View.Rows(i).Visible = _rows(i).Hidden Then View.Rows(i).Visible = Not _rows(i).Hidden
-                Next
+                Dim anyHidden = _rows.Items.Any(Function(r) r.Hidden)
+                If anyHidden OrElse _viewHasHidden Then
+                    For i = 0 To _rows.Count - 1
+                        If View.Rows(i).Visible = _rows(i).Hidden Then View.Rows(i).Visible = Not _rows(i).Hidden
+                    Next
+                End If
+                _viewHasHidden = anyHidden
                 For Each dc As DataGridViewColumn In View.Columns
                     Dim c = DirectCast(dc.Tag, UltraGridColumn)
                     If dc.SortMode = DataGridViewColumnSortMode.Programmatic Then
@@ -1428,10 +1430,16 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim col = If(colIdx >= 0 AndAlso View.Columns(colIdx).Visible, View.Columns(colIdx), ShownColumns().FirstOrDefault())
                     If col IsNot Nothing Then View.CurrentCell = View(col.Index, want)
                 End If
-                View.ClearSelection()
-                For Each r In _selected.Rows.Items
-                    If Not r.Hidden Then View.Rows(r.Index).Selected = True
-                Next
+                Dim sel = New HashSet(Of Integer)(_selected.Rows.Items.Where(Function(r) Not r.Hidden).Select(Function(r) r.Index))
+                If sel.Count > 0 OrElse _viewHasSel Then
+                    For Each vr In View.SelectedRows.Cast(Of DataGridViewRow).ToList()
+                        If Not sel.Remove(vr.Index) Then vr.Selected = False
+                    Next
+                    For Each i In sel
+                        View.Rows(i).Selected = True
+                    Next
+                    _viewHasSel = _selected.Rows.Count > 0
+                End If
                 View.Invalidate()
             Finally
                 _sync -= 1
@@ -1459,7 +1467,7 @@ Namespace Infragistics.Win.UltraWinGrid
             If cell Is Nothing Then Return
             Dim v = e.Value
             If cell.Column.ValueList IsNot Nothing Then
-                Dim it = cell.Column.ValueList.ValueListItems.Cast(Of ValueListItem).FirstOrDefault(Function(i) i.DisplayText = CStr(v))
+                Dim it = cell.Column.ValueList.ValueListItems.Items.FirstOrDefault(Function(i) i.DisplayText = CStr(v))
                 If it IsNot Nothing Then v = it.DataValue
             End If
             UpdateCell(cell, v, True)
@@ -1502,9 +1510,16 @@ Namespace Infragistics.Win.UltraWinGrid
             If i >= 0 AndAlso i < _rows.Count Then Activate(_rows(i), False)
         End Sub
 
+        ''' <summary>The user's clicks and keys select rows; selection the view makes by itself is put back.</summary>
         Private Sub OnViewSelectionChanged()
+            _viewHasSel = True
             If _sync > 0 Then Return
             If SelBatch > 0 Then _selDirty = True : Return
+            If Not _selDirty Then
+                _viewPending = True
+                Return
+            End If
+            _selDirty = False
             Dim now = View.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index).Where(Function(i) i < _rows.Count).
                 OrderBy(Function(i) i).Select(Function(i) _rows(i)).ToList()
             Dim items = _selected.Rows.Items
@@ -1587,7 +1602,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>A click or key changes the view's selection in steps; the grid reports the result once.</summary>
         Friend Sub EndSelBatch()
             SelBatch -= 1
-            If SelBatch = 0 AndAlso _selDirty Then _selDirty = False : InView(AddressOf OnViewSelectionChanged)
+            If SelBatch = 0 AndAlso _selDirty Then InView(AddressOf OnViewSelectionChanged)
         End Sub
 
         Friend Sub KeyDownFromView(e As KeyEventArgs)
@@ -1690,8 +1705,21 @@ Namespace Infragistics.Win.UltraWinGrid
             End Try
         End Sub
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
-            MyBase.OnMouseUp(e)
+            _owner.SelBatch += 1
+            Try
+                MyBase.OnMouseUp(e)
+            Finally
+                _owner.EndSelBatch()
+            End Try
             _owner.MouseFromView(e, 1)
+        End Sub
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            _owner.SelBatch += 1
+            Try
+                MyBase.OnMouseMove(e)
+            Finally
+                _owner.EndSelBatch()
+            End Try
         End Sub
         Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
             MyBase.OnMouseClick(e)

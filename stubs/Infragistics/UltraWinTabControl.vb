@@ -91,7 +91,6 @@ Namespace Infragistics.Win.UltraWinTabControl
     End Class
 
     Public Class UltraTabsCollection
-        Implements IEnumerable
         Private ReadOnly _owner As UltraTabControl
         Friend ReadOnly Items As New List(Of UltraTab)
 
@@ -120,10 +119,6 @@ Namespace Infragistics.Win.UltraWinTabControl
                 _owner.ShowImage(t)
             Next
         End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return Items.GetEnumerator()
-        End Function
     End Class
 
     Public Class UltraTabControl

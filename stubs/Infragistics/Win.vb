@@ -164,10 +164,6 @@ Namespace Infragistics.Win
             End Set
         End Property
 
-        Public Overrides Function ToString() As String
-            Return DisplayText
-        End Function
-
         ''' <summary>Loose match of a stored value with this item's DataValue (0 matches 0S, "P" matches "P").</summary>
         Friend Function Matches(value As Object) As Boolean
             If value Is Nothing OrElse TypeOf value Is DBNull OrElse DataValue Is Nothing Then Return False
@@ -178,9 +174,8 @@ Namespace Infragistics.Win
     End Class
 
     Public Class ValueListItemsCollection
-        Implements IEnumerable
         Friend ReadOnly Owner As Object
-        Private ReadOnly _items As New List(Of ValueListItem)
+        Friend ReadOnly Items As New List(Of ValueListItem)
 
         Friend Sub New(owner As Object)
             Me.Owner = owner
@@ -188,12 +183,12 @@ Namespace Infragistics.Win
 
         Default Public ReadOnly Property Item(index As Integer) As ValueListItem
             Get
-                Return _items(index)
+                Return Items(index)
             End Get
         End Property
-        Public ReadOnly Property Count As Integer
+        Friend ReadOnly Property Count As Integer
             Get
-                Return _items.Count
+                Return Items.Count
             End Get
         End Property
 
@@ -203,24 +198,20 @@ Namespace Infragistics.Win
             Return it
         End Function
 
-        Public Sub AddRange(items As ValueListItem())
-            For Each it In items
+        Public Sub AddRange(valueListItems As ValueListItem())
+            For Each it In valueListItems
                 it.Owner = Me
-                _items.Add(it)
+                Items.Add(it)
             Next
             TryCast(Owner, UltraWinEditors.UltraOptionSet)?.ItemsChanged()
         End Sub
 
         Friend Function IndexOf(it As ValueListItem) As Integer
-            Return _items.IndexOf(it)
+            Return Items.IndexOf(it)
         End Function
 
         Friend Function Find(value As Object) As ValueListItem
-            Return _items.FirstOrDefault(Function(i) i.Matches(value))
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _items.GetEnumerator()
+            Return Items.FirstOrDefault(Function(i) i.Matches(value))
         End Function
     End Class
 
