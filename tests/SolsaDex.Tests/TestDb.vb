@@ -1,21 +1,27 @@
 ''' <summary>
-''' A fresh session database (and inventory database) made from the shipped schema in a temporary folder,
-''' with oGlobal pointed at it as the start form does.
+''' A new session through the program's own start: the data folder setting points at a new temporary folder,
+''' the Login form creates the databases from the shipped schema there and logs in as the new database's
+''' administrator, which opens MainMenu. The menu and login of a previous session are torn down first, as
+''' Change Session does.
 ''' </summary>
 Public Module TestDb
 
     Public Function NewSession() As String
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Hide()
+            f.Dispose()
+        Next
         Dim dir As String = Path.Combine(Path.GetTempPath(), "SolsaDexTest_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema")
-        SolsaDex.CreateDBase.CreateDatabase(Path.Combine(dir, "DBase01.accdb"), Path.Combine(schema, "DBase.sql"))
-        SolsaDex.CreateDBase.CreateDatabase(Path.Combine(dir, "DBaseIN.accdb"), Path.Combine(schema, "DBaseIN.sql"))
-        SolsaDex.oGlobal.DBPath = dir & "\"
-        SolsaDex.oGlobal.DBName = "DBase01.accdb"
-        SolsaDex.oGlobal.DBNumber = 1
-        SolsaDex.oGlobal.INIPath = dir
-        SolsaDex.oGlobal.ConnectionString = SolsaDex.oGlobal.Provider & "Data Source=" & dir & "\DBase01.accdb"
-        SolsaDex.oGlobal.InventoryConnectionString = SolsaDex.oGlobal.Provider & "Data Source=" & dir & "\DBaseIN.accdb"
+        SolsaDex.My.MySettings.Default.Item("DataPath") = dir
+        SolsaDex.My.MySettings.Default.Item("INIPath") = dir
+        SolsaDex.My.MySettings.Default.Item("SchemaPath") = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema")
+        Dim login As SolsaDex.Login = SolsaDex.My.MyProject.Forms.Login
+        login.Show()
+        Application.DoEvents()
+        login.UsernameTextBox.Text = "ADMIN"
+        login.PasswordTextBox.Text = "ADMIN"
+        login.OK.PerformClick()
+        Application.DoEvents()
         Return dir
     End Function
 
