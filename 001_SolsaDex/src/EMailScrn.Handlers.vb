@@ -48,8 +48,9 @@ Partial Public Class EMailScrn
                 MsgNo += 1
                 ' A failed group is sent again on Retry, skipped on Ignore; Cancel ends the run.
                 Do
-                    Result = MailMgr.sendEMail(Me.FromAddr.Text, Batch, Me.Subject.Text, Me.Message.Text, .EMailSrvr, .EMailAcct, .EMailPwrd, .EMailPort, _
-                                               LogFile, False, True, CcAddr, Me.AttachFiles, MsgNo.ToString, Total.ToString)
+                    ' Every group goes as blind carbon copy, addressed to the sender, so recipients don't see each other.
+                    Result = MailMgr.sendEMail(Me.FromAddr.Text, Me.FromAddr.Text, Me.Subject.Text, Me.Message.Text, .EMailSrvr, .EMailAcct, .EMailPwrd, .EMailPort, _
+                                               LogFile, False, True, CcAddr, Me.AttachFiles, MsgNo.ToString, Total.ToString, Batch)
                     If Result.Contains("success") Then
                         Sent += 1
                         Exit Do

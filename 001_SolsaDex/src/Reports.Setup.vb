@@ -500,8 +500,14 @@ Partial Public Class Reports
             End If
             myReport.SetParameterValue("Credits", chkIncludeCredits.Checked)
             If IncOpt2.Checked Then
-                ' The two sales tax entries carry "0001" and "0002" in place of a charge code.
-                Dim Code As String = ChgCodes2.SelectedItem.Value
+                ' The list holds the charge codes in table order, then the two sales taxes, which
+                ' stand as "0001" and "0002" in place of a charge code.
+                Dim Code As String
+                If ChgCodes2.SelectedIndex < DB_ChgCode.ChgCode.Rows.Count Then
+                    Code = DB_ChgCode.ChgCode.Rows(ChgCodes2.SelectedIndex).Item("GlNo") & ""
+                Else
+                    Code = Format(ChgCodes2.SelectedIndex - DB_ChgCode.ChgCode.Rows.Count + 1, "0000")
+                End If
                 If Code = "0001" Then
                     Selection = Selection & " and {TransPair.STax}=1"
                 ElseIf Code = "0002" Then
@@ -910,19 +916,20 @@ Partial Public Class Reports
     End Sub
 
     Private Sub ChgCodeGrid_InitializeRow(ByVal sender As Object, ByVal e As InitializeRowEventArgs) Handles ChgCodeGrid.InitializeRow
-        ' Kind R is tuition and T taxable tuition; these start ticked for the tax credit report.
+        ' Kinds as in the charge code setup; the tax credit report ticks its codes when it is chosen.
         If e.Row.IsDataRow Then
-            Select Case e.Row.Cells("Kind").Value & ""
+            Select Case e.Row.Cells("Kind").Value
                 Case "R"
-                    e.Row.Cells("Type").Value = "Tuition"
+                    e.Row.Cells("Type").Value = "Registration"
                 Case "T"
-                    e.Row.Cells("Type").Value = "Taxable Tuition"
-                Case Else
-                    e.Row.Cells("Type").Value = "Other"
+                    e.Row.Cells("Type").Value = "Tuition"
+                Case "C"
+                    e.Row.Cells("Type").Value = "Costume"
+                Case "L"
+                    e.Row.Cells("Type").Value = "Late Fee"
+                Case "M"
+                    e.Row.Cells("Type").Value = "Miscellaneous"
             End Select
-            If IsDBNull(e.Row.Cells("Chk").Value) Or IsNothing(e.Row.Cells("Chk").Value) Then
-                e.Row.Cells("Chk").Value = (e.Row.Cells("Kind").Value & "" = "R" Or e.Row.Cells("Kind").Value & "" = "T")
-            End If
         End If
     End Sub
 

@@ -627,11 +627,16 @@ Partial Public Class SetupSystem
 #Region "Tuition by Time"
 
     Private Sub btnTTAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTTAdd.Click
+        ' A new step starts where the last one stops and takes its amount; its stop starts a
+        ' quarter hour later. Steps are known by their start, so the last step needs its stop
+        ' first.
+        TuitionTimeGrid.ActiveRow = TuitionTimeGrid.Rows(TuitionTimeGrid.Rows.Count - 1)
+        If TuitionTimeGrid.ActiveRow.Cells("Stop").Value <= TuitionTimeGrid.ActiveRow.Cells("Start").Value Then
+            MsgBox("Please edit the stop time of the last entry first.", MsgBoxStyle.Information, "New Tuition Time")
+            Exit Sub
+        End If
         TTFrame.Visible = True
         btnTTSave.Text = "Save"
-        ' A new step starts where the last one stops and takes its amount; its stop starts a
-        ' quarter hour later.
-        TuitionTimeGrid.ActiveRow = TuitionTimeGrid.Rows(TuitionTimeGrid.Rows.Count - 1)
         TTStart.Text = FormatNumber(TuitionTimeGrid.ActiveRow.Cells("Stop").Value, 2)
         TTStop.Text = FormatNumber(TuitionTimeGrid.ActiveRow.Cells("Stop").Value + 0.25, 2)
         TTTuition.Text = FormatNumber(TuitionTimeGrid.ActiveRow.Cells("Amount").Value, 2)

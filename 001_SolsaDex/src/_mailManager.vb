@@ -21,7 +21,7 @@ Public Class _mailManager
     Public Function sendEMail(ByVal FromAddr As String, ByVal ToAddr As String, ByVal Subject As String, ByVal Body As String, _
                               ByVal Server As String, ByVal Account As String, ByVal Password As String, ByVal Port As String, _
                               ByVal LogFile As Integer, ByVal isHTML As Boolean, ByVal SplitAddresses As Boolean, ByVal CcAddr As String, _
-                              Optional ByVal Attachments() As String = Nothing, Optional ByVal MsgNo As String = "1", Optional ByVal MsgCount As String = "1") As String
+                              Optional ByVal Attachments() As String = Nothing, Optional ByVal MsgNo As String = "1", Optional ByVal MsgCount As String = "1", Optional ByVal BccAddr As String = "") As String
         Dim Result As String
         Dim PortNo As Integer = 25
         If IsNumeric(Port) AndAlso CInt(Port) > 0 Then PortNo = CInt(Port)
@@ -30,6 +30,7 @@ Public Class _mailManager
                 Message.From = New MailAddress(FromAddr)
                 addAddresses(Message.To, ToAddr, SplitAddresses)
                 addAddresses(Message.CC, CcAddr, SplitAddresses)
+                addAddresses(Message.Bcc, BccAddr, SplitAddresses)
                 Message.Subject = Subject
                 Message.Body = Body
                 Message.IsBodyHtml = isHTML

@@ -409,7 +409,7 @@ VALUES (1, '', '', '', '', '(###) ###-####', 0, 0,
   0, 0, 0, 0, '', '', '', '', '', '', '',
   '1900-01-01 00:00:00', 0, '', '', 0, '', '', '', '', '', '',
   '', '', 0, 25, 0, 0, 0, '', '', '',
-  '', '', '1900-01-01 00:00:00', 0, 0, 0, 'Statement', '', 6.1);
+  '', '', '1900-01-01 00:00:00', 25, 0, 0, 'Statement', ';', 6.1);
 
 -- Nine billing cycles (the statistics and online-registration screens read nine).
 INSERT INTO AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleName) VALUES (1, 1, 1, 0, 0, 'Monthly');
