@@ -503,12 +503,12 @@ Partial Public Class Account
             btnAcctNote.BackColor = Color.Yellow
             ' Image.FromFile throws when the icon is missing under the startup folder, and this
             ' call is not in a Try.
-            AcctOptionsTab.Tabs("Notes").Appearance.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\Icons\note.ico")
+            AcctOptionsTab.Tabs("Notes").Appearance.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Icons/note.ico")
         End If
         ' And evaluates both operands, so CCToken is read even when isEVO is False. A token
         ' containing "-" shows the card icon.
         If oGlobal.isEVO And InStr(DB_Account.Account.Item(0).CCToken, "-") > 0 Then
-            AcctOptionsTab.Tabs("CCard").Appearance.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\Icons\crcard.ico")
+            AcctOptionsTab.Tabs("CCard").Appearance.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/Icons/crcard.ico")
         Else
             AcctOptionsTab.Tabs("CCard").Appearance.Image = Nothing
         End If

@@ -462,7 +462,7 @@ Partial Public Class Account
     End Sub
 
     Private Sub AcctFee_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcctFee.SelectedIndexChanged
-        If AcctFee.SelectedIndex > -1 Then
+        If AcctFee.SelectedIndex > -1 AndAlso UpdateOK Then
             ' SelectedValue holds the amount. "Standard" formats 1234.5 as "1,234.50", which CDec
             ' reads back below.
             AcctFeeAmount.Text = Format(AcctFee.SelectedValue, "Standard")

@@ -150,7 +150,7 @@ Partial Public Class Account
                     CardAcct.SaveAcctCCard(oGlobal.AcctID, DB_Account.Account(0))
                     MsgBox("Credit Card Number Saved", MsgBoxStyle.Information, "Save Credit Card On Account")
                     ' Change icon to show card has been saved
-                    AcctOptionsTab.Tabs("CCard").Appearance.Image = Image.FromFile(Application.StartupPath & "\Icons\crcard.ico")
+                    AcctOptionsTab.Tabs("CCard").Appearance.Image = Image.FromFile(Application.StartupPath & "/Icons/crcard.ico")
                 Else
                     If InStr(DB_Account.Account(0).CCToken, "-") > 0 Then
                         MsgBox("Unable to save credit card" & Chr(13) & EVOResult & Chr(13) & _

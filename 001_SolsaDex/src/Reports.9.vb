@@ -298,8 +298,6 @@ Partial Public Class Reports
                 Case 4
                     ReportSubTitle = "For All Prospect Accounts"
                 Case 5
-                    ReportSubTitle = "For All Deleted Accounts"
-                Case 6
                     ReportSubTitle = "For Selected Accounts"
             End Select
             myReport.FileName = oGlobal.ReportPath & "acctphon.rpt"

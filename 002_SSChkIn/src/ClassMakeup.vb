@@ -8,7 +8,7 @@ Public Class ClassMakeup
     Private Sub ClassMakeup_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         If oGlobal.FontScale < 1.0 Then
             For Each ctrl In Me.Controls
-                ctrl.font = New System.Drawing.Font(ctrl.font.name, ctrl.font.size * oGlobal.FontScale)
+                ctrl.font = New System.Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * oGlobal.FontScale)
             Next
             StudentGrid.Font = New System.Drawing.Font(StudentGrid.Font.Name, StudentGrid.Font.Size * oGlobal.FontScale)
         End If

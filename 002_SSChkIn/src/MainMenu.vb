@@ -31,7 +31,7 @@ Public Class MainMenu
         ' Fonts are only scaled down; a FontScale of 1 or more keeps the designer sizes.
         If FontScale < 1 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             Me.ClassGrid.Font = New Font(Me.ClassGrid.Font.Name, Me.ClassGrid.Font.Size * oGlobal.FontScale)
             Me.HoursGrid.Font = New Font(Me.HoursGrid.Font.Name, Me.HoursGrid.Font.Size * oGlobal.FontScale)
@@ -439,7 +439,7 @@ Public Class MainMenu
             EAmPm.SelectedIndex = SAmPm.SelectedIndex
         End If
         If Me.HoursType.SelectedValue = 1 Or Me.HoursType.SelectedValue = 2 Then
-            Me.StaffClassesTableAdapter.Fill(Me.DB_ChkIn.StaffClasses, oGlobal.StaffID, ClassDate.Value.DayOfWeek)
+            Me.StaffClassesTableAdapter.Fill(Me.DB_ChkIn.StaffClasses, oGlobal.StaffID, Weekday(ClassDate.Value, FirstDayOfWeek.Monday))
             ClassGrid.DisplayLayout.Bands(0).Columns("SType").Hidden = False
             Me.ClassGrid.Visible = True
             ' With no classes there is nothing to save or take attendance for.
@@ -453,7 +453,7 @@ Public Class MainMenu
                 Exit Sub
             End If
         ElseIf Me.HoursType.SelectedValue = 3 Then
-            Me.StaffClassesTableAdapter.FillAll(Me.DB_ChkIn.StaffClasses, oGlobal.StaffID, ClassDate.Value.DayOfWeek)
+            Me.StaffClassesTableAdapter.FillAll(Me.DB_ChkIn.StaffClasses, oGlobal.StaffID, Weekday(ClassDate.Value, FirstDayOfWeek.Monday))
             ClassGrid.DisplayLayout.Bands(0).Columns("SType").Hidden = True
             ClassGrid.DisplayLayout.Bands(0).Columns("ClTchID").Hidden = True
             Me.ClassGrid.Visible = True
@@ -468,7 +468,7 @@ Public Class MainMenu
             End If
         Else
             If StaffType = -1 Then
-                Me.StaffClassesTableAdapter.FillAll(Me.DB_ChkIn.StaffClasses, -1, ClassDate.Value.DayOfWeek)
+                Me.StaffClassesTableAdapter.FillAll(Me.DB_ChkIn.StaffClasses, -1, Weekday(ClassDate.Value, FirstDayOfWeek.Monday))
                 ClassGrid.DisplayLayout.Bands(0).Columns("SType").Hidden = True
                 ClassGrid.DisplayLayout.Bands(0).Columns("ClTchID").Hidden = True
                 Me.ClassGrid.Visible = True

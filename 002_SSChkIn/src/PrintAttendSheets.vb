@@ -9,7 +9,7 @@ Public Class PrintAttendSheets
         ' Only shrinks fonts, and only for controls directly on the form.
         If oGlobal.FontScale < 1 Then
             For Each ctrl In Me.Controls
-                ctrl.font = New System.Drawing.Font(ctrl.font.name, ctrl.font.size * (oGlobal.FontScale))
+                ctrl.font = New System.Drawing.Font(CStr(ctrl.font.name), ctrl.font.size * (oGlobal.FontScale))
             Next
         End If
         If oGlobal.ScreenSize <> 1 Then

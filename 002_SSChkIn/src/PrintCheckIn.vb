@@ -15,7 +15,7 @@ Public Class PrintCheckIn
         '-- Change the text according to the font scale if necessary
         If oGlobal.FontScale < 1 Then
             For Each Ctrl In Controls
-                Ctrl.font = New Font(Ctrl.font.name, Ctrl.font.size * oGlobal.FontScale)
+                Ctrl.font = New Font(CStr(Ctrl.font.name), Ctrl.font.size * oGlobal.FontScale)
             Next
         End If
         '-- Resize form if necessary due to the screen size
@@ -68,7 +68,7 @@ Public Class PrintCheckIn
             End If
         Catch ex As Exception
             ' error print.document
-            MessageBox.Show("Error printing Student Check In Log" & ControlChars.Return & ex.Message)
+            MessageBox.Show("Error printing Student Check In Log" & ControlChars.Cr & ex.Message)
         End Try
         ' Reached after success, cancel or a caught error, so the busy state is always cleared.
         lblLoading.Visible = False
@@ -84,7 +84,7 @@ Public Class PrintCheckIn
             StudentCheckIn.UltraGridPrintDocument1.Grid = StudentCheckIn.ChkInGrid
             StudentCheckIn.ChkInGrid.PrintPreview()
         Catch ex As Exception
-            MessageBox.Show("Error displaying Student Check In Log" & ControlChars.Return & ex.Message)
+            MessageBox.Show("Error displaying Student Check In Log" & ControlChars.Cr & ex.Message)
         End Try
         lblLoading.Visible = False
         Me.UseWaitCursor = False

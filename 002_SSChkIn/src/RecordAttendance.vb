@@ -7,7 +7,7 @@ Public Class RecordAttendance
         '
         If oGlobal.FontScale < 1.0 Then
             For Each c In Me.Controls
-                c.font = New System.Drawing.Font(c.font.name, c.font.size * oGlobal.FontScale)
+                c.font = New System.Drawing.Font(CStr(c.font.name), c.font.size * oGlobal.FontScale)
             Next
             AttendGrid.Font = New System.Drawing.Font(AttendGrid.Font.Name, AttendGrid.Font.Size * oGlobal.FontScale)
             StuAttendGrid.Font = New System.Drawing.Font(StuAttendGrid.Font.Name, StuAttendGrid.Font.Size * oGlobal.FontScale)

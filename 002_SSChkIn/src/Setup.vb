@@ -17,7 +17,7 @@ Public Class Setup
         If oGlobal.FontScale < 1 Then
             Dim l As Object
             For Each l In Controls
-                l.font = New Font(l.font.name, l.font.size * oGlobal.FontScale)
+                l.font = New Font(CStr(l.font.name), l.font.size * oGlobal.FontScale)
             Next
             Me.StaffGrid.Font = New Font(Me.StaffGrid.Font.Name, Me.StaffGrid.Font.Size * oGlobal.FontScale)
             Me.HoursGrid.Font = New Font(Me.HoursGrid.Font.Name, Me.HoursGrid.Font.Size * oGlobal.FontScale)

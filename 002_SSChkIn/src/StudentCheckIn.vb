@@ -19,7 +19,7 @@ Public Class StudentCheckIn
         ' Fonts are only ever scaled down. A FontScale of 1.0 or more leaves them as designed.
         If oGlobal.FontScale < 1.0 Then
             For Each ctl In Me.Controls
-                ctl.font = New Font(ctl.font.name, ctl.font.size * oGlobal.FontScale)
+                ctl.font = New Font(CStr(ctl.font.name), ctl.font.size * oGlobal.FontScale)
             Next
             ChkInGrid.Font = New Font(ChkInGrid.Font.Name, ChkInGrid.Font.Size * oGlobal.FontScale)
         End If
@@ -204,9 +204,8 @@ Public Class StudentCheckIn
             Exit Sub
         End If
 
-        ' DayOfWeek numbers Sunday as 0 through Saturday as 6, so ClDayNo must use the same
-        ' numbering.
-        CurrentDayNo = ChkInDate.Value.DayOfWeek
+        ' ClDayNo numbers Monday as 1 through Sunday as 7, as the class setup stores it.
+        CurrentDayNo = Weekday(ChkInDate.Value, FirstDayOfWeek.Monday)
         'AttendanceCode: 0=no classes for this day
         ' 1 = Attendance entered
         ' 2=too early to check in
@@ -384,7 +383,7 @@ Public Class StudentCheckIn
         Dim ScanKey As String
         ' The weekday comes from the picker, but the timer is only enabled while the picker shows
         ' today.
-        CurrentDayNo = ChkInDate.Value.DayOfWeek
+        CurrentDayNo = Weekday(ChkInDate.Value, FirstDayOfWeek.Monday)
 
         CurTime = Now
         ' Classes are filled with the weekday number passed as a string.

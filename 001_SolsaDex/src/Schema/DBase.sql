@@ -447,3 +447,11 @@ INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 
 -- The first rows of the tuition tables, which setup expects to be there.
 INSERT INTO TuitionClass (SchID, ClNo, Amount, Total) VALUES (1, 1, 0, 0);
 INSERT INTO TuitionTime (SchID, Start, Stop, Amount) VALUES (1, 0, 0, 0);
+
+-- The kinds of staff hours check-in records (types below 7 are built in).
+INSERT INTO StaffHoursType (Type, Description) VALUES (1, 'Assistant');
+INSERT INTO StaffHoursType (Type, Description) VALUES (2, 'Teacher');
+INSERT INTO StaffHoursType (Type, Description) VALUES (3, 'Substitute');
+INSERT INTO StaffHoursType (Type, Description) VALUES (4, 'Rehearsal');
+INSERT INTO StaffHoursType (Type, Description) VALUES (5, 'Office');
+INSERT INTO StaffHoursType (Type, Description) VALUES (6, 'Other');

@@ -1,0 +1,161 @@
+Imports SolsaDex
+
+''' <summary>
+''' Setup System, the school's setup: it shows the school's setup, its lists add, update and cancel through their
+''' frames, a user's rights are kept as Login reads them, and the school is saved on leaving; then the rules of the
+''' class rooms and of the grade update.
+''' </summary>
+Public Class SetupTests
+
+    Private Shared Function OpenSetup(ByVal tab As Integer, Optional ByVal defaultTab As Integer = 0) As SetupSystem
+        Dim ss As SetupSystem = SolsaDex.My.MyProject.Forms.SetupSystem
+        ss.Show()
+        Application.DoEvents()
+        ss.SetupTab.SelectedIndex = tab
+        ss.DefaultTab.SelectedIndex = defaultTab
+        Application.DoEvents()
+        Return ss
+    End Function
+
+    ''' <summary>A left click on a grid's cell button (Edit, Delete, Enroll), through the grid's inner view.</summary>
+    Friend Shared Sub ClickCellButton(ByVal grid As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal row As Integer, ByVal key As String)
+        Dim view As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view,
+            New Object() {New DataGridViewCellMouseEventArgs(view.Columns(key).Index, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
+    <Fact>
+    Public Sub ShowsTheSchoolAndSavesItOnLeaving()
+        TestDb.NewSession()
+        Dim ss As SetupSystem = OpenSetup(0)
+        Assert.Equal("New School", ss.SName.Text)
+        Assert.Equal(9, ss.AcctBillingGrid.Rows.Count)
+        Assert.Equal("ADMIN", ss.UserGrid.Rows(0).Cells("UserName").Value)
+
+        ss.SName.Focus()
+        ss.SName.Text = "Studio One"
+        ss.RegStu01.Text = "25.00"
+        ss.btnMainMenu.Focus()
+        Application.DoEvents()
+        ss.btnMainMenu.PerformClick()
+        Application.DoEvents()
+        Assert.True(ss.IsDisposed)
+        Assert.Equal("Studio One", __DataBaseCore.ExecScalarStr("SELECT SName FROM School WHERE SchID=1"))
+        Assert.Equal(25, __DataBaseCore.ExecScalarI("SELECT RegStu01 FROM School WHERE SchID=1"))
+    End Sub
+
+    ''' <summary>Every setup list works alike; the skills stand for them.</summary>
+    <Fact>
+    Public Sub AListAddsUpdatesAndCancels()
+        TestDb.NewSession()
+        Dim ss As SetupSystem = OpenSetup(2, 3)
+        ss.btnSkillNew.PerformClick()
+        ss.SkillName.Text = "Tap 1"
+        ss.btnSkillSave.PerformClick()
+        Assert.False(ss.SkillFrame.Visible)
+        Assert.Equal("Tap 1", ss.SkillsGrid.Rows(0).Cells("SkillName").Value)
+
+        ClickCellButton(ss.SkillsGrid, 0, "Edit")
+        Assert.Equal("Tap 1", ss.SkillName.Text)
+        ss.SkillName.Text = "Tap 2"
+        ss.btnSkillSave.PerformClick()
+
+        ss.btnSkillNew.PerformClick()
+        ss.SkillName.Text = "Jazz 1"
+        ss.btnSkillCancel.PerformClick()
+        Assert.False(ss.SkillFrame.Visible)
+        Assert.Equal(1, ss.SkillsGrid.Rows.Count)
+        Assert.Equal("Tap 2", __DataBaseCore.ExecScalarStr("SELECT SkillName FROM Skills"))
+        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM Skills"))
+    End Sub
+
+    ''' <summary>The rights ticked for a user are the rights Login gives that user, and show again on Edit.</summary>
+    <Fact>
+    Public Sub UserRightsAreTheRightsLoginGives()
+        TestDb.NewSession()
+        Dim ss As SetupSystem = OpenSetup(7)
+        ss.btnUserNew.PerformClick()
+        ss.User_UserName.Text = "JANE"
+        ss.User_Password.Text = "PW1"
+        ss.CheckBox0.Checked = True
+        ss.CheckBox14.Checked = True
+        ss.CheckBox29.Checked = True
+        ss.btnUserSave.PerformClick()
+        Dim row As Integer = If(ss.UserGrid.Rows(0).Cells("UserName").Value = "JANE", 0, 1)
+        ClickCellButton(ss.UserGrid, row, "Edit")
+        Assert.True(ss.CheckBox14.Checked)
+        Assert.False(ss.CheckBox1.Checked)
+        ss.btnUserCancel.PerformClick()
+        ss.btnMainMenu.PerformClick()
+
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            f.Hide()
+            f.Dispose()
+        Next
+        Dim login As Login = SolsaDex.My.MyProject.Forms.Login
+        login.Show()
+        Application.DoEvents()
+        login.UsernameTextBox.Text = "JANE"
+        login.PasswordTextBox.Text = "PW1"
+        Ui.Run(AddressOf login.OK.PerformClick)
+        Assert.Equal("JANE", oGlobal.UserName)
+        Assert.True(oGlobal.AccF_Setup And oGlobal.AccF_CCard And oGlobal.AccF_DTrans)
+        Assert.False(oGlobal.AccF_AddDelete Or oGlobal.AccF_EMail Or oGlobal.AccF_Staff Or oGlobal.AccF_VTrans)
+    End Sub
+
+    ''' <summary>
+    ''' A room name is taken once; a room that classes still use is not deleted; renaming a room renames it on its
+    ''' classes.
+    ''' </summary>
+    <Fact>
+    Public Sub ClassRoomsStayWithTheirClasses()
+        TestDb.NewSession()
+        Dim ss As SetupSystem = OpenSetup(2, 2)
+        For Each desc As String In {"Studio A", "Second A"}
+            ss.btnClRoomNew.PerformClick()
+            ss.RoomName.Text = "A"
+            ss.RoomDesc.Text = desc
+            Dim texts As List(Of String) = Ui.Run(AddressOf ss.btnClRoomSave.PerformClick)
+            Assert.Equal(If(desc = "Studio A", 0, 1), texts.Count)
+        Next
+        ss.btnClRoomCancel.PerformClick()
+        Assert.Equal("Studio A", __DataBaseCore.ExecScalarStr("SELECT Description FROM ClRoom WHERE RoomName='A'"))
+        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
+
+        Dim clID As Integer = New _classManager().addClass(New ClassRec With {.ClType = "Ballet", .ClLevel = "1", .ClRoom = "A", .ClDay = "Mon"})
+        Dim said As List(Of String) = Ui.Run(Sub() ClickCellButton(ss.ClRoomGrid, 0, "Delete"), DialogResult.Yes)
+        Assert.Contains("cannot be deleted", said.Single())
+        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
+
+        ClickCellButton(ss.ClRoomGrid, 0, "Edit")
+        ss.RoomName.Text = "B"
+        ss.btnClRoomSave.PerformClick()
+        Assert.Equal("B", __DataBaseCore.ExecScalarStr("SELECT ClRoom FROM Class WHERE ClID=?", clID))
+        Assert.Equal("B", ss.ClRoomGrid.Rows(0).Cells("RoomName").Value)
+    End Sub
+
+    ''' <summary>
+    ''' The grade update moves active students up one grade (K to 1, PK to K, 5 to 6), leaves 12 and inactive students
+    ''' as they are, and its date is saved with the school on leaving.
+    ''' </summary>
+    <Fact>
+    Public Sub GradeUpdateMovesActiveStudentsUpOneGrade()
+        TestDb.NewSession()
+        Dim acctID As Integer = New _accountManager().addAccount(1, "Ann", "Smith", 0)
+        Dim students As New _studentManager
+        Dim grades As New Dictionary(Of Integer, String)
+        For Each g As String In {"K", "PK", "5", "12", "3"}
+            Dim stuID As Integer = students.addStudent(acctID, "S" & g, "Smith", If(g = "3", 1, 0), True, False)
+            __DataBaseCore.ExecQuery("UPDATE Student SET Grade=? WHERE StuID=?", g, stuID)
+            grades.Add(stuID, g)
+        Next
+        Dim ss As SetupSystem = OpenSetup(2, 2)
+        Ui.Run(AddressOf ss.btnUpdateStudentGrade.PerformClick, DialogResult.Yes)
+        ss.btnMainMenu.PerformClick()
+
+        Dim after As String() = grades.Keys.Select(Function(id) __DataBaseCore.ExecScalarStr("SELECT Grade FROM Student WHERE StuID=?", id)).ToArray()
+        Assert.Equal(New String() {"1", "K", "6", "12", "3"}, after)
+        Assert.Equal(Today, __DataBaseCore.ExecScalarDate("SELECT StudentGradeUpdate FROM School WHERE SchID=1"))
+    End Sub
+
+End Class
