@@ -140,7 +140,7 @@ Public Class Setup
 
         If e.Cell.Column.Key = "Delete" Then
             Dim oChkIn As New _chkinManager
-            If oChkIn.checkStaffHoursType(7) > 0 Then
+            If oChkIn.checkStaffHoursType(e.Cell.Row.Cells("Type").Value) > 0 Then
                 MsgBox("This time type is in use and cannot be deleted.")
                 Exit Sub
 

@@ -7,11 +7,12 @@ Imports SolsaDex
 ''' </summary>
 Friend Module MailData
 
-    Friend Const MailPort As Integer = 2526
+    Friend ReadOnly MailPort As Integer = CInt(If(Environment.GetEnvironmentVariable("SOLSADEX_TEST_SMTP_PORT"), "2526"))
     Friend Smith, Jones, Brown, Sue, Ballet As Integer
 
     ''' <summary>Sets the school's mail server as Setup Email does and reloads the school as the menu does.</summary>
-    Friend Sub UseTestMailServer(Optional ByVal Port As Integer = MailPort)
+    Friend Sub UseTestMailServer(Optional ByVal Port As Integer = 0)
+        If Port = 0 Then Port = MailPort
         ExecQuery("UPDATE School SET EMailSrvr=?, EMailPort=?, SEMail=?, EMailAuth=0, EMailSig=? WHERE SchID=?",
                   "127.0.0.1", Port, "office@school.test", "Kind regards, New School", oGlobal.SchID)
         Dim menu As MainMenu = SolsaDex.My.MyProject.Forms.MainMenu
