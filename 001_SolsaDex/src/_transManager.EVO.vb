@@ -176,6 +176,7 @@ Partial Public Class _transManager
     Private Function EVOSignOn(ByRef Msg As String) As Boolean
         If oGlobal.EVOSessionToken <> "" And DateDiff(DateInterval.Minute, oGlobal.EVOSessionTokenDT, Now) < EVOSessionMinutes Then Return True
         Dim Info As EVOServiceInfo.CWSServiceInformationClient = Nothing
+        Dim Context As Threading.SynchronizationContext = EVOLeaveContext()
         Try
             Info = New EVOServiceInfo.CWSServiceInformationClient
             oGlobal.EVOSessionToken = Info.SignOnWithToken(oGlobal.EVOSnapIdentityToken)
@@ -187,6 +188,7 @@ Partial Public Class _transManager
             Return False
         Finally
             EVOClose(Info)
+            Threading.SynchronizationContext.SetSynchronizationContext(Context)
         End Try
     End Function
 
@@ -198,6 +200,7 @@ Partial Public Class _transManager
     ''' </summary>
     Private Function EVOCall(Of TClient As {System.ServiceModel.ICommunicationObject, New}, TResult)(ByVal Request As Func(Of TClient, String, TResult), ByRef Result As TResult, ByRef Msg As String) As Boolean
         Dim Client As TClient = Nothing
+        Dim Context As Threading.SynchronizationContext = EVOLeaveContext()
         Try
             Client = New TClient
             For Attempt As Integer = 1 To 2
@@ -217,7 +220,20 @@ Partial Public Class _transManager
             Return False
         Finally
             EVOClose(Client)
+            Threading.SynchronizationContext.SetSynchronizationContext(Context)
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Makes the requests that follow run without the forms' synchronization context and returns
+    ''' it for the caller to put back. Under Mono the reply to a request made on a form's thread
+    ''' is handed to that thread's message loop, which the waiting request blocks, so the request
+    ''' times out.
+    ''' </summary>
+    Private Function EVOLeaveContext() As Threading.SynchronizationContext
+        Dim Context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        Return Context
     End Function
 
     Private Sub EVOClose(ByVal Client As System.ServiceModel.ICommunicationObject)

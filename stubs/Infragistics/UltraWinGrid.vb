@@ -547,7 +547,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Value = value
         End Sub
 
-        ''' <summary>Shown text: the editor's text while editing, else the value-list text or the formatted value.</summary>
+        ''' <summary>Shown text: the editor's text while editing, else the value-list text, the formatted value or the column's NullText.</summary>
         Public ReadOnly Property Text As String
             Get
                 Dim v = _row.Grid.View
@@ -557,7 +557,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim it = _col.ValueList.ValueListItems.Find(val)
                     If it IsNot Nothing Then Return it.DisplayText
                 End If
-                If val Is Nothing OrElse TypeOf val Is DBNull Then Return ""
+                If val Is Nothing OrElse TypeOf val Is DBNull Then Return If(_col.NullText, "")
                 If Not String.IsNullOrEmpty(_col.Format) AndAlso TypeOf val Is IFormattable Then Return DirectCast(val, IFormattable).ToString(_col.Format, Nothing)
                 If TypeOf val Is Date AndAlso CDate(val).TimeOfDay = TimeSpan.Zero Then Return CDate(val).ToShortDateString()
                 Return val.ToString()
@@ -935,6 +935,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _active, _dirtyRow As UltraGridRow
         Private _initializing, _rebuilding, _again, _viewPending, _posted, _viewHasHidden, _viewHasSel As Boolean
         Private _sync, _inView As Integer
+        Private _storing As UltraGridRow
+        Private _initPending As Boolean
         Private ReadOnly _updating As New HashSet(Of UltraGridCell)
         Private ReadOnly _hooked As New HashSet(Of Control)
         Friend EditOriginal As Object
@@ -1116,7 +1118,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim k = If(e.NewIndex >= 0 AndAlso e.NewIndex < List.Count, RowKey(List(e.NewIndex)), Nothing)
                     If k IsNot Nothing AndAlso _byKey.TryGetValue(k, r) Then
                         r.ListObject = List(e.NewIndex)
-                        FireInitializeRow(r)
+                        If r Is _storing Then _initPending = True Else FireInitializeRow(r)
                         r.Invalidate()
                     Else
                         Rebuild(False)
@@ -1211,10 +1213,13 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
 
         ''' <summary>Sets a cell's value with BeforeCellUpdate / AfterCellUpdate; a cell already inside its own update
-        ''' events is written without raising them again. Bad editor input raises CellDataError.</summary>
+        ''' events is written without raising them again. Bad editor input raises CellDataError. The row's InitializeRow
+        ''' that the new value brings follows AfterCellUpdate.</summary>
         Friend Sub UpdateCell(cell As UltraGridCell, v As Object, fromEditor As Boolean)
             If _updating.Contains(cell) Then cell.Row.Store(cell.Column, v) : Return
             _updating.Add(cell)
+            Dim outer As Boolean = _storing Is Nothing
+            If outer Then _storing = cell.Row : _initPending = False
             Try
                 Dim b As New BeforeCellUpdateEventArgs(cell, v)
                 RaiseEvent BeforeCellUpdate(Me, b)
@@ -1231,8 +1236,13 @@ Namespace Infragistics.Win.UltraWinGrid
                 End Try
                 _dirtyRow = cell.Row
                 RaiseEvent AfterCellUpdate(Me, New CellEventArgs(cell))
+                If outer AndAlso _initPending AndAlso Not cell.Row.Removed Then
+                    _storing = Nothing
+                    FireInitializeRow(cell.Row)
+                End If
             Finally
                 _updating.Remove(cell)
+                If outer Then _storing = Nothing : _initPending = False
             End Try
         End Sub
 #End Region

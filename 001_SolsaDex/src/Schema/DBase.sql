@@ -422,12 +422,15 @@ INSERT INTO AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleNa
 INSERT INTO AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleName) VALUES (1, 8, 1, 0, 0, 'Session');
 INSERT INTO AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleName) VALUES (1, 9, 1, 0, 0, 'Other');
 
+-- The fee a new account or student has; the Account form selects the first fee of the list.
+INSERT INTO AcctStuFee (SchID, FeeDesc, Amount) VALUES (1, '<none>', 0);
+
 -- The administrator (Access -1: every right).
 INSERT INTO Users (SchID, UserID, UserName, PassWord, EMail, Access) VALUES (1, 1, 'ADMIN', 'ADMIN', '', -1);
 
 -- Account 10000 stands for customers who are not the school's (point of sale).
-INSERT INTO Account (SchID, AcctID, LName, FName, Address, City, State, ZipCode, Phone, Status, DateReg, Notes, EMail)
-VALUES (1, 10000, '.', 'Non School Customer', '', '', '', '', '', 0, '1900-01-01 00:00:00', '', '');
+INSERT INTO Account (SchID, AcctID, LName, FName, Address, City, State, ZipCode, Phone, Status, DateReg, Notes, EMail, CCToken)
+VALUES (1, 10000, '.', 'Non School Customer', '', '', '', '', '', 0, '1900-01-01 00:00:00', '', '', '.');
 
 -- One settings row each for point of sale, student check-in, card processing and online registration.
 INSERT INTO PConfig (SchID, Rec40Col, RecHeader, RecFooter, PayType, ApplyChange, DiscType, DiscAmt) VALUES (1, 0, '', '', 0, 0, 0, 0);
