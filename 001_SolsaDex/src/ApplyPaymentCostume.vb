@@ -50,13 +50,7 @@ Public Class ApplyPaymentCostume
     End Sub
 
     Private Sub ClCostumeGrid_ClickCellButton(sender As Object, e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles ClCostumeGrid.ClickCellButton
-        ' A click on a costume's Paid button marks it paid, or unpaid again, and saves it at once.
-        ' The value set here is not an edit, so AfterCellUpdate does not save it a second time.
-        If e.Cell.Column.Key = "Paid" Then
-            Dim mgr As New _costumeManager
-            e.Cell.Value = Not CBool(e.Cell.Value)
-            mgr.markPaid(e.Cell.Row.Cells("CostID").Value, e.Cell.Row.Cells("StuID").Value, e.Cell.Value)
-        End If
+
     End Sub
 
     Private Sub ClCostumeGrid_InitializeLayout(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ClCostumeGrid.InitializeLayout

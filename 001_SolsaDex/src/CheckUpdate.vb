@@ -1,7 +1,7 @@
 Public Class CheckUpdate
-    Const ftpHostName As String = "ftp.vendor.example"
-    Const ftpUserName As String = "files"
-    Const ftpPassword As String = "YOUR_FTP_PASSWORD"
+    Private ReadOnly Property ftpHostName As String = My.Settings.UpdateFtpHost
+    Private ReadOnly Property ftpUserName As String = My.Settings.UpdateFtpUser
+    Private ReadOnly Property ftpPassword As String = My.Settings.UpdateFtpPassword
     Const RemoteDirectory As String = "/"
 
     Dim ErrorDetails As Boolean = False
@@ -64,7 +64,7 @@ Public Class CheckUpdate
 
                     Else
                         'Eastern Standard Time
-                        Dim oTimeZoneInfoInternet As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById("Eastern Standard Time")
+                        Dim oTimeZoneInfoInternet As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById(If(Environment.OSVersion.Platform = PlatformID.Unix, "America/New_York", "Eastern Standard Time"))
                         Dim oTimeZoneInfoHere As TimeZoneInfo = TimeZoneInfo.Local
                         Dim nMinutes As Double = oTimeZoneInfoInternet.GetUtcOffset(Now).TotalMinutes - oTimeZoneInfoHere.GetUtcOffset(Now).TotalMinutes
                         Dim FileCreateTime As Date = DateAdd(DateInterval.Minute, nMinutes, ftp3.GetCreateTimeByName(remoteFileName))

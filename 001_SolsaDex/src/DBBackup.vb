@@ -357,7 +357,7 @@ ErrHandler:
         DBList.Items.Add("DBaseIN " & "Product Inventory Records".PadRight(50))
 
         'set the one current session to checkbox
-        DBList.SetItemChecked(oGlobal.DBNumber - 1, True)
+        DBList.SetItemChecked(DBList.FindString("DBase" & Format(oGlobal.DBNumber, "00")), True)
 
 
         oGlobal.ConnectionString = saveConnection

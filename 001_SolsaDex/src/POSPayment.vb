@@ -180,8 +180,8 @@ Public Class POSPayment
             End If
         End If
         UpdatePmtGrid()
-        ' Any shortfall keeps the dialog open. A zero or negative balance hides the form without
-        ' closing it.
+        ' Any shortfall keeps the dialog open. A zero or negative balance ends the dialog without
+        ' closing the form (a hidden modal form would leave POS disabled under Mono).
         If TBalance > 0 Then
             lblPaymentTooSmall.Text = "Total payments for this POS invoice must be at least $" & POS.invTotalSale.Text
             lblPaymentTooSmall.Visible = True
@@ -192,7 +192,7 @@ Public Class POSPayment
             ' 40.00.
             TAmt.Text = FormatNumber(CDec(CSale.Text) - CDec(oGlobal.TAmount), 2)
         Else
-            Me.Hide()
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
     Private Sub btnUseCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseCard.Click

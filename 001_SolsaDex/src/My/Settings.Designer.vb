@@ -107,6 +107,33 @@ Namespace My
                 Return CType(Me("OLRegFtpPassword"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:2121")> _
+        Public ReadOnly Property UpdateFtpHost() As String
+            Get
+                Return CType(Me("UpdateFtpHost"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("anonymous")> _
+        Public ReadOnly Property UpdateFtpUser() As String
+            Get
+                Return CType(Me("UpdateFtpUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("update@127.0.0.1")> _
+        Public ReadOnly Property UpdateFtpPassword() As String
+            Get
+                Return CType(Me("UpdateFtpPassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

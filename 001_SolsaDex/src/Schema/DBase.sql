@@ -428,9 +428,10 @@ INSERT INTO AcctStuFee (SchID, FeeDesc, Amount) VALUES (1, '<none>', 0);
 -- The administrator (Access -1: every right).
 INSERT INTO Users (SchID, UserID, UserName, PassWord, EMail, Access) VALUES (1, 1, 'ADMIN', 'ADMIN', '', -1);
 
--- Account 10000 stands for customers who are not the school's (point of sale).
+-- Account 10000 stands for customers who are not the school's (point of sale). It is inactive: the active
+-- lists and counts leave it out, the inactive ones skip it by number (Clear Session, Statistics, Export, Reports).
 INSERT INTO Account (SchID, AcctID, LName, FName, Address, City, State, ZipCode, Phone, Status, DateReg, Notes, EMail, CCToken)
-VALUES (1, 10000, '.', 'Non School Customer', '', '', '', '', '', 0, '1900-01-01 00:00:00', '', '', '.');
+VALUES (1, 10000, '.', 'Non School Customer', '', '', '', '', '', 1, '1900-01-01 00:00:00', '', '', '.');
 
 -- One settings row each for point of sale, student check-in, card processing and online registration.
 INSERT INTO PConfig (SchID, Rec40Col, RecHeader, RecFooter, PayType, ApplyChange, DiscType, DiscAmt) VALUES (1, 0, '', '', 0, 0, 0, 0);
