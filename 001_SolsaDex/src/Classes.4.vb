@@ -35,6 +35,8 @@ Partial Public Class Classes
             DB_Class._Class(0).ClSLen2 = ClSLen2.Text
             DB_Class._Class(0).ClSLen3 = ClSLen3.Text
             DB_Class._Class(0).ClSLen4 = ClSLen4.Text
+            DB_Class._Class(0).ClStart = Microsoft.VisualBasic.Left(Format(ClStart.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+            DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
             ' Saves to oGlobal.ClID, so callers must save before moving oGlobal.ClID to another
             ' class.
             cm.updateClass(oGlobal.ClID, DB_Class._Class(0))

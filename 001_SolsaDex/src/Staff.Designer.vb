@@ -426,7 +426,7 @@ Partial Class Staff
         'StaffClassBindingSource1
         '
         Me.StaffClassBindingSource1.DataMember = "StaffClass"
-        Me.StaffClassBindingSource1.DataSource = Me.StaffClassBindingSource
+        Me.StaffClassBindingSource1.DataSource = Me.DB_Staff
         '
         'StaffClassBindingSource
         '
@@ -539,7 +539,7 @@ Partial Class Staff
         'StaffHoursTypeBindingSource1
         '
         Me.StaffHoursTypeBindingSource1.DataMember = "StaffHoursType"
-        Me.StaffHoursTypeBindingSource1.DataSource = Me.StaffHoursTypeBindingSource
+        Me.StaffHoursTypeBindingSource1.DataSource = Me.DB_Staff
         '
         'StaffHoursTypeBindingSource
         '
@@ -837,7 +837,7 @@ Partial Class Staff
         'StaffHoursBindingSource1
         '
         Me.StaffHoursBindingSource1.DataMember = "StaffHours"
-        Me.StaffHoursBindingSource1.DataSource = Me.StaffHoursBindingSource
+        Me.StaffHoursBindingSource1.DataSource = Me.DB_Staff
         '
         'StaffHoursBindingSource
         '
@@ -1067,7 +1067,7 @@ Partial Class Staff
         'StaffQualBindingSource1
         '
         Me.StaffQualBindingSource1.DataMember = "StaffQual"
-        Me.StaffQualBindingSource1.DataSource = Me.StaffQualBindingSource
+        Me.StaffQualBindingSource1.DataSource = Me.DB_Staff
         '
         'StaffQualBindingSource
         '

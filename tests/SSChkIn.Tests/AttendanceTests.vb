@@ -91,6 +91,22 @@ Public Class AttendanceTests
     End Sub
 
     <Fact>
+    Public Sub AttendanceSheetsPrintOnThePrinter()
+        Seed()
+        Dim since As Date = Date.UtcNow.AddSeconds(-1)
+        Dim said As List(Of String) = Ui.Run(Sub() TestDb.Menu().btnPrintAttendance.PerformClick(), onForm:=
+            Sub(f)
+                If TypeOf f Is PrintAttendSheets Then
+                    CType(f, PrintAttendSheets).btnPrint.PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            End Sub)
+        Assert.Empty(said)
+        Assert.NotNull(Ui.PrintedSince(since))
+    End Sub
+
+    <Fact>
     Public Sub ClassAttendanceShowsTheDatesChosen()
         Seed()
         Ui.Run(Sub() TestDb.Menu().btnRecordAttendance.PerformClick(), onForm:=

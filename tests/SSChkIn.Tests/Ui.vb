@@ -32,7 +32,7 @@ Public Module Ui
                                 Catch ex As Exception
                                     If failure Is Nothing Then failure = ex
                                 End Try
-                                If Not f.IsDisposed AndAlso f.Visible Then f.DialogResult = DialogResult.Cancel
+                                If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
                             End Sub))
                     End If
                 Next
@@ -47,6 +47,17 @@ Public Module Ui
         End Try
         If failure IsNot Nothing Then Throw New InvalidOperationException("Filling in a dialog failed: " & failure.Message, failure)
         Return texts
+    End Function
+
+    ''' <summary>Waits for the test printer (CUPS' PDF queue) to file a page printed after the given time.</summary>
+    Public Function PrintedSince(ByVal Since As Date) As String
+        Dim dir As String = Environment.GetEnvironmentVariable("SOLSADEX_TEST_PRINTDIR")
+        For i As Integer = 1 To 100
+            Dim found As String = Directory.GetFiles(dir, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTimeUtc(f) >= Since)
+            If found IsNot Nothing AndAlso New FileInfo(found).Length > 0 Then Return found
+            Threading.Thread.Sleep(200)
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>The user presses a key in the control (its KeyDown handlers run).</summary>

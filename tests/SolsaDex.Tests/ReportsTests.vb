@@ -67,6 +67,18 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub ClassListPrintsOnThePrinter()
+        TestDb.NewSession()
+        Seed()
+        Dim r As Reports = Open()
+        r.ClassListType.CheckedIndex = 5
+        Pick(r.ClassGrid, "ClID", Ballet)
+        Dim since As Date = Date.UtcNow.AddSeconds(-1)
+        Assert.Empty(Ui.Run(Sub() r.btnPrint.PerformClick(), onForm:=Sub(f) f.DialogResult = DialogResult.OK))
+        Assert.NotNull(Ui.PrintedSince(since))
+    End Sub
+
+    <Fact>
     Public Sub AttendanceListShowsSheetForChosenClass()
         TestDb.NewSession()
         Seed()

@@ -36,6 +36,17 @@ Public Module Ui
         Return texts
     End Function
 
+    ''' <summary>Waits for the test printer (CUPS' PDF queue) to file a page printed after the given time.</summary>
+    Public Function PrintedSince(ByVal Since As Date) As String
+        Dim dir As String = Environment.GetEnvironmentVariable("SOLSADEX_TEST_PRINTDIR")
+        For i As Integer = 1 To 100
+            Dim found As String = Directory.GetFiles(dir, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTimeUtc(f) >= Since)
+            If found IsNot Nothing AndAlso New FileInfo(found).Length > 0 Then Return found
+            Threading.Thread.Sleep(200)
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>The messages the test mail server has filed so far (Maildir "new"), oldest first.</summary>
     Public Function Mails() As List(Of String)
         Dim box As String = Path.Combine(Environment.GetEnvironmentVariable("SOLSADEX_TEST_MAILDIR"), "new")
