@@ -37,32 +37,6 @@ Public MustInherit Class JobTestBase
         Return CDec(Val(DbStr(sql, values)))
     End Function
 
-    ''' <summary>Ui.Run with the message boxes answered in turn by answers (the last answer for any further box).</summary>
-    Protected Shared Function RunAnswering(ByVal action As Action, ByVal answers() As DialogResult, ByVal onForm As Action(Of Form)) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse Not seen.Add(f) Then Continue For
-                    If f.GetType().Name = "MessageBoxForm" Then
-                        texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                        f.DialogResult = answers(Math.Min(texts.Count, answers.Length) - 1)
-                    Else
-                        onForm(f)
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Application.DoEvents()
-        Finally
-            timer.Dispose()
-        End Try
-        Return texts
-    End Function
 
 End Class
 

@@ -25,17 +25,7 @@ Public Class CardTests
         Assert.True(Done)
         __DataBaseCore.ExecQuery("UPDATE EVOSnap SET ServiceID=?, MerchantIDCardPresent=?, MerchantIDCardNotPresent=?", oGlobal.EVOServiceID, "CP-" & Merchant, "CNP-" & Merchant)
         __DataBaseCore.ExecQuery("UPDATE School SET CCProcessor='EVO'")
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Hide()
-            f.Dispose()
-        Next
-        Dim login As SolsaDex.Login = SolsaDex.My.MyProject.Forms.Login
-        login.Show()
-        Application.DoEvents()
-        login.UsernameTextBox.Text = "ADMIN"
-        login.PasswordTextBox.Text = "ADMIN"
-        login.OK.PerformClick()
-        Application.DoEvents()
+        TestDb.LogIn()
         Assert.True(oGlobal.isEVO)
         Assert.Equal("CNP-" & Merchant, oGlobal.EVOMerchantIDCardNotPresent)
     End Sub

@@ -11,7 +11,7 @@ Public Class StudentClassTests
         screen.Show()
         screen.TuitionCalc.SelectedIndex = tuitionSel
         Application.DoEvents()
-        Dim said As List(Of String) = RunAnswering(Sub() screen.btnEnroll.PerformClick(), answers, OnDialog(Of Enroll)(
+        Dim said As List(Of String) = Ui.Run(Sub() screen.btnEnroll.PerformClick(), answers, OnDialog(Of Enroll)(
             Sub(e)
                 For Each clID As Integer In clIDs
                     ClickCell(e.ClassGrid, "Enroll", RowOf(e.ClassGrid, "ClID", clID))

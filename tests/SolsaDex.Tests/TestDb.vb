@@ -7,14 +7,20 @@
 Public Module TestDb
 
     Public Function NewSession() As String
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Hide()
-            f.Dispose()
-        Next
         Dim dir As String = Path.Combine(Path.GetTempPath(), "SolsaDexTest_" & Guid.NewGuid().ToString("N"))
         SolsaDex.My.MySettings.Default.Item("DataPath") = dir
         SolsaDex.My.MySettings.Default.Item("INIPath") = dir
         SolsaDex.My.MySettings.Default.Item("SchemaPath") = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema")
+        LogIn()
+        Return dir
+    End Function
+
+    ''' <summary>Tears down the open forms and logs in again as the administrator to the data folder set now.</summary>
+    Public Sub LogIn()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Hide()
+            f.Dispose()
+        Next
         Dim login As SolsaDex.Login = SolsaDex.My.MyProject.Forms.Login
         login.Show()
         Application.DoEvents()
@@ -22,7 +28,6 @@ Public Module TestDb
         login.PasswordTextBox.Text = "ADMIN"
         login.OK.PerformClick()
         Application.DoEvents()
-        Return dir
-    End Function
+    End Sub
 
 End Module

@@ -7,6 +7,11 @@ Public Module Ui
 
     Public Function Run(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK,
                         Optional ByVal onForm As Action(Of Form) = Nothing) As List(Of String)
+        Return Run(action, {answer}, onForm)
+    End Function
+
+    ''' <summary>As Run, with the message boxes answered in turn by answers (the last answer for any further box).</summary>
+    Public Function Run(ByVal action As Action, ByVal answers() As DialogResult, ByVal onForm As Action(Of Form)) As List(Of String)
         Dim texts As New List(Of String)
         Dim seen As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
@@ -17,7 +22,7 @@ Public Module Ui
                     seen.Add(f)
                     If f.GetType().Name = "MessageBoxForm" Then
                         texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                        f.DialogResult = answer
+                        f.DialogResult = answers(Math.Min(texts.Count, answers.Length) - 1)
                     ElseIf onForm IsNot Nothing Then
                         onForm(f)
                     Else
