@@ -115,9 +115,8 @@ Public Class UpkeepTests
     End Sub
 
     Private Shared Function OpenClear() As ClearDBase
-        Dim cd As ClearDBase = Open(SolsaDex.My.MyProject.Forms.ClearDBase)
-        ' Raised as a window manager raises it when the window comes to the front (there is none under xvfb).
-        Dim said As List(Of String) = Ui.Run(Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cd, {EventArgs.Empty}), DialogResult.Yes)
+        Dim cd As ClearDBase = SolsaDex.My.MyProject.Forms.ClearDBase
+        Dim said As List(Of String) = Ui.Run(AddressOf cd.Show, DialogResult.Yes)
         Assert.StartsWith("This form allows you to select data", said.Single())
         Return cd
     End Function
