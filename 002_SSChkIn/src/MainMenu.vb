@@ -112,10 +112,10 @@ Public Class MainMenu
         Select Case StaffType
             Case -1 'admin
                 Me.HoursType.SelectedIndex = -1
-            Case 0 'Assistant
-                Me.HoursType.SelectedValue = 1
-            Case 1 'Teacher
+            Case 0 'Teacher
                 Me.HoursType.SelectedValue = 2
+            Case 1 'Assistant
+                Me.HoursType.SelectedValue = 1
             Case Else
                 Me.HoursType.SelectedValue = 6
         End Select

@@ -4,7 +4,7 @@ Public Class Setup
     Private Sub Setup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim oChkIn As New _chkinManager
-        Dim ComPort As String = Microsoft.VisualBasic.Left(Me.ComPort.SelectedItem, 5).Trim
+        Dim ComPort As String = Split(Me.ComPort.SelectedItem)(0)
         oChkIn.updateSChkIn(Me.EachClass.Checked, Me.PriorTo.Value, Me.AbsentAfter.Value, ComPort, _
                             Me.BaudRate.SelectedItem, _
                             Me.Parity.SelectedIndex, _

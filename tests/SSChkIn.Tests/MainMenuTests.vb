@@ -18,6 +18,15 @@ Public Class MainMenuTests
         Assert.Equal({"1:30"}, Ui.Column(menu.HoursGrid, "HoursD"))
     End Sub
 
+    ''' <summary>An assistant's hours are of the Assistant type unless another is picked.</summary>
+    <Fact>
+    Public Sub AssistantHoursDefaultToAssistant()
+        TestDb.NewSession()
+        TestDb.AddStaff(3, "BOB", "PW1", 1)
+        TestDb.LogIn("BOB", "PW1")
+        Assert.Equal("Assistant", TestDb.Menu().HoursType.Text)
+    End Sub
+
     ''' <summary>Class days run Monday 1 to Sunday 7: a Sunday shows the Sunday class, and its attendance opens on the
     ''' latest Sunday.</summary>
     <Fact>

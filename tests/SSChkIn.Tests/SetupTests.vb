@@ -17,6 +17,28 @@ Public Class SetupTests
         Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM SChkIn WHERE SchID=1 AND EachClass<>0 AND PriorTo=20 AND AbsentAfter=5 AND ComPort='USB' AND BaudRate=4800"))
     End Sub
 
+    ''' <summary>The reader port picked is saved by its whole name, and the kiosk opens it.</summary>
+    <Fact>
+    Public Sub ReaderPortIsSavedWholeAndOpened()
+        TestDb.NewSession()
+        TestDb.LogIn("ADMIN", "ADMIN")
+        Ui.Run(Sub() TestDb.Menu().MenuSetup.PerformClick(), onForm:=
+            Sub(f)
+                CType(f, Setup).ComPort.SelectedItem = "/dev/ttyS0"
+                CType(f, Setup).btnExit.PerformClick()
+            End Sub)
+        Assert.Equal("/dev/ttyS0", __DataBaseCore.ExecScalarStr("SELECT ComPort FROM SChkIn WHERE SchID=1"))
+        Dim opened As String = Nothing
+        Dim said As List(Of String) = Ui.Run(Sub() TestDb.Menu().MenuCheckIn.PerformClick(), onForm:=
+            Sub(f)
+                Dim k As StudentCheckIn = CType(f, StudentCheckIn)
+                If k.CommPort.IsOpen Then opened = k.CommPort.PortName
+                k.btnCancel.PerformClick()
+            End Sub)
+        Assert.Empty(said)
+        Assert.Equal("/dev/ttyS0", opened)
+    End Sub
+
     ''' <summary>A time type of the school's own (7 on) is deleted only while no hours entry has it.</summary>
     <Fact>
     Public Sub TimeTypeInUseIsNotDeleted()

@@ -38,10 +38,10 @@ Public Module TestDb
         Return If(Day.DayOfWeek = DayOfWeek.Sunday, 7, CInt(Day.DayOfWeek))
     End Function
 
-    ''' <summary>A teacher (StaffType 1) with a check-in login.</summary>
-    Public Sub AddStaff(ByVal StaffID As Integer, ByVal Login As String, ByVal Password As String)
-        __DataBaseCore.ExecQuery("INSERT INTO Staff (SchID, StaffID, StaffType, LName, FName, Login, [Password]) VALUES (1, ?, 1, 'Smith', 'Ann', ?, ?)",
-                                 StaffID, Login, Password)
+    ''' <summary>A staff member with a check-in login: a teacher (StaffType 0) unless another type is given (1 assistant).</summary>
+    Public Sub AddStaff(ByVal StaffID As Integer, ByVal Login As String, ByVal Password As String, Optional ByVal StaffType As Integer = 0)
+        __DataBaseCore.ExecQuery("INSERT INTO Staff (SchID, StaffID, StaffType, LName, FName, Login, [Password]) VALUES (1, ?, ?, 'Smith', 'Ann', ?, ?)",
+                                 StaffID, StaffType, Login, Password)
     End Sub
 
     ''' <summary>A class on day DayNo taught by staff member StaffID (0: none).</summary>

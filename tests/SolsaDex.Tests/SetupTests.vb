@@ -111,27 +111,27 @@ Public Class SetupTests
     Public Sub ClassRoomsStayWithTheirClasses()
         TestDb.NewSession()
         Dim ss As SetupSystem = OpenSetup(2, 2)
-        For Each desc As String In {"Studio A", "Second A"}
+        For Each desc As String In {"Studio B", "Second B"}
             ss.btnClRoomNew.PerformClick()
-            ss.RoomName.Text = "A"
+            ss.RoomName.Text = "B"
             ss.RoomDesc.Text = desc
             Dim texts As List(Of String) = Ui.Run(AddressOf ss.btnClRoomSave.PerformClick)
-            Assert.Equal(If(desc = "Studio A", 0, 1), texts.Count)
+            Assert.Equal(If(desc = "Studio B", 0, 1), texts.Count)
         Next
         ss.btnClRoomCancel.PerformClick()
-        Assert.Equal("Studio A", __DataBaseCore.ExecScalarStr("SELECT Description FROM ClRoom WHERE RoomName='A'"))
-        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
+        Assert.Equal("Studio B", __DataBaseCore.ExecScalarStr("SELECT Description FROM ClRoom WHERE RoomName='B'"))
+        Assert.Equal(2, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
 
-        Dim clID As Integer = New _classManager().addClass(New ClassRec With {.ClType = "Ballet", .ClLevel = "1", .ClRoom = "A", .ClDay = "Mon"})
-        Dim said As List(Of String) = Ui.Run(Sub() ClickCellButton(ss.ClRoomGrid, 0, "Delete"), DialogResult.Yes)
+        Dim clID As Integer = New _classManager().addClass(New ClassRec With {.ClType = "Ballet", .ClLevel = "1", .ClRoom = "B", .ClDay = "Mon"})
+        Dim said As List(Of String) = Ui.Run(Sub() ClickCellButton(ss.ClRoomGrid, 1, "Delete"), DialogResult.Yes)
         Assert.Contains("cannot be deleted", said.Single())
-        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
+        Assert.Equal(2, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
 
-        ClickCellButton(ss.ClRoomGrid, 0, "Edit")
-        ss.RoomName.Text = "B"
+        ClickCellButton(ss.ClRoomGrid, 1, "Edit")
+        ss.RoomName.Text = "C"
         ss.btnClRoomSave.PerformClick()
-        Assert.Equal("B", __DataBaseCore.ExecScalarStr("SELECT ClRoom FROM Class WHERE ClID=?", clID))
-        Assert.Equal("B", ss.ClRoomGrid.Rows(0).Cells("RoomName").Value)
+        Assert.Equal("C", __DataBaseCore.ExecScalarStr("SELECT ClRoom FROM Class WHERE ClID=?", clID))
+        Assert.Equal("C", ss.ClRoomGrid.Rows(1).Cells("RoomName").Value)
     End Sub
 
     ''' <summary>

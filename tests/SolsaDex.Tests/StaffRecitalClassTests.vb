@@ -49,7 +49,6 @@ Public Class StaffRecitalClassTests
 
     Private Shared Function NewClass(ByVal ClType As String, ByVal Day As Integer, ByVal Time As String, Optional ByVal Teacher As Integer = 0,
                                      Optional ByVal Room As String = "A") As Integer
-        If ExecScalarI("SELECT COUNT(*) FROM ClRoom") = 0 Then ExecQuery("INSERT INTO ClRoom (SchID, RoomName, Description) VALUES (1,'A','Studio A')")
         Dim t As Date = Date.ParseExact(Time, "HHmm", Nothing)
         Dim id As Integer = New _classManager().addClass(New ClassRec With {.ClType = ClType, .ClLevel = "1", .ClRoom = Room, .ClDayNo = Day,
             .ClDay = {"Mon", "Tue", "Wed", "Thr", "Fri", "Sat", "Sun"}(Day - 1), .ClTime = Time, .ClStart = t.ToString("h:mmtt").PadLeft(7).ToLower,
@@ -261,7 +260,6 @@ Public Class StaffRecitalClassTests
     Public Sub AddedClassIsStoredWithItsTeacherAndAssistant()
         TestDb.NewSession()
         Dim ann As Integer = NewStaff("Ann", "Lee"), bob As Integer = NewStaff("Bob", "Ray")
-        ExecQuery("INSERT INTO ClRoom (SchID, RoomName, Description) VALUES (1,'A','Studio A')")
         Dim ac As AddClasses = OpenAddClasses()
         FillClass(ac, "Tap", 2, #1/1/1900 4:30:00 PM#, 1, 2)
         Press(ac.btnSave)
@@ -491,7 +489,6 @@ Public Class StaffRecitalClassTests
     Public Sub StaffNamedTwiceOnAClassIsLinkedOnce()
         TestDb.NewSession()
         Dim ann As Integer = NewStaff("Ann", "Lee"), bob As Integer = NewStaff("Bob", "Ray")
-        ExecQuery("INSERT INTO ClRoom (SchID, RoomName, Description) VALUES (1,'A','Studio A')")
         Dim ac As AddClasses = OpenAddClasses()
         FillClass(ac, "TAP", 0, #1/1/1900 4:00:00 PM#, 1, 1)
         ac.ClAst2.SelectedIndex = 2

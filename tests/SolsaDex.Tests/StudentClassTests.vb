@@ -76,11 +76,10 @@ Public Class StudentClassTests
         Assert.Equal("Ben", DbStr("SELECT FName FROM Student WHERE StuID=(SELECT MAX(StuID) FROM Student)"))
     End Sub
 
-    ''' <summary>Add Classes saves a class; a second class in the same room at an overlapping time is refused on No.</summary>
+    ''' <summary>Add Classes on a new database saves a class in its room A; a second class in the same room at an overlapping time is refused on No.</summary>
     <Fact>
     Public Sub AddClassesSavesAClassAndReportsARoomInUse()
         TestDb.NewSession()
-        Call New _setupManager().addClRoom(1, "A", "Studio A")
         Dim menu As MainMenu = Application.OpenForms.OfType(Of MainMenu)().Single()
         menu.MainMenuTabs.SelectedTab = menu.TabClass
         menu.btnAddClass.PerformClick()
@@ -181,7 +180,6 @@ Public Class StudentClassTests
         TestDb.NewSession()
         Dim ann As Integer = Acct("Ann", "Smith")
         Dim amy As Integer = Stu(ann, "Amy")
-        Call New _setupManager().addClRoom(1, "A", "Studio A")
         Dim ballet As Integer = Cls("Ballet", 1, "1600", 60, 40, max:=1)
         Enrol(amy, ann, ballet)
         Call New _classManager().addClWaitList(1, Stu(ann, "Ben"), ann, ballet, Now, "Ben Smith", "Ann Smith", "", "Class Full")

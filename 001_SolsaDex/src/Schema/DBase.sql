@@ -452,6 +452,9 @@ INSERT INTO ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) VALUES (1, 
 INSERT INTO TuitionClass (SchID, ClNo, Amount, Total) VALUES (1, 1, 0, 0);
 INSERT INTO TuitionTime (SchID, Start, Stop, Amount) VALUES (1, 0, 0, 0);
 
+-- One class room: Add Classes selects the first room of the list.
+INSERT INTO ClRoom (SchID, RoomName, Description) VALUES (1, 'A', 'Room A');
+
 -- The kinds of staff hours check-in records (types below 7 are built in).
 INSERT INTO StaffHoursType (Type, Description) VALUES (1, 'Assistant');
 INSERT INTO StaffHoursType (Type, Description) VALUES (2, 'Teacher');
