@@ -53,10 +53,13 @@ Public Class DBBackup
         If oGlobal.School.BackupPath.Length = 0 Then
             BackupDrive.Text = "C:\"
         Else
-            ' Only the first letter of the saved path is kept, so "E:\Studio" offers "E:\" if that
-            ' drive still exists, else C:\.
+            ' Only the first letter of a saved drive is kept, so "E:\Studio" offers "E:\" if that
+            ' drive still exists; a saved folder (paths without drive letters) is offered if it still
+            ' exists; else C:\.
             If My.Computer.FileSystem.DirectoryExists(Microsoft.VisualBasic.Left(oGlobal.School.BackupPath, 1) + ":\") Then
                 BackupDrive.Text = Microsoft.VisualBasic.Left(oGlobal.School.BackupPath, 1) + ":\"
+            ElseIf My.Computer.FileSystem.DirectoryExists(oGlobal.School.BackupPath) Then
+                BackupDrive.Text = oGlobal.School.BackupPath
             Else
                 BackupDrive.Text = "C:\"
             End If
@@ -203,7 +206,7 @@ Public Class DBBackup
 
                     ' Today's date is saved before the copy and zip; if a later step fails,
                     ' ErrHandler writes back the date and value read just above.
-                    mySchool.SaveBackupDate_Drive(oGlobal.SchID, Now(), Mid(BackupDrive.Text, 1, 1))
+                    mySchool.SaveBackupDate_Drive(oGlobal.SchID, Now(), BackupDrive.Text)
 
                     'now copy selected file
                     My.Computer.FileSystem.CopyFile(oGlobal.DBPath & "\" & strDBName & ".accdb", oGlobal.INIPath & "\backup.accdb", True)
@@ -315,8 +318,9 @@ ErrHandler:
         ' previous choice is applied again.
         FolderBrowser.ShowDialog()
         If FolderBrowser.SelectedPath.Length > 0 Then
-            ' Keeps the text up to and including ":\", so "E:\Backups\Studio" gives "E:\".
-            BackupDrive.Text = Microsoft.VisualBasic.Mid(FolderBrowser.SelectedPath, 1, InStr(FolderBrowser.SelectedPath, ":\") + 1)
+            ' Keeps the text up to and including ":\", so "E:\Backups\Studio" gives "E:\"; a path
+            ' without a drive letter ("/media/stick") is kept whole, ending in its separator.
+            BackupDrive.Text = If(InStr(FolderBrowser.SelectedPath, ":\") > 0, Microsoft.VisualBasic.Mid(FolderBrowser.SelectedPath, 1, InStr(FolderBrowser.SelectedPath, ":\") + 1), FolderBrowser.SelectedPath.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar)
         End If
 
     End Sub

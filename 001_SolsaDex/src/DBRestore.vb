@@ -14,8 +14,9 @@ Public Class DBRestore
         Me.Text = Application.ProductName & " -Restore Database V" & Application.ProductVersion
         Me.BackColor = oGlobal.ColorDialog
 
-        ' The drive the last backup went to (Backup keeps its letter), else the data folder.
-        Dim LastDrive As String = If(oGlobal.School.BackupPath, "")
+        ' The drive or folder the session's last backup went to (once only a drive's letter), else the data folder.
+        Dim LastDrive As String = ""
+        Call New _schoolManager().getSessionBackup(oGlobal.SchID, Nothing, LastDrive)
         If LastDrive.Length = 1 AndAlso Directory.Exists(LastDrive & ":\") Then
             RestoreFolder.Text = LastDrive & ":\"
         ElseIf LastDrive.Length > 1 AndAlso Directory.Exists(LastDrive) Then

@@ -280,6 +280,43 @@ Public Class MaintenanceTests
         Assert.Equal(1, New _accountManager().chkAccount(oGlobal.SchID, "Kept", "Pat"))
     End Sub
 
+    ''' <summary>File > Backup Data to a folder picked with Change Drive writes the zips there, and Restore looks there.</summary>
+    <Fact>
+    Public Sub BackupToAFolderPickedWithChangeDriveIsWhereRestoreLooks()
+        Dim stick As String = Directory.CreateDirectory(Path.Combine(TestDb.NewSession(), "stick")).FullName
+        Dim said As New List(Of String)
+        Dim restoreFrom As String = Nothing
+        Dim listed As New List(Of String)
+        Ui.Run(Sub() Menu.MMBackup.PerformClick(), onForm:=
+            Sub(f)
+                Dim b As DBBackup = CType(f, DBBackup)
+                ' The backup form stays open; in the folder browser the user picks the stick and clicks OK.
+                said = Ui.Run(Sub()
+                                  b.btnChangeDrive.PerformClick()
+                                  b.btnNext1.PerformClick()
+                                  b.btnNext2.PerformClick()
+                                  b.btnBackup.PerformClick()
+                              End Sub, onForm:=
+                    Sub(d)
+                        If d Is b Then Return
+                        b.FolderBrowser.SelectedPath = stick
+                        d.AcceptButton.PerformClick()
+                    End Sub)
+                b.Close()
+            End Sub)
+        Assert.Equal("Requested files have been successfully backed up.", said.Last())
+        Assert.True(File.Exists(Path.Combine(stick, "DBASE01.Zip")))
+        Ui.Run(Sub() Menu.MMRestore.PerformClick(), onForm:=
+            Sub(f)
+                Dim r As DBRestore = CType(f, DBRestore)
+                restoreFrom = r.RestoreFolder.Text
+                listed.AddRange(r.BackupList.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+                r.Close()
+            End Sub)
+        Assert.Equal(stick, restoreFrom.TrimEnd("/"c))
+        Assert.StartsWith("DBase01", listed.Single())
+    End Sub
+
 #End Region
 
 #Region "Reports and e-mail"
