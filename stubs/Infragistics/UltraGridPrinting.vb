@@ -42,6 +42,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Prepared As LogicalPageLayoutInfo
         Private _info As LogicalPageLayoutInfo
         Private _next, _page As Integer
+        Private _k As Single = 1
 
         Public Sub New()
         End Sub
@@ -67,6 +68,11 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnPrintPage(e)
             _page += 1
             Dim g = e.Graphics, m = e.MarginBounds
+            ' Mono's printer page puts text drawn in hundredths of an inch (Display) at 100/72 of its place, out of its
+            ' rectangle, so none shows; in points it lands in place. So the printer's page is drawn in points scaled to
+            ' hundredths, the fonts enlarged by as much; the preview's bitmap keeps Display.
+            _k = If(PrintController.IsPreview, 1.0F, 0.72F)
+            If _k < 1 Then g.PageUnit = GraphicsUnit.Point : g.ScaleTransform(_k, _k)
             Dim baseFont = If(Grid?.Font, SystemFonts.DefaultFont)
             Dim top = m.Top, bottom = m.Bottom
             If _info.PageHeader <> "" Then
@@ -86,10 +92,10 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim cols = Grid.View.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible AndAlso Not TypeOf c Is DataGridViewButtonColumn).OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
             Dim scale = If(total > m.Width OrElse _info.FitWidthToPages = 1, m.Width / total, 1.0)
-            Using f As New Font(baseFont.FontFamily, CSng(Math.Max(6.0, baseFont.SizeInPoints * Math.Min(1.0, Math.Max(scale, 0.6))))),
+            Using f As New Font(baseFont.FontFamily, CSng(Math.Max(6.0, baseFont.SizeInPoints * Math.Min(1.0, Math.Max(scale, 0.6)))) / _k),
                   bold As New Font(f, FontStyle.Bold),
                   fmt As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap, .LineAlignment = StringAlignment.Center}
-                Dim rowH = f.Height + 4, y = top
+                Dim rowH = CInt(f.Height * _k) + 4, y = top
                 Dim x = m.Left
                 For Each c In cols
                     Dim r As New Rectangle(x, y, CInt(c.Width * scale), rowH)
@@ -122,7 +128,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Header/footer text: tab-separated parts go left, centre and right; "&lt;#&gt;" is the page number.</summary>
         Private Sub DrawBand(g As Graphics, text As String, r As Rectangle, a As Appearance, border As UIElementBorderStyle, baseFont As Font)
             Dim size = If(a.FontData.SizeInPoints > 0, a.FontData.SizeInPoints, baseFont.SizeInPoints)
-            Using f As New Font(baseFont.FontFamily, size), fmt As New StringFormat With {.LineAlignment = If(a.TextVAlign = VAlign.Bottom, StringAlignment.Far, StringAlignment.Center)}
+            Using f As New Font(baseFont.FontFamily, size / _k), fmt As New StringFormat With {.LineAlignment = If(a.TextVAlign = VAlign.Bottom, StringAlignment.Far, StringAlignment.Center)}
                 Dim parts = text.Replace("<#>", _page.ToString()).Split(ControlChars.Tab)
                 If parts.Length = 1 Then
                     fmt.Alignment = If(a.TextHAlign = HAlign.Center, StringAlignment.Center, If(a.TextHAlign = HAlign.Right, StringAlignment.Far, StringAlignment.Near))

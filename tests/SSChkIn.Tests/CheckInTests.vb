@@ -102,4 +102,32 @@ Public Class CheckInTests
         Assert.Equal({"Doe, Kim Student has no classes today"}, Logged(k))
     End Sub
 
+    ''' <summary>Print Check In Log prints the log's rows on the printer, text and all.</summary>
+    <Fact>
+    Public Sub CheckInLogPrintsItsText()
+        TestDb.NewSession()
+        TestDb.AddClass(1, "Ballet", TestDb.DayNo(Today), "11:59pm", "11:59pm")
+        TestDb.AddStudent(1, "1234", "Doe", 1)
+        TestDb.LogIn("ADMIN", "ADMIN")
+        Dim since As Date = Date.UtcNow.AddSeconds(-1)
+        Dim said As List(Of String) = Ui.Run(Sub() TestDb.Menu().MenuCheckIn.PerformClick(), onForm:=
+            Sub(f)
+                If TypeOf f Is StudentCheckIn Then
+                    Scan(CType(f, StudentCheckIn), "1234")
+                    CType(f, StudentCheckIn).btnPrint.PerformClick()
+                ElseIf TypeOf f Is PrintCheckIn Then
+                    CType(f, PrintCheckIn).btnPrint.PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            End Sub)
+        Assert.Empty(said)
+        Dim pdf As String = Ui.PrintedSince(since)
+        Threading.Thread.Sleep(1000)
+        Dim text As String = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Assert.Contains("Student Check In Log", text)
+        Assert.Contains("Doe, Kim", text)
+        Assert.Contains("Present", text)
+    End Sub
+
 End Class
