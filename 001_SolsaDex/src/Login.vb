@@ -152,7 +152,6 @@ Public Class Login
         If Not LicenseOK() Then Exit Sub
 
         'Licensed modules and limits
-        oGlobal.Demo = (LFile1.ExpireMode = "D")
         oGlobal.module_POS = LFile1.GetUserOption(1)
         oGlobal.module_StuChk = LFile1.GetUserOption(2)
         oGlobal.module_OLReg = LFile1.GetUserOption(4)

@@ -932,7 +932,7 @@ Public Class POS
         oGlobal.SetDBLogonForReport(rpt)
 
         Try
-            pDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
+            If PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(oGlobal.Computer.ReceiptPtr) Then pDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
             pDialog.PrinterSettings.Copies = oGlobal.Computer.ReceiptCopies
             pDialog.AllowSelection = False
             pDialog.AllowSomePages = False

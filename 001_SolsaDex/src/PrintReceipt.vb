@@ -121,7 +121,7 @@ Public Class PrintReceipt
         oGlobal.SetDBLogonForReport(oReport)
 
         Try
-            PtrDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
+            If Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(oGlobal.Computer.ReceiptPtr) Then PtrDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
             PtrDialog.PrinterSettings.Copies = oGlobal.Computer.ReceiptCopies
             PtrDialog.AllowSelection = False
             PtrDialog.AllowSomePages = False

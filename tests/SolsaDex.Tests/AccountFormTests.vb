@@ -174,6 +174,23 @@ Public Class AccountFormTests
         Assert.Contains("Account balance: 25.00", mail)
     End Sub
 
+    ''' <summary>With no receipt printer chosen, a payment's receipt goes to the printer the print dialog offers.</summary>
+    <Fact>
+    Public Sub ReceiptOfAPaymentIsPrinted()
+        TestDb.NewSession()
+        Seed()
+        Dim f As Account = OpenAccount(Smith)
+        f.btnViewTransactions.PerformClick()
+        f.TransGrid.ActiveRow = f.TransGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) r.Cells("TType").Value = "PC")
+        Dim since As Date = Date.UtcNow.AddSeconds(-1)
+        Dim said As List(Of String) = Ui.Run(Sub() f.btnPrintRecpt.PerformClick(), onForm:=
+            Sub(r)
+                If TypeOf r Is PrintReceipt Then Later(r, AddressOf CType(r, PrintReceipt).btnPrint.PerformClick) Else r.DialogResult = DialogResult.OK
+            End Sub)
+        Assert.Empty(said)
+        Assert.NotNull(Ui.PrintedSince(since))
+    End Sub
+
     ''' <summary>The long-form confirmation lists the account's students and classes.</summary>
     <Fact>
     Public Sub ConfirmationIsEMailed()

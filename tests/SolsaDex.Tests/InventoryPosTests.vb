@@ -3,7 +3,8 @@ Imports SolsaDex
 ''' <summary>
 ''' Inventory and point of sale: products, stock, reports and labels through the Inventory form; sales at the point of
 ''' sale (opened directly, behind its trial check) for cash, on account and as returns, undone again, and closed out
-''' for the day; then the rules of tax, discount and payment that the sales rest on.
+''' for the day; its 30-day trial from the main menu and its receipt with no receipt printer chosen; then the rules of
+''' tax, discount and payment that the sales rest on.
 ''' </summary>
 Public Class InventoryPosTests
 
@@ -306,6 +307,63 @@ Public Class InventoryPosTests
         Assert.Equal(5, OnHand(invID))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM PInvHdr"))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM Trans WHERE Status<>'V'"))
+    End Sub
+
+    ''' <summary>On an unregistered install the first use of point of sale starts its 30-day trial: the notice tells its end,
+    ''' which the licence file keeps, and POS opens.</summary>
+    <Fact>
+    Public Sub FirstPOSUseStartsTheTrial()
+        TestDb.NewSession()
+        Dim licence As SKCLNET.LFile = SolsaDex.My.MyProject.Forms.Login.LFile1
+        licence.SetUserDate(1, "0/0/0")
+        Dim opened As Boolean = False
+        Dim said As List(Of String) = Ui.Run(AddressOf Application.OpenForms.OfType(Of MainMenu)().Single().btnPOS.PerformClick,
+                                             onForm:=OnDialog(Of POS)(Sub(p)
+                                                                          opened = True
+                                                                          p.Close()
+                                                                      End Sub))
+        Dim ends As Date = Today.AddDays(30)
+        Assert.Equal(ends.Month & "/" & ends.Day & "/" & ends.Year, licence.GetUserDate(1))
+        Assert.StartsWith("Point-of-Sale module is in trial mode." & vbCrLf & "Your trial expires on  " & FormatDateTime(ends, DateFormat.ShortDate) & ".", said.Single())
+        Assert.True(opened)
+    End Sub
+
+    ''' <summary>Once the trial's end date has passed, point of sale is refused.</summary>
+    <Fact>
+    Public Sub EndedPOSTrialIsRefused()
+        TestDb.NewSession()
+        Dim ended As Date = Today.AddDays(-1)
+        SolsaDex.My.MyProject.Forms.Login.LFile1.SetUserDate(1, ended.Month & "/" & ended.Day & "/" & ended.Year)
+        Dim opened As Boolean = False
+        Dim said As List(Of String) = Ui.Run(AddressOf Application.OpenForms.OfType(Of MainMenu)().Single().btnPOS.PerformClick,
+                                             onForm:=Sub(f)
+                                                         opened = True
+                                                         f.Close()
+                                                     End Sub)
+        Assert.StartsWith("Point-of-Sale module trial period has expired.", said.Single())
+        Assert.False(opened)
+    End Sub
+
+    ''' <summary>With Setup System saved and no receipt printer chosen ("None"), a sale's receipt goes to the printer
+    ''' the print dialog offers.</summary>
+    <Fact>
+    Public Sub ReceiptPrintsWithNoReceiptPrinterChosen()
+        TestDb.NewSession()
+        Dim chosen As String = Nothing
+        Ui.Run(AddressOf Application.OpenForms.OfType(Of MainMenu)().Single().MMSetupSystem.PerformClick, onForm:=OnDialog(Of SetupSystem)(
+            Sub(ss)
+                chosen = ss.PmtReceiptPrinter.Text
+                ss.btnMainMenu.PerformClick()
+            End Sub))
+        Assert.Equal({"None", "None"}, {chosen, DbStr("SELECT ReceiptPtr FROM CData")})
+        Stock("LEO", 25D, 5, 1)
+        Dim pos As POS = OpenPOS()
+        Scan(pos, "LEO")
+        Pay(pos, "26.50")
+        Dim since As Date = Date.UtcNow.AddSeconds(-1)
+        Dim said As List(Of String) = Ui.Run(AddressOf pos.btnPrintInvoice.PerformClick, onForm:=Sub(f) f.DialogResult = DialogResult.OK)
+        Assert.Empty(said)
+        Assert.NotNull(Ui.PrintedSince(since))
     End Sub
 
 #End Region
