@@ -1163,9 +1163,10 @@ Namespace Infragistics.Win.UltraWinGrid
                     If _dirtyRow IsNot Nothing AndAlso _dirtyRow.Removed Then _dirtyRow = Nothing
                     _selected.Rows.Items.RemoveAll(Function(r) r.Removed)
                     For Each r In rows
+                        If _again Then Exit For ' an InitializeRow handler changed the list: the rows are read again
                         If (fireAll OrElse fresh.Contains(r)) AndAlso Not r.Removed Then FireInitializeRow(r)
                     Next
-                    fireAll = False
+                    fireAll = fireAll AndAlso _again
                 Loop While _again
             Finally
                 _rebuilding = False
@@ -1542,19 +1543,30 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim cell = CellAt(e.RowIndex, e.ColumnIndex)
             If cell Is Nothing Then Return
             If cell.Column.Style = ColumnStyle.Button AndAlso e.Button = MouseButtons.Left Then
-                If Not cell.Hidden Then RaiseEvent ClickCellButton(Me, New CellEventArgs(cell))
+                If Not cell.Hidden Then AfterMouse(Sub() RaiseEvent ClickCellButton(Me, New CellEventArgs(cell)))
                 Return
             End If
-            RaiseEvent ClickCell(Me, New ClickCellEventArgs(cell))
-            If e.Button = MouseButtons.Left AndAlso cell.CanEnterEditMode AndAlso Not View.IsCurrentCellInEditMode AndAlso
-                View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex = e.ColumnIndex Then View.BeginEdit(True)
+            AfterMouse(Sub()
+                           RaiseEvent ClickCell(Me, New ClickCellEventArgs(cell))
+                           If e.Button = MouseButtons.Left AndAlso cell.CanEnterEditMode AndAlso Not View.IsCurrentCellInEditMode AndAlso View.CurrentCell IsNot Nothing AndAlso
+                               View.CurrentCell.RowIndex = cell.Row.Index AndAlso View.CurrentCell.ColumnIndex = e.ColumnIndex Then View.BeginEdit(True)
+                       End Sub)
         End Sub
 
         Private Sub OnCellMouseDoubleClick(e As DataGridViewCellMouseEventArgs)
             Dim cell = CellAt(e.RowIndex, e.ColumnIndex)
             If cell Is Nothing Then Return
-            RaiseEvent DoubleClickCell(Me, New DoubleClickCellEventArgs(cell))
-            RaiseEvent DoubleClickRow(Me, New DoubleClickRowEventArgs(cell.Row))
+            AfterMouse(Sub()
+                           RaiseEvent DoubleClickCell(Me, New DoubleClickCellEventArgs(cell))
+                           RaiseEvent DoubleClickRow(Me, New DoubleClickRowEventArgs(cell.Row))
+                       End Sub)
+        End Sub
+
+        ''' <summary>The view raises its cell clicks inside its own mouse handling, before the grid's MouseClick and while it
+        ''' still holds the mouse. The grid's click events follow once that is done: their handlers see MouseClick first,
+        ''' and a dialog they show runs outside the view's mouse handling.</summary>
+        Private Sub AfterMouse(raise As Action)
+            If IsHandleCreated Then BeginInvoke(raise) Else raise()
         End Sub
 
         Private Sub OnHeaderClick(e As DataGridViewCellMouseEventArgs)

@@ -46,6 +46,27 @@ Public Class AttendanceTests
         Assert.True(TestDb.Menu().Visible)
     End Sub
 
+    ''' <summary>A mark changed with the mouse in the list is stored, and the list shows the marks stored.</summary>
+    <Fact>
+    Public Sub MarkPickedFromTheListIsStoredAndShown()
+        Seed()
+        Dim shown As String() = Nothing
+        Ui.Run(Sub() TestDb.Menu().btnRecordAttendance.PerformClick(), onForm:=
+            Sub(f)
+                Dim ra As RecordAttendance = CType(f, RecordAttendance)
+                ra.btnAttendSave.PerformClick()
+                Dim roe As Integer = ra.StuAttendGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) r.Cells("StuName").Text = "Roe, Kim").Index
+                Ui.MouseOn(ra.StuAttendGrid, roe, "Attend")
+                Dim list As ComboBox = CType(ra.StuAttendGrid.Controls.OfType(Of DataGridView)().Single().EditingControl, ComboBox)
+                list.SelectedIndex = list.FindStringExact("Excused")
+                GetType(ComboBox).GetMethod("OnDropDownClosed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                Ui.MouseOn(ra.StuAttendGrid, 1 - roe, "StuName")
+                shown = Marks(ra.StuAttendGrid)
+            End Sub)
+        Assert.Equal("E", TestDb.Attendance(2, 5, Today))
+        Assert.Equal({"Doe, Kim Present", "Roe, Kim Excused"}, shown)
+    End Sub
+
     <Fact>
     Public Sub MakeupIsRecordedForStudentOffRoster()
         Seed()

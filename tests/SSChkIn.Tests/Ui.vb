@@ -75,6 +75,19 @@ Public Module Ui
         Dim view As DataGridView = Grid.Controls.OfType(Of DataGridView)().Single()
         Dim e As New DataGridViewCellMouseEventArgs(view.Columns(Key).Index, Row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {e})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The user clicks the grid row's cell of column Key with the left button: the grid's view gets the button's
+    ''' window messages at the cell's middle and handles them as it does a user's.</summary>
+    Public Sub MouseOn(ByVal Grid As UltraGrid, ByVal Row As Integer, ByVal Key As String)
+        Dim view As DataGridView = Grid.Controls.OfType(Of DataGridView)().Single()
+        Dim r As Drawing.Rectangle = view.GetCellDisplayRectangle(view.Columns(Key).Index, Row, True)
+        Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2))
+        Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        wndProc.Invoke(view, {Message.Create(view.Handle, &H201, New IntPtr(1), at)}) ' WM_LBUTTONDOWN
+        wndProc.Invoke(view, {Message.Create(view.Handle, &H202, IntPtr.Zero, at)}) ' WM_LBUTTONUP
+        Application.DoEvents()
     End Sub
 
     ''' <summary>The texts of column Key in the grid's rows shown.</summary>

@@ -304,6 +304,7 @@ Public Class CardTests
         Dim Button As DataGridViewColumn = View.Columns.Cast(Of DataGridViewColumn)().First(Function(C) TypeOf C Is DataGridViewButtonColumn)
         GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(View,
             {New DataGridViewCellMouseEventArgs(Button.Index, Row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+        Application.DoEvents()
     End Sub
 
 End Class

@@ -35,6 +35,21 @@ Public Module FormInput
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Clicks the cell of the column in the row with the mouse button: the grid's view gets the button's window
+    ''' messages at the cell's middle and handles them as it does a user's.
+    ''' </summary>
+    Public Sub MouseOn(ByVal grid As UltraGrid, ByVal key As String, ByVal row As Integer, ByVal button As MouseButtons)
+        Dim dgv As DataGridView = View(grid)
+        Dim r As Drawing.Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns(key).Index, row, True)
+        Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2))
+        Dim down As Integer = If(button = MouseButtons.Right, &H204, &H201) ' WM_RBUTTONDOWN / WM_LBUTTONDOWN; +1 is its button-up
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)})
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down + 1, IntPtr.Zero, at)})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Edits the cell as a user does: enters it, types the value (ticks or clears a check box) and commits.</summary>
     Public Sub EditCell(ByVal grid As UltraGrid, ByVal key As String, ByVal row As Integer, ByVal value As Object)
         Dim dgv As DataGridView = View(grid)

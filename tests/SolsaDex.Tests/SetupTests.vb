@@ -22,6 +22,7 @@ Public Class SetupTests
         Dim view As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
         GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view,
             New Object() {New DataGridViewCellMouseEventArgs(view.Columns(key).Index, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        Application.DoEvents()
     End Sub
 
     <Fact>

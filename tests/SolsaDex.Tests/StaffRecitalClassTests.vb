@@ -440,14 +440,8 @@ Public Class StaffRecitalClassTests
         Dim tap As Integer = NewClass("TAP", 1, "1600")
         NewStudent("Sue", "Smith", tap)
         Dim m As MainMenu = Menu(3)
-        Dim view As DataGridView = m.ClassGrid.Controls.OfType(Of DataGridView)().First()
-        Dim right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
         Dim shown As String = Nothing
-        Ui.Run(Sub()
-                   GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.ClassGrid, {right})
-                   GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view,
-                       {New DataGridViewCellMouseEventArgs(view.Columns("ClType").Index, 0, 0, 0, right)})
-               End Sub, onForm:=
+        Ui.Run(Sub() MouseOn(m.ClassGrid, "ClType", 0, MouseButtons.Right), onForm:=
                Sub(f)
                    Dim grid As UltraGrid = CType(f, ClassRoster).ClRosterGrid
                    Dim r As UltraGridRow = grid.Rows(0)
