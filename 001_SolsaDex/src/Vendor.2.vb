@@ -48,6 +48,8 @@ Partial Public Class Vendor
     ''' </summary>
     Private Sub Vendor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call SaveVendor()
+        ' Mono validates a dialog's boxes on close, and SalesTax's percent text can't be read back by its binding.
+        e.Cancel = False
     End Sub
 
     Private Sub Vendor_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave

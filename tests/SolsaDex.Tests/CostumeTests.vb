@@ -213,6 +213,24 @@ Public Class CostumeTests
         Assert.Equal("Costume", CStr(C.VendorGrid.Rows(RowOf(C.VendorGrid, "Name", "Tutu World")).Cells("VType").Value))
     End Sub
 
+    ''' <summary>View opens the vendor from its row; what is typed there is saved, and Main Menu closes it.</summary>
+    <Fact>
+    Public Sub ViewOpensTheVendorAndMainMenuSavesAndClosesIt()
+        TestDb.NewSession()
+        NewVendor("Dance Co", True)
+        OpenCostume()
+        Dim stillOpen As Boolean = True
+        Ui.Run(Sub() MouseOn(C.VendorGrid, "GoToVendor", RowOf(C.VendorGrid, "Name", "Dance Co"), MouseButtons.Left), onForm:=OnDialog(Of SolsaDex.Vendor)(
+            Sub(v)
+                TypeInto(v.Contact, "Jo Bloggs")
+                Press(v.btnMainMenu)
+                stillOpen = v.Visible
+                If stillOpen Then v.Hide()
+            End Sub))
+        Assert.False(stillOpen)
+        Assert.Equal(1, DbInt("SELECT COUNT(*) FROM Vendor WHERE Name='Dance Co' AND Contact='Jo Bloggs'"))
+    End Sub
+
     ' ---- Rules ----
 
     <Fact>
