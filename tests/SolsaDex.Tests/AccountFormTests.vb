@@ -79,14 +79,14 @@ Public Class AccountFormTests
         f.AcctOptionsTab.SelectedTab = f.AcctOptionsTab.Tabs("MailCodes")
         f.btnGroupAdd.PerformClick()
         Dim row As Integer = f.AvailableMCGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) r.Cells("MailCode").Value = "RCTL").Index
-        SetupTests.ClickCellButton(f.AvailableMCGrid, row, "Add")
-        SetupTests.ClickCellButton(f.AvailableMCGrid, row, "Add")
+        ClickCell(f.AvailableMCGrid, "Add", row)
+        ClickCell(f.AvailableMCGrid, "Add", row)
         f.btnGroupDone.PerformClick()
         Assert.Equal("RCTL", ExecScalarStr("SELECT MCode FROM AcctMail WHERE AcctID=?", Jones))
         Assert.Equal(1, ExecScalarI("SELECT COUNT(*) FROM AcctMail WHERE AcctID=?", Jones))
         Assert.Equal("RCTL", f.AcctMCGrid.Rows.Cast(Of UltraGridRow)().Single().Cells("MCode").Value)
 
-        SetupTests.ClickCellButton(f.AcctMCGrid, 0, "Delete")
+        ClickCell(f.AcctMCGrid, "Delete", 0)
         Assert.Equal(0, ExecScalarI("SELECT COUNT(*) FROM AcctMail WHERE AcctID=?", Jones))
         Assert.Equal(0, f.AcctMCGrid.Rows.Count)
         Assert.Equal(1, ExecScalarI("SELECT COUNT(*) FROM AcctMail WHERE AcctID=?", Smith))

@@ -291,20 +291,11 @@ Public Class CardTests
         Refund.POSInv = 0
         Refund.AcctID = Id
         Refund.Show()
-        Ui.Run(Sub() Refund.btnSpecificPayment.PerformClick(), onForm:=Sub(Picker) ClickCellButton(DirectCast(Picker, EnterRefundPmt).PaymentGrid, 0))
+        Ui.Run(Sub() Refund.btnSpecificPayment.PerformClick(), onForm:=Sub(Picker) ClickCell(DirectCast(Picker, EnterRefundPmt).PaymentGrid, "Select", 0))
         Assert.True(Refund.PmtTID > 0)
         Refund.ChgCodeList.SelectedIndex = 1
         GetType(ComboBox).GetMethod("OnDropDownClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Refund.ChgCodeList, {EventArgs.Empty})
         Return Refund
     End Function
-
-    ''' <summary>A click on the button cell of a grid row.</summary>
-    Private Sub ClickCellButton(ByVal Grid As Control, ByVal Row As Integer)
-        Dim View As DataGridView = Grid.Controls.OfType(Of DataGridView)().First()
-        Dim Button As DataGridViewColumn = View.Columns.Cast(Of DataGridViewColumn)().First(Function(C) TypeOf C Is DataGridViewButtonColumn)
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(View,
-            {New DataGridViewCellMouseEventArgs(Button.Index, Row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
-        Application.DoEvents()
-    End Sub
 
 End Class

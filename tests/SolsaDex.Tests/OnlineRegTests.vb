@@ -51,7 +51,7 @@ Public Class OnlineRegTests
                                         reg.PerformClick()
                                         Application.DoEvents()
                                         For i As Integer = 0 To a.ClassGrid1.Rows.Count - 1
-                                            If Not a.ClassGrid1.Rows(i).Hidden Then SetupTests.ClickCellButton(a.ClassGrid1, i, "Enroll")
+                                            If Not a.ClassGrid1.Rows(i).Hidden Then ClickCell(a.ClassGrid1, "Enroll", i)
                                         Next
                                         a.btnNextStudent.PerformClick()
                                     Next

@@ -17,14 +17,6 @@ Public Class SetupTests
         Return ss
     End Function
 
-    ''' <summary>A left click on a grid's cell button (Edit, Delete, Enroll), through the grid's inner view.</summary>
-    Friend Shared Sub ClickCellButton(ByVal grid As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal row As Integer, ByVal key As String)
-        Dim view As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view,
-            New Object() {New DataGridViewCellMouseEventArgs(view.Columns(key).Index, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub ShowsTheSchoolAndSavesItOnLeaving()
         TestDb.NewSession()
@@ -56,7 +48,7 @@ Public Class SetupTests
         Assert.False(ss.SkillFrame.Visible)
         Assert.Equal("Tap 1", ss.SkillsGrid.Rows(0).Cells("SkillName").Value)
 
-        ClickCellButton(ss.SkillsGrid, 0, "Edit")
+        ClickCell(ss.SkillsGrid, "Edit", 0)
         Assert.Equal("Tap 1", ss.SkillName.Text)
         ss.SkillName.Text = "Tap 2"
         ss.btnSkillSave.PerformClick()
@@ -83,7 +75,7 @@ Public Class SetupTests
         ss.CheckBox29.Checked = True
         ss.btnUserSave.PerformClick()
         Dim row As Integer = If(ss.UserGrid.Rows(0).Cells("UserName").Value = "JANE", 0, 1)
-        ClickCellButton(ss.UserGrid, row, "Edit")
+        ClickCell(ss.UserGrid, "Edit", row)
         Assert.True(ss.CheckBox14.Checked)
         Assert.False(ss.CheckBox1.Checked)
         ss.btnUserCancel.PerformClick()
@@ -124,11 +116,11 @@ Public Class SetupTests
         Assert.Equal(2, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
 
         Dim clID As Integer = New _classManager().addClass(New ClassRec With {.ClType = "Ballet", .ClLevel = "1", .ClRoom = "B", .ClDay = "Mon"})
-        Dim said As List(Of String) = Ui.Run(Sub() ClickCellButton(ss.ClRoomGrid, 1, "Delete"), DialogResult.Yes)
+        Dim said As List(Of String) = Ui.Run(Sub() ClickCell(ss.ClRoomGrid, "Delete", 1), DialogResult.Yes)
         Assert.Contains("cannot be deleted", said.Single())
         Assert.Equal(2, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM ClRoom"))
 
-        ClickCellButton(ss.ClRoomGrid, 1, "Edit")
+        ClickCell(ss.ClRoomGrid, "Edit", 1)
         ss.RoomName.Text = "C"
         ss.btnClRoomSave.PerformClick()
         Assert.Equal("C", __DataBaseCore.ExecScalarStr("SELECT ClRoom FROM Class WHERE ClID=?", clID))
