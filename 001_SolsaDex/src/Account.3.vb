@@ -188,8 +188,16 @@ Partial Public Class Account
             DB_Account.Account.Item(0).P1Work = ""
             P1Work.Text = ""
         End Try
-        DB_Account.Account.Item(0).P1EMail = ""
-        DB_Account.Account.Item(0).P2EMail = ""
+        Try
+            If DB_Account.Account.Item(0).P1EMail Is Nothing Then DB_Account.Account.Item(0).P1EMail = ""
+        Catch ex As Exception
+            DB_Account.Account.Item(0).P1EMail = ""
+        End Try
+        Try
+            If DB_Account.Account.Item(0).P2EMail Is Nothing Then DB_Account.Account.Item(0).P2EMail = ""
+        Catch ex As Exception
+            DB_Account.Account.Item(0).P2EMail = ""
+        End Try
         Try
             P2Name.Text = DB_Account.Account.Item(0).P2Name
         Catch ex As Exception
