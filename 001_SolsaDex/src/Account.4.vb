@@ -427,6 +427,7 @@ Partial Public Class Account
                 StuClassTotal.Text = 0
                 StuTuitionTotal.Text = 0
                 TotalClassMinutes = 0
+                StuTimeTotal.Text = "0:00"
             End If
 
             Dim mm As Integer
