@@ -418,8 +418,8 @@ Partial Public Class Account
                         End If
                         If MsgBox("Set new transaction amount to " & FormatNumber(CDec(AdjTransAmt), 2),
                                   MsgBoxStyle.YesNo, "Update Transaction Amount") = MsgBoxResult.Yes Then
-                            ExecQuery("UPDATE Trans SET Balance=" & CDec(AdjTransAmt) & ", " &
-                                      "Amount=" & CDec(AdjTransAmt) & " WHERE TID=" & e.Cell.Row.Cells("TID").Value)
+                            ExecQuery("UPDATE Trans SET Balance=" & CDec(AdjTransAmt).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " &
+                                      "Amount=" & CDec(AdjTransAmt).ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE TID=" & e.Cell.Row.Cells("TID").Value)
                             If chkDisplayDeleted.Checked Then
                                 Me.AcctTransTableAdapter.FillAll(DB_Account.AcctTrans, oGlobal.AcctID)
                             Else
