@@ -106,6 +106,10 @@ Partial Public Class Account
         End If
         ' A transaction row must be active. Its TID goes to oGlobal.PmtID, and the first character
         ' of its TType becomes PmtType.
+        If TransGrid.ActiveRow Is Nothing Then
+            MsgBox("Please select a transaction.", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         oGlobal.PmtID = TransGrid.ActiveRow.Cells("TID").Value
         PrintReceipt.AcctFName = FName.Text
         PrintReceipt.AcctEMail = EMail.Text
