@@ -108,6 +108,8 @@ Partial Public Class Account
                                      MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, _
                                      "Print Envelope")
         If iMsg = MsgBoxResult.Cancel Then
+            dlgPrint.Dispose()
+            rptDoc.Dispose()
             Exit Sub
         End If
         UseWaitCursor = True
@@ -240,7 +242,10 @@ Partial Public Class Account
     End Sub
 
     Private Sub DiscountAmount_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountAmount.LostFocus
-        If IsNumeric(DiscountAmount.Text) Then
+        If DiscountAmount.Text.EndsWith("%") AndAlso IsNumeric(DiscountAmount.Text.TrimEnd("%"c)) Then
+            ' Text already shown as a percent is read back as its fraction.
+            DiscAmt = CSng(DiscountAmount.Text.TrimEnd("%"c)) / 100.0!
+        ElseIf IsNumeric(DiscountAmount.Text) Then
             ' This relies on implicit conversion from the text to Single.
             DiscAmt = DiscountAmount.Text
         Else
