@@ -1076,7 +1076,6 @@ Partial Class AddClasses
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ClassGrid)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ClRosterBindingSource, "Recital", True))
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4)
