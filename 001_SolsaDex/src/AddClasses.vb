@@ -399,8 +399,9 @@ Public Class AddClasses
                 DataConnect2.addStaffClass(oGlobal.SchID, ClassID, DTch, "A")
             End If
 
-            ' OClassID is the class chosen with the last Copy click. It is not reset by Clear.
-            If ChkCopyEnroll.Checked = True Then
+            ' OClassID is the class chosen with the last Copy click. Clear and Edit reset ClassCopy, so
+            ' enrollments are copied only into the copy of that class.
+            If ChkCopyEnroll.Checked = True AndAlso ClassCopy Then
                 Dim DataConnectA As New _accountManager
                 Dim DataConnectS As New _studentManager
                 Dim StuID As Integer, AcctID As Integer
@@ -421,10 +422,9 @@ Public Class AddClasses
                     ' no conflict.
                     If cResults <> "F" Then     'Is there a conflict?
                         If MsgBox(aClass.ClType & " level: " & aClass.ClLevel & " on " & aClass.ClDay & " at " & aClass.ClStart & vbCr & "conflicts with:" & vbCr & cResults & vbCr & "Do you want to enroll anyway?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Enroll Conflict") = MsgBoxResult.No Then
-                            ' A No answer leaves the whole handler here. Students already copied
-                            ' stay enrolled, the rest are skipped, and the grid is neither
-                            ' reloaded nor cleared.
-                            Exit Sub
+                            ' A No answer skips only this student. The remaining students are
+                            ' still copied, and the grid is reloaded and the form cleared.
+                            Continue For
                         End If
                     End If
 
@@ -438,7 +438,7 @@ Public Class AddClasses
                     DT = DataConnect.CalcTuition(oGlobal.SchID, AcctID, StuID, ClassID, msTS, aDisc, aDtype, aDamt)
                     With NClass
                         .Tuition = DT
-                        .SchID = 1
+                        .SchID = oGlobal.SchID
                         .ClID = ClassID
                         .StuID = StuID
                         .AcctID = AcctID
