@@ -233,7 +233,7 @@ Public Class AddStudents
         ' overwrites only the names, gender, discount, StuID and ScanKey, so all new students
         ' share the account's address, phone, status and tuition selection.
         With Account.DB_Account.Account(0)
-            StuRec.SchID = 1
+            StuRec.SchID = oGlobal.SchID
             StuRec.AcctID = oGlobal.AcctID
             StuRec.Address = .Address
             StuRec.City = .City
