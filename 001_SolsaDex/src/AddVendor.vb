@@ -63,7 +63,7 @@ Public Class AddVendor
                 Exit Sub
             End If
         End If
-        Vrec.SchID = 1
+        Vrec.SchID = oGlobal.SchID
         Vrec.VID = 0
         Vrec.CostumeVendor = Me.CostumeVendor.Checked
         Vrec.CustNo = Me.CustNo.Text
@@ -95,7 +95,9 @@ Public Class AddVendor
     End Sub
 
     Private Sub SalesTax_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalesTax.LostFocus
-        If IsNumeric(SalesTax.Text) Then
+        If SalesTax.Text = FormatPercent(STaxAmt, 3) Then
+            ' Text still shows the current rate as formatted, so the rate is kept.
+        ElseIf IsNumeric(SalesTax.Text) Then
             STaxAmt = SalesTax.Text
             ' Entries of 1 or more are read as percentages and divided by 100. For example, 7.25
             ' becomes 0.0725 and shows as 7.250%. Smaller entries are kept as fractions, so 1
