@@ -309,6 +309,7 @@ Public Class _staffManager
                 Loop
             End If
         End While
+        myReader.Close()
 
         Return newID
     End Function
@@ -328,6 +329,7 @@ Public Class _staffManager
                 Loop
             End If
         End While
+        myReader.Close()
         Return newID
     End Function
 
