@@ -890,7 +890,7 @@ Partial Class CCClose
         EXP_DATE.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         Appearance46.TextHAlignAsString = "Center"
         EXP_DATE.Header.Appearance = Appearance46
-        EXP_DATE.Header.Caption = "Type"
+        EXP_DATE.Header.Caption = "Exp Date"
         EXP_DATE.Header.VisiblePosition = 4
         EXP_DATE.Width = 64
         AMOUNT1.CellActivation = Infragistics.Win.UltraWinGrid.Activation.Disabled
