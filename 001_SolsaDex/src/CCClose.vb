@@ -170,7 +170,7 @@ Public Class CCClose
 
     Private Sub ETransDate_TextChanged(sender As Object, e As EventArgs) Handles ETransDate.TextChanged
 
-        If IsDate(STransDate.Text) Then
+        If IsDate(ETransDate.Text) Then
             btnLoad.Visible = True
         Else
             btnLoad.Visible = False
@@ -186,12 +186,16 @@ Public Class CCClose
         UseWaitCursor = True
         Refresh()
 
-        loadEVOGrid()
+        Try
+            loadEVOGrid()
+        Catch ex As Exception
+            MessageBox.Show("Error retrieving Captured Transactions" & vbCr & ex.Message)
+        Finally
+            UseWaitCursor = False
 
-        UseWaitCursor = False
 
-
-        btnLoad.Enabled = True
+            btnLoad.Enabled = True
+        End Try
 
     End Sub
 
