@@ -67,7 +67,7 @@ Public Class CheckUpdate
                         Dim oTimeZoneInfoInternet As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById(If(Environment.OSVersion.Platform = PlatformID.Unix, "America/New_York", "Eastern Standard Time"))
                         Dim oTimeZoneInfoHere As TimeZoneInfo = TimeZoneInfo.Local
                         Dim nMinutes As Double = oTimeZoneInfoInternet.GetUtcOffset(Now).TotalMinutes - oTimeZoneInfoHere.GetUtcOffset(Now).TotalMinutes
-                        Dim FileCreateTime As Date = DateAdd(DateInterval.Minute, nMinutes, ftp3.GetCreateTimeByName(remoteFileName))
+                        Dim FileCreateTime As Date = DateAdd(DateInterval.Minute, -nMinutes, ftp3.GetCreateTimeByName(remoteFileName))
                         Dim FileWriteTime As Date = My.Computer.FileSystem.GetFileInfo(Application.ExecutablePath).LastWriteTime
                         'Is the program less than 2 hours old
                         If DateDiff(DateInterval.Hour, FileWriteTime, FileCreateTime) < HoursCheck Then
@@ -86,6 +86,7 @@ Public Class CheckUpdate
                     Application.DoEvents()
 
                 End If
+                ftp3.Disconnect()
 
 
             Else
@@ -226,6 +227,7 @@ Public Class CheckUpdate
                             "<br/>F:&nbsp;&nbsp;&nbsp; 10:00 am to 2:00 pm ET"
                     End With
                     UltraMessageBoxManager1.ShowMessageBox(MessageBoxInfo1)
+                    ftp3.Disconnect()
                     ProgressBar1.Visible = False
                 End If
 
