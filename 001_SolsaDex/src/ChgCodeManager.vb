@@ -2,27 +2,33 @@ Public Class ChgCodeManager
 
     Public Function getChgCodeFromGLNo(ByVal SchID As Integer, ByVal GLNo As String, ByRef ChgCode As ChgCode) As Boolean
         Dim dr As System.Data.OleDb.OleDbDataReader = __DataBaseCore.ExecQueryReturnDR("Select * from ChgCode where SchID=" & SchID & " and GLNo='" & GLNo.Replace("'", "''") & "'")
-        If dr.Read() Then
-            ChgCode.SetFromDataReader(dr)
-            getChgCodeFromGLNo = True
-        Else
-            'no chg codes
-            getChgCodeFromGLNo = False
-        End If
-        dr.Close()
+        Try
+            If dr.Read() Then
+                ChgCode.SetFromDataReader(dr)
+                getChgCodeFromGLNo = True
+            Else
+                'no chg codes
+                getChgCodeFromGLNo = False
+            End If
+        Finally
+            dr.Close()
+        End Try
 
     End Function
 
     Public Function getChgCodeFromId(ByRef ChgID As Integer, ByRef ChgCode As ChgCode) As Boolean
         Dim dr As System.Data.OleDb.OleDbDataReader = __DataBaseCore.ExecQueryReturnDR("Select * from ChgCode where ChgID=" & ChgID)
-        If dr.Read() Then
-            ChgCode.SetFromDataReader(dr)
-            getChgCodeFromId = True
-        Else
-            'no chg codes
-            getChgCodeFromId = False
-        End If
-        dr.Close()
+        Try
+            If dr.Read() Then
+                ChgCode.SetFromDataReader(dr)
+                getChgCodeFromId = True
+            Else
+                'no chg codes
+                getChgCodeFromId = False
+            End If
+        Finally
+            dr.Close()
+        End Try
 
     End Function
 
