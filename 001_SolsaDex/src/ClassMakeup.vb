@@ -102,11 +102,11 @@ Public Class ClassMakeup
         Dim StudentRows As RowEnumerator = StudentGrid.Rows.GetEnumerator
         While StudentRows.MoveNext
             Dim Row As UltraGridRow = StudentRows.Current
-            ' The first row whose upper-cased name sorts at or after the typed text gets selected,
+            ' The first visible row whose upper-cased name sorts at or after the typed text gets selected,
             ' so the jump relies on the grid being in name order. For example, typing "SM" lands
             ' on "SMITH" or on the next name after it. If no name qualifies, the selection is left
             ' alone.
-            If Row.Cells("StuName").Value.ToString().ToUpper() >= StuKeys.Text Then
+            If Not Row.Hidden AndAlso Row.Cells("StuName").Value.ToString().ToUpper() >= StuKeys.Text Then
                 StudentGrid.Selected.Rows.Clear()
                 StudentGrid.ActiveRowScrollRegion.ScrollRowIntoView(Row)
                 StudentGrid.ActiveRow = Row
