@@ -85,10 +85,9 @@ Public Class ClassRec
         m_ClAst3 = dr("ClAst3")
         m_ClAst4 = dr("ClAst4")
         m_Notes = dr("Notes")
-        ' A null first song is stored as "S1", not as an empty string like the other seven
-        ' nullable slots. A test for an empty ClSong1 therefore does not catch a null first song.
+        ' A null song is stored as an empty string, like the song-length slots below.
         If IsDBNull(dr("ClSong1")) Then
-            m_ClSong1 = "S1"
+            m_ClSong1 = ""
         Else
             m_ClSong1 = dr("ClSong1")
         End If
