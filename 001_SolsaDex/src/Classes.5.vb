@@ -155,8 +155,8 @@ Partial Public Class Classes
                 ' Example: 9:05 AM gives "9:05AM", which is padded to " 9:05am" so the stored
                 ' value is always 7 characters wide. Dots are removed so "a.m."-style designators
                 ' become "am".
-                .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
-                .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+                .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
+                .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
                 ' Minutes between the two picker values. For example, 9:05 to 10:00 gives 55.
                 .ClLength = DateDiff(DateInterval.Minute, ClStart.Value, ClStop.Value)
                 .ClInstructor = ClTch.Text
@@ -252,8 +252,8 @@ Partial Public Class Classes
             .ClLevel = .ClLevel
             .ClDay = ClDay.Text
             .ClTime = ClStart.Value.ToString("HHmm")
-            .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
-            .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+            .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
+            .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
             .ClLength = DateDiff(DateInterval.Minute, ClStart.Value, ClStop.Value)
             ' ClCur, ClMax and ClTuition must hold numeric text. CInt and CDec raise
             ' InvalidCastException on blank or non-numeric input, and this happens after the
