@@ -332,7 +332,7 @@ Partial Public Class Classes
 				Dim t_DiscAmount As Single = oGlobal.School.DiscAmount
 				Dim t_row As New ClRoster
 				t_row.Tuition = ClassManager.CalcTuition(oGlobal.SchID, AcctID, StuID, oGlobal.ClID, t_TuitionTime, t_Discount, t_DiscType, t_DiscAmount)
-				t_row.SchID = 1
+				t_row.SchID = oGlobal.SchID
 				t_row.ClID = oGlobal.ClID
 				t_row.StuID = StuID
 				t_row.AcctID = AcctID
