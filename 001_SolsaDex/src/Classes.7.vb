@@ -238,7 +238,7 @@ Partial Public Class Classes
             oClRoster = New ClRoster
             With oClRoster
                 .Tuition = l_Tuition
-                .SchID = 1
+                .SchID = oGlobal.SchID
                 .ClID = oGlobal.ClID
                 .StuID = StuID
                 .AcctID = AcctID
@@ -271,6 +271,7 @@ Partial Public Class Classes
                     oCostume.addCostumeToClass(oGlobal.ClID, EmptyCostID, StuID)
                 Loop
             End If
+            ds.Close()
 
         End If
     End Sub
