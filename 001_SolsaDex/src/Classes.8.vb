@@ -232,8 +232,10 @@ Partial Public Class Classes
 
         Me.ClAttend1TableAdapter.Fill(Me.DB_Class.ClAttend1, ClID)
         ' Selects the last row of the refreshed date list.
-        AttendGrid.ActiveRow = AttendGrid.Rows(AttendGrid.Rows.Count - 1)
-        AttendGrid.ActiveRowScrollRegion.ScrollRowIntoView(AttendGrid.ActiveRow)
+        If AttendGrid.Rows.Count > 0 Then
+            AttendGrid.ActiveRow = AttendGrid.Rows(AttendGrid.Rows.Count - 1)
+            AttendGrid.ActiveRowScrollRegion.ScrollRowIntoView(AttendGrid.ActiveRow)
+        End If
     End Sub
 
     Private Sub btnAttendMakeup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAttendMakeup.Click
@@ -253,8 +255,10 @@ Partial Public Class Classes
         ClassMakeup.Dispose()
 
         Me.ClAttend1TableAdapter.Fill(Me.DB_Class.ClAttend1, ClID)
-        AttendGrid.ActiveRow = AttendGrid.Rows(SelRowIdx)
-        AttendGrid.ActiveRowScrollRegion.ScrollRowIntoView(AttendGrid.ActiveRow)
+        If AttendGrid.Rows.Count > 0 Then
+            AttendGrid.ActiveRow = AttendGrid.Rows(SelRowIdx)
+            AttendGrid.ActiveRowScrollRegion.ScrollRowIntoView(AttendGrid.ActiveRow)
+        End If
     End Sub
 
     Private Sub btnSetAttendDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetAttendDate.Click
