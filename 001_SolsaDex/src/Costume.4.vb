@@ -10,6 +10,7 @@ Partial Public Class Costume
         If e.Cell.CanEnterEditMode Then
             If Not IsNumeric(e.NewValue) Then
                 e.Cell.Value = e.Cell.OriginalValue
+                e.Cancel = True
             End If
         End If
     End Sub
@@ -187,7 +188,7 @@ Partial Public Class Costume
                     ClassesTableAdapter.FillBy4(DB_MainMenu.Classes)
 
             End Select
-
+            ClSortOpt0.CheckedIndex = ClSortOpt2.CheckedIndex
         End If
     End Sub
 
