@@ -8,6 +8,10 @@ Imports CrystalDecisions.Shared
 Partial Public Class Costume
     Inherits System.Windows.Forms.Form
 
+    ' Set while a costume charge posting run is in progress, so the post buttons do not start a
+    ' second run while the first one is still walking the students.
+    Private postingCostumeCharges As Boolean = False
+
     Private Sub btnUpdateSizes0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateSizes0.Click
         Dim cManager As New _costumeManager
 
@@ -130,6 +134,9 @@ Partial Public Class Costume
 
     Private Sub PostCostumeGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles PostCostumeGrid.ClickCellButton
         If e.Cell.Column.Key = "PostCostume" Then
+            If postingCostumeCharges Then Exit Sub
+            postingCostumeCharges = True
+            Try
             Dim aManager As New _accountManager
             Dim chgCodeManager As New ChgCodeManager
             Dim costumeManager As New _costumeManager
@@ -214,6 +221,9 @@ Partial Public Class Costume
             ' Both tables are refilled so the grids show the new posted state.
             Me.POReportTableAdapter.Fill(Me.DB_Costume.POReport)
             Me.CostumeTableAdapter.Fill(Me.DB_Costume.Costume)
+            Finally
+                postingCostumeCharges = False
+            End Try
 
         End If
     End Sub
@@ -237,6 +247,9 @@ Partial Public Class Costume
 
     Private Sub PostVendorGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles PostVendorGrid.ClickCellButton
         If e.Cell.Column.Key = "PostVendor" Then
+            If postingCostumeCharges Then Exit Sub
+            postingCostumeCharges = True
+            Try
             Dim aManager As New _accountManager
             Dim chgCodeManager As New ChgCodeManager
             Dim costumeManager As New _costumeManager
@@ -299,6 +312,9 @@ Partial Public Class Costume
             End If
             Me.POReportTableAdapter.Fill(Me.DB_Costume.POReport)
             Me.CostumeTableAdapter.Fill(Me.DB_Costume.Costume)
+            Finally
+                postingCostumeCharges = False
+            End Try
 
         End If
     End Sub
@@ -310,6 +326,9 @@ Partial Public Class Costume
 
     Private Sub PostClassGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles PostClassGrid.ClickCellButton
         If e.Cell.Column.Key = "PostClass" Then
+            If postingCostumeCharges Then Exit Sub
+            postingCostumeCharges = True
+            Try
             Dim aManager As New _accountManager
             Dim chgCodeManager As New ChgCodeManager
             Dim costumeManager As New _costumeManager
@@ -371,6 +390,9 @@ Partial Public Class Costume
             End If
             Me.POReportTableAdapter.Fill(Me.DB_Costume.POReport)
             Me.CostumeTableAdapter.Fill(Me.DB_Costume.Costume)
+            Finally
+                postingCostumeCharges = False
+            End Try
         End If
     End Sub
 
