@@ -3,7 +3,8 @@ Option Explicit On
 ''' <summary>
 ''' Data access for the shop's point-of-sale tables. Every statement is built by joining values into
 ''' SQL text. Text fields have each single quote doubled so the literal stays closed, e.g. O'Neil
-''' becomes 'O''Neil'. Numbers and Booleans go in unquoted, through their default string form.
+''' becomes 'O''Neil'. Numbers and Booleans go in unquoted; amounts are written in the invariant
+''' form, with a point as decimal separator whatever the machine's culture.
 ''' </summary>
 Public Class _posManager
     ''' <summary>
@@ -16,9 +17,9 @@ Public Class _posManager
             ' Boolean properties such as Rec40Col and DiscType are joined as the words True or
             ' False. RecHeader and RecFooter must not be Nothing, or Replace throws
             ' NullReferenceException before any SQL runs.
-            __DataBaseCore.ExecQuery("UPDATE PConfig SET Rec40Col=" & PConfig.Rec40Col & ", RecHeader='" & PConfig.RecHeader.Replace("'", "''") & "', RecFooter='" & PConfig.RecFooter.Replace("'", "''") & "', PayType=" & PConfig.PayType & ", ApplyChange=" & PConfig.ApplyChange & ", DiscType=" & PConfig.DiscType & ", DiscAmt=" & PConfig.DiscAmt & " WHERE SchID=" & PConfig.SchID)
+            __DataBaseCore.ExecQuery("UPDATE PConfig SET Rec40Col=" & PConfig.Rec40Col & ", RecHeader='" & PConfig.RecHeader.Replace("'", "''") & "', RecFooter='" & PConfig.RecFooter.Replace("'", "''") & "', PayType=" & PConfig.PayType & ", ApplyChange=" & PConfig.ApplyChange & ", DiscType=" & PConfig.DiscType & ", DiscAmt=" & PConfig.DiscAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE SchID=" & PConfig.SchID)
         Else
-            __DataBaseCore.ExecQuery("INSERT INTO PConfig (SchID, Rec40Col, RecHeader, RecFooter, PayType, ApplyChange, DiscType, DiscAmt) " & " VALUES( " & PConfig.SchID & ", " & PConfig.Rec40Col & ", '" & PConfig.RecHeader.Replace("'", "''") & "', '" & PConfig.RecFooter.Replace("'", "''") & "', " & PConfig.PayType & ", " & PConfig.ApplyChange & ", " & PConfig.DiscType & ", " & PConfig.DiscAmt & " )")
+            __DataBaseCore.ExecQuery("INSERT INTO PConfig (SchID, Rec40Col, RecHeader, RecFooter, PayType, ApplyChange, DiscType, DiscAmt) " & " VALUES( " & PConfig.SchID & ", " & PConfig.Rec40Col & ", '" & PConfig.RecHeader.Replace("'", "''") & "', '" & PConfig.RecFooter.Replace("'", "''") & "', " & PConfig.PayType & ", " & PConfig.ApplyChange & ", " & PConfig.DiscType & ", " & PConfig.DiscAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & " )")
         End If
     End Sub
 
@@ -44,7 +45,7 @@ Public Class _posManager
         ' stores PInvHdr.SchID.
         PInvHdr.InvoiceID = getInvoiceNo(SchID)
         ' InvDate and Status are quoted. Every other value is numeric and goes in bare.
-        __DataBaseCore.ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvDate, ChgID, PmtID, PmtTotal, InvTotal, ST1, ST2, Discount, Change, Status) " & " VALUES( " & PInvHdr.SchID & ", " & PInvHdr.InvoiceID & ", " & PInvHdr.AcctID & ", '" & PInvHdr.InvDate & "', " & PInvHdr.ChgID & ", " & PInvHdr.PmtID & ", " & PInvHdr.PmtTotal & ", " & PInvHdr.InvTotal & ", " & PInvHdr.ST1 & ", " & PInvHdr.ST2 & ", " & PInvHdr.Discount & ", " & PInvHdr.Change & ", '" & PInvHdr.Status & "' )")
+        __DataBaseCore.ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvDate, ChgID, PmtID, PmtTotal, InvTotal, ST1, ST2, Discount, Change, Status) " & " VALUES( " & PInvHdr.SchID & ", " & PInvHdr.InvoiceID & ", " & PInvHdr.AcctID & ", '" & PInvHdr.InvDate & "', " & PInvHdr.ChgID & ", " & PInvHdr.PmtID & ", " & PInvHdr.PmtTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & PInvHdr.InvTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & PInvHdr.ST1.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & PInvHdr.ST2.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & PInvHdr.Discount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & PInvHdr.Change.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & PInvHdr.Status & "' )")
         Return PInvHdr.InvoiceID
     End Function
 
@@ -56,7 +57,7 @@ Public Class _posManager
     Public Function addPInvLine(ByVal SchID As Integer, ByRef oPInvLine As PInvLine) As Integer
         ' InvLineNo is a String property over an Integer field. It therefore always holds digits
         ' and is written unquoted, as a number.
-        __DataBaseCore.ExecQuery("INSERT INTO PInvLines (SchID, InvoiceID, AcctID, InvLineNo, InvID, ProdCode, Description, Qty, Price, Amount, Cost, Tax, Department, ST1, ST2, Status) " & " VALUES( " & oPInvLine.SchID & ", " & oPInvLine.InvoiceID & ", " & oPInvLine.AcctID & ", " & oPInvLine.InvLineNo & ", " & oPInvLine.InvID & ", '" & oPInvLine.ProdCode.Replace("'", "''") & "', '" & oPInvLine.Description.Replace("'", "''") & "', " & oPInvLine.Qty & ", " & oPInvLine.Price & ", " & oPInvLine.Amount & ", " & oPInvLine.Cost & ", " & oPInvLine.Tax & ", '" & oPInvLine.Department.Replace("'", "''") & "', " & oPInvLine.ST1 & ", " & oPInvLine.ST2 & ", '" & oPInvLine.Status & "' )")
+        __DataBaseCore.ExecQuery("INSERT INTO PInvLines (SchID, InvoiceID, AcctID, InvLineNo, InvID, ProdCode, Description, Qty, Price, Amount, Cost, Tax, Department, ST1, ST2, Status) " & " VALUES( " & oPInvLine.SchID & ", " & oPInvLine.InvoiceID & ", " & oPInvLine.AcctID & ", " & oPInvLine.InvLineNo & ", " & oPInvLine.InvID & ", '" & oPInvLine.ProdCode.Replace("'", "''") & "', '" & oPInvLine.Description.Replace("'", "''") & "', " & oPInvLine.Qty & ", " & oPInvLine.Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & oPInvLine.Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & oPInvLine.Cost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & oPInvLine.Tax & ", '" & oPInvLine.Department.Replace("'", "''") & "', " & oPInvLine.ST1.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & oPInvLine.ST2.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & oPInvLine.Status & "' )")
         Return oPInvLine.InvoiceID
     End Function
 
@@ -85,7 +86,7 @@ Public Class _posManager
     ''' Overwrites the paid total and the change given, rather than adding to them.
     ''' </summary>
     Public Sub updatePInvPmtAmt(ByVal InvoiceID As Integer, ByVal PaymentAmt As Decimal, ByVal ChangeAmt As Decimal)
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET PmtTotal=" & PaymentAmt & ", Change=" & ChangeAmt & " WHERE InvoiceID=" & InvoiceID)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET PmtTotal=" & PaymentAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Change=" & ChangeAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE InvoiceID=" & InvoiceID)
     End Sub
 
     ''' <summary>
