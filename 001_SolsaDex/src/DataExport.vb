@@ -110,9 +110,9 @@ Public Class DataExport
                                     If Me.TabControl1.SelectedIndex = 0 Then
                                         ' The # marks delimit date literals in the Access SQL
                                         ' dialect.
-                                        strQueryStr = "SELECT * FROM Account WHERE Status=0 and DateReg>=#" & FDate.Value & "# and DateReg<=#" & TDate.Value & "# ORDER BY LName,FName,AcctID"
+                                        strQueryStr = "SELECT * FROM Account WHERE Status=0 and DateReg>=#" & CDate(FDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and DateReg<=#" & CDate(TDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY LName,FName,AcctID"
                                     Else
-                                        strQueryStr = "SELECT * FROM Student WHERE Status=0 and DateReg>=#" & FDate.Value & "# and DateReg<=#" & TDate.Value & "# ORDER BY LName,FName,StuID"
+                                        strQueryStr = "SELECT * FROM Student WHERE Status=0 and DateReg>=#" & CDate(FDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and DateReg<=#" & CDate(TDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY LName,FName,StuID"
                                     End If
                                 End If
                             Else
@@ -122,9 +122,9 @@ Public Class DataExport
                                         Exit Sub
                                     Else
                                         If Me.TabControl1.SelectedIndex = 0 Then
-                                            strQueryStr = "SELECT * FROM Account WHERE Status=1 and InactiveDate>=#" & FDate.Value & "# and InactiveDate<=#" & TDate.Value & "# ORDER BY LName,FName,AcctID"
+                                            strQueryStr = "SELECT * FROM Account WHERE Status=1 and InactiveDate>=#" & CDate(FDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and InactiveDate<=#" & CDate(TDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY LName,FName,AcctID"
                                         Else
-                                            strQueryStr = "SELECT * FROM Student WHERE Status=1 and InactiveDate>=#" & FDate.Value & "# and InactiveDate<=#" & TDate.Value & "# ORDER BY LName,FName,StuID"
+                                            strQueryStr = "SELECT * FROM Student WHERE Status=1 and InactiveDate>=#" & CDate(FDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and InactiveDate<=#" & CDate(TDate.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY LName,FName,StuID"
                                         End If
                                     End If
                                 Else
@@ -133,6 +133,10 @@ Public Class DataExport
                                         Dim ClassID As Integer = 0
                                         ' The class comes from the grid's active row, which is the
                                         ' row the user clicked or reached by typing.
+                                        If ClassGrid.ActiveRow Is Nothing Then
+                                            MsgBox("Please select a class.", MsgBoxStyle.Information, "Export Data")
+                                            Exit Sub
+                                        End If
                                         ClassID = ClassGrid.ActiveRow.Cells("ClID").Value
                                         If Me.TabControl1.SelectedIndex = 0 Then
                                             strQueryStr = "SELECT * FROM ClRoster INNER JOIN Account ON ClRoster.AcctID=Account.AcctID WHERE ClRoster.ClID=" & ClassID & " AND Status=0 ORDER BY LName,FName,Account.AcctID"
@@ -147,13 +151,17 @@ Public Class DataExport
                                                     Exit For
                                                 End If
                                             Next
+                                            If iFound < 0 Then
+                                                MsgBox("Please select a mail code.", MsgBoxStyle.Information, "Export Data")
+                                                Exit Sub
+                                            End If
                                             If Me.TabControl1.SelectedIndex = 0 Then
                                                 ' Single quotes are doubled so the mail code stays
                                                 ' one SQL string literal. Prefixing "" turns a
                                                 ' Nothing or DBNull cell into an empty string.
-                                                strQueryStr = "SELECT * FROM AcctMail INNER JOIN Account ON AcctMail.AcctID=Account.AcctID WHERE AcctMail.MCode='" & Replace("" & GroupGrid.ActiveRow.Cells("MailCode").Value, "'", "''") & "' and Account.Status=0"
+                                                strQueryStr = "SELECT * FROM AcctMail INNER JOIN Account ON AcctMail.AcctID=Account.AcctID WHERE AcctMail.MCode='" & Replace("" & GroupGrid.Rows(iFound).Cells("MailCode").Value, "'", "''") & "' and Account.Status=0"
                                             Else
-                                                strQueryStr = "SELECT * FROM StuMail INNER JOIN Student ON StuMail.StuID=Student.StuID WHERE StuMail.MCode='" & Replace("" & GroupGrid.ActiveRow.Cells("MailCode").Value, "'", "''") & "' and Student.Status=0"
+                                                strQueryStr = "SELECT * FROM StuMail INNER JOIN Student ON StuMail.StuID=Student.StuID WHERE StuMail.MCode='" & Replace("" & GroupGrid.Rows(iFound).Cells("MailCode").Value, "'", "''") & "' and Student.Status=0"
                                             End If
                                         Else
                                             ' No option is checked, so nothing is written and no
@@ -212,6 +220,7 @@ Public Class DataExport
             outputFile.WriteLine(AcctData(Results))
             RecordCount += 1
         Loop
+        Results.Close()
         ' Closing flushes the buffered lines to disk.
         outputFile.Close()
     End Sub
@@ -317,7 +326,7 @@ Public Class DataExport
             End Try
 
             ' Fields are wrapped in double quotes so commas inside values stay in one column.
-            tmp = tmp & ControlChars.Quote & sign & ControlChars.Quote & ","
+            tmp = tmp & ControlChars.Quote & Replace(sign, ControlChars.Quote, ControlChars.Quote & ControlChars.Quote) & ControlChars.Quote & ","
         Next
         Return tmp
     End Function
@@ -336,6 +345,7 @@ Public Class DataExport
             outputFile.WriteLine(StuData(Results))
             RecordCount += 1
         Loop
+        Results.Close()
         outputFile.Close()
     End Sub
 
@@ -408,7 +418,7 @@ Public Class DataExport
                 ' A DBNull value or a missing column becomes an empty field.
                 sign = ""
             End Try
-            tmp = tmp & ControlChars.Quote & sign & ControlChars.Quote & ","
+            tmp = tmp & ControlChars.Quote & Replace(sign, ControlChars.Quote, ControlChars.Quote & ControlChars.Quote) & ControlChars.Quote & ","
         Next
         Return tmp
     End Function
@@ -454,21 +464,21 @@ Public Class DataExport
     Private Sub optInactive_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optInactive.CheckedChanged
         GroupGrid.Visible = False
         ClassGrid.Visible = False
-        ClassKeys.Visible = True
+        ClassKeys.Visible = False
         grpDates.Visible = False
     End Sub
 
     Private Sub optInactiveDate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optInactiveDate.CheckedChanged
         GroupGrid.Visible = False
         ClassGrid.Visible = False
-        ClassKeys.Visible = True
+        ClassKeys.Visible = False
         grpDates.Visible = True
     End Sub
 
     Private Sub optProspect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optProspect.CheckedChanged
         GroupGrid.Visible = False
         ClassGrid.Visible = False
-        ClassKeys.Visible = True
+        ClassKeys.Visible = False
         grpDates.Visible = False
     End Sub
 
