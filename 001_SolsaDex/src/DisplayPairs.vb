@@ -111,7 +111,7 @@ Public Class DisplayPairs
                 End If
             End If
             If isPassKey Then
-                If Strings.Left(TType.Text, 1) = "C" Then
+                If Strings.Left(TType.Text, 1) = "C" Or Strings.Left(TType.Text, 1) = "R" Then
                     If MsgBox("Deleting Pair with ChgID=" & TTID.Text & " and PmtID=" & e.Cell.Row.Cells("TID").Text, vbYesNo, "Delete TransPair") = vbYes Then
                         ExecQuery("DELETE FROM TransPair WHERE ChgID=" & CInt(TTID.Text) & " AND PmtID=" & CInt(e.Cell.Row.Cells("TID").Text))
                         Call Me.LoadGrid()
@@ -167,7 +167,7 @@ Public Class DisplayPairs
             If isPassKey Then
                 ' The suggested balance is the amount less the applied total, so 100 - 70 offers
                 ' 30.00.
-                Dim amt As Decimal = CDec(TAmt.Text) - CDec(Total.Text)
+                Dim amt As Decimal = Math.Abs(CDec(TAmt.Text)) - CDec(Total.Text)
                 Dim newamt As String = InputBox("New Balance Amount", "Input New Balance", FormatNumber(amt, 2), , Me.Bottom)
                 If IsNumeric(newamt) Then
                     If Strings.Left(TType.Text, 1) = "C" Then
