@@ -86,13 +86,14 @@ Partial Public Class EMailScrn
         ' The school address goes in first, so index 0 is the school's sender.
         Me.FromAddr.Items.Add(oGlobal.School.SEMail)
         Do While rUser.Read
-            If rUser("Email") <> "" Then
+            If Not IsDBNull(rUser("Email")) AndAlso rUser("Email") <> "" Then
                 Me.FromAddr.Items.Add(rUser("EMail"))
             End If
         Loop
+        rUser.Close()
         Try
             ' FindString matches the start of an item and ignores case.
-            Me.FromAddr.SelectedIndex = Me.FromAddr.FindString(oGlobal.UserEMail)
+            Me.FromAddr.SelectedIndex = Math.Max(Me.FromAddr.FindString(oGlobal.UserEMail), 0)
         Catch ex As Exception
             Me.FromAddr.SelectedIndex = 0
         End Try
