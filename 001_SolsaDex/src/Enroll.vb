@@ -123,8 +123,8 @@ Public Class Enroll
             ClWaitListTableAdapter.Fill(DB_Enroll.ClWaitList, oGlobal.StuID)
             WaitListGrid.Visible = True
             WaitListGrid.Text = WaitListGrid.Text & StudentFName & " " & StudentLName
-            ' Enroll is an unbound button column, so this text lasts only until the grid is loaded
-            ' again.
+            ' Enroll is an unbound button column, so InitializeRow sets this text again whenever
+            ' the grid is loaded again.
             For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In ClassGrid.Rows
                 row.Cells("Enroll").Value = "WaitList"
             Next
@@ -165,7 +165,7 @@ Public Class Enroll
     End Sub
 
     Private Sub btnEnroll_Click(sender As System.Object, e As System.EventArgs) Handles btnEnroll.Click
-        EnrollStudent(ClassGrid.ActiveRow.Cells("ClID").Value)
+        If ClassGrid.ActiveRow IsNot Nothing Then EnrollStudent(ClassGrid.ActiveRow.Cells("ClID").Value)
     End Sub
 
     Private Sub EnrollStudent(ClID As Integer)
@@ -244,7 +244,7 @@ Public Class Enroll
             ClRost = New ClRoster
             ClRost.Tuition = ClassMgr.CalcTuition(oGlobal.SchID, oGlobal.AcctID, oGlobal.StuID,
                                                   ClID, EnrollTuitionSel, EnrollDiscFlag, EnrollDiscPct, EnrollDiscAmt)
-            ClRost.SchID = 1
+            ClRost.SchID = oGlobal.SchID
             ClRost.ClID = ClID
             ClRost.StuID = oGlobal.StuID
             ClRost.AcctID = oGlobal.AcctID
@@ -284,6 +284,7 @@ Public Class Enroll
                     CostumeMgr.addCostumeToClass(ClID, rs("CostID"), oGlobal.StuID)
                 End While
             End If
+            rs.Close()
 
         ElseIf ClassGrid.ActiveRow.Cells("Enroll").Text = "WaitList" Then
             ClassMgr.getClassFromID(ClID, ClsRec)
@@ -338,6 +339,7 @@ Public Class Enroll
             End If
             ' The unbound Age column shows the range as lower and upper age, for example "3 - 5".
             e.Row.Cells("Age").Value = e.Row.Cells("ClLAge").Value & " - " & e.Row.Cells("ClUAge").Value
+            If Not EnrollFlag Then e.Row.Cells("Enroll").Value = "WaitList"
         End If
     End Sub
 
@@ -348,7 +350,7 @@ Public Class Enroll
             KeyCnt = 0
         End If
         If e.KeyCode = Keys.Enter Then
-            EnrollStudent(ClassGrid.ActiveRow.Cells("ClID").Value)
+            If ClassGrid.ActiveRow IsNot Nothing Then EnrollStudent(ClassGrid.ActiveRow.Cells("ClID").Value)
         End If
     End Sub
 
@@ -526,11 +528,15 @@ Public Class Enroll
     End Sub
 
     Private Sub DiscountTextBox_LostFocus(sender As Object, e As System.EventArgs) Handles DiscountTextBox.LostFocus
-        ' Text that is not numeric counts as no discount.
-        If Not IsNumeric(DiscountTextBox.Text) Then
+        ' Text that is not numeric counts as no discount. A trailing percent sign, as shown by
+        ' FormatPercent, is removed and the number scaled to a fraction.
+        Dim PctText As Boolean = DiscountTextBox.Text.Trim.EndsWith("%")
+        Dim DiscText As String = DiscountTextBox.Text.Trim.TrimEnd("%"c).Trim
+        If Not IsNumeric(DiscText) Then
             DiscAmount = 0.0
         Else
-            DiscAmount = DiscountTextBox.Text
+            DiscAmount = DiscText
+            If PctText Then DiscAmount = DiscAmount / 100.0
         End If
         Select Case DiscountList.SelectedIndex
             Case 0
