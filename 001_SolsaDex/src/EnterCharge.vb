@@ -70,6 +70,7 @@ Public Class EnterCharge
             btnEnter.Enabled = False
         Else
             Dim dr = oAcct.getAcctIDByClass(ClID)
+            Try
             While dr.Read()
                 ' With Recital checked only accounts flagged Recital are charged; unchecked, every
                 ' account in the class is.
@@ -80,6 +81,9 @@ Public Class EnterCharge
                     oAcct.setAcctBalance(CInt(dr!AcctID))
                 End If
             End While
+            Finally
+                dr.Close()
+            End Try
             Me.Close()
         End If
     End Sub
