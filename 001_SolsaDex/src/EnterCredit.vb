@@ -60,6 +60,7 @@ Public Class EnterCredit
                 transM.addCredit(oGlobal.SchID, rdr.Item("AcctID"), TDate.Value, TDesc.Text, CDec(TAmt.Text), False, 0)
                 aMgr.setAcctBalance(rdr.Item("AcctID"))
             End While
+            rdr.Close()
         End If
 
         Me.Close()
@@ -73,7 +74,7 @@ Public Class EnterCredit
 
     End Sub
 
-    Private Sub TAmt_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TAmt_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAmt.GotFocus
         TAmt.SelectAll()
     End Sub
 
