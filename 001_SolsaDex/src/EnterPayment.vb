@@ -7,7 +7,7 @@ Public Class EnterPayment
     Dim cardlength As Integer = 0
     Dim Kind As String
     Public CCToken As String
-    Dim CCardNo As String
+    Dim CCardNo As String = ""
     Public CCardExp As String
     Dim CC_CVV As String
     Dim Track1 As String = ""
