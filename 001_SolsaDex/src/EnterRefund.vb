@@ -209,6 +209,7 @@ Public Class EnterRefund
             If Result = False Then
                 MsgBox("Refund Error: " & Msg, MsgBoxStyle.Information, "Enter Refund")
                 Processing.Visible = False
+                btnEnter.Enabled = True
                 Exit Sub
             End If
             ' A specific-payment refund is saved with no payment link and leaves that payment's
@@ -465,6 +466,8 @@ Public Class EnterRefund
             ' amount is loaded.
             If SpecificPmt Then
                 btnEnter.Enabled = True
+                TAmt.Focus()
+            ElseIf PmtTID > 0 Then
                 TAmt.Focus()
             Else
                 TAmt.Text = FormatNumber(DB_ChgCode.ChgCode(c).Amount, 2)
