@@ -68,7 +68,7 @@ Public Class EVOSnap
 
     Public Sub SetFromDataReader(ByVal dr As System.Data.OleDb.OleDbDataReader)
 
-        dr.Read()
+        If dr.Read() Then
 
         m_SchID = dr.Item("SchID")
         m_CheckAVS = dr.Item("CheckAVS")
@@ -76,6 +76,7 @@ Public Class EVOSnap
         m_applicationProfileId = dr.Item("applicationProfileId")
         m_serviceId = dr.Item("serviceId")
         m_merchantProfileId = dr.Item("merchantProfileId")
+        End If
 
         dr.Close()
 
