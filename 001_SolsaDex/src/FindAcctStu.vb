@@ -143,7 +143,7 @@ Public Class FindAcctStu
             EKeys.Text = ""         'Make sure that ClickCellButton works w/o reset confusion (If key pressed before click
             KeyCnt = 0              'Then need to clear keys and reset count
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso AcctGrid.ActiveRow IsNot Nothing Then
             ID = CInt(AcctGrid.ActiveRow.Cells("AcctID").Value)
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
@@ -209,7 +209,7 @@ Public Class FindAcctStu
             KeyCnt = 0              'Then need to clear keys and reset count
         End If
 
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso StuGrid.ActiveRow IsNot Nothing Then
             ID = CInt(StuGrid.ActiveRow.Cells("StuID").Value)
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
