@@ -139,7 +139,7 @@ Public Class FindEMail
                 ' Selects the first address that sorts at or after the typed prefix. For example,
                 ' "JO" lands on "JOAN@..." or on the next address after it. Hidden rows read as ""
                 ' and never match a non-empty prefix.
-                If i4.Cells("EMail").Value.ToString.ToUpper >= EKeys.Text Then
+                If Not i4.Hidden AndAlso i4.Cells("EMail").Value.ToString.ToUpper >= EKeys.Text Then
                     AcctGrid.Selected.Rows.Clear()
                     Me.AcctGrid.ActiveRowScrollRegion.ScrollRowIntoView(i4)
                     AcctGrid.ActiveRow = i4
@@ -212,7 +212,7 @@ Public Class FindEMail
         If StuGrid.DisplayLayout.Bands(0).Columns("EMail").SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending Then
             Dim i4 As Infragistics.Win.UltraWinGrid.UltraGridRow
             For Each i4 In StuGrid.Rows
-                If i4.Cells("EMail").Value.ToString.ToUpper >= EKeys.Text Then
+                If Not i4.Hidden AndAlso i4.Cells("EMail").Value.ToString.ToUpper >= EKeys.Text Then
                     StuGrid.Selected.Rows.Clear()
                     Me.StuGrid.ActiveRowScrollRegion.ScrollRowIntoView(i4)
                     StuGrid.ActiveRow = i4
