@@ -345,6 +345,7 @@ Partial Public Class Inventory
         Dim InvID As Object
         ' Needs an active row in the item grid. Its InvID is kept so the same item can be found
         ' again after the reload.
+        If InventoryGrid1.ActiveRow Is Nothing Then Exit Sub
         InvID = InventoryGrid1.ActiveRow.Cells("InvID").Value
         AddItem.InvID = InvID
         With InventoryGrid1.ActiveRow.Cells
@@ -364,27 +365,27 @@ Partial Public Class Inventory
             AddItem.VID = .Item("VID").Value
             ' A blank department is passed as "None", while blank category, style, size and color
             ' are passed as "".
-            If String.IsNullOrWhiteSpace(.Item("Department").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Department").Value)) Then
                 AddItem.DeptName = "None"
             Else
                 AddItem.DeptName = .Item("Department").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Category").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Category").Value)) Then
                 AddItem.CatName = ""
             Else
                 AddItem.CatName = .Item("Category").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Style").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Style").Value)) Then
                 AddItem.StyleName = ""
             Else
                 AddItem.StyleName = .Item("Style").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Size").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Size").Value)) Then
                 AddItem.SizeName = ""
             Else
                 AddItem.SizeName = .Item("Size").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Color").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Color").Value)) Then
                 AddItem.ColorName = ""
             Else
                 AddItem.ColorName = .Item("Color").Value
