@@ -3,6 +3,7 @@ Partial Public Class Inventory
 
     Private Sub btnItemCopy_Click(sender As System.Object, e As System.EventArgs) Handles btnItemCopy.Click
         Dim Ndx As Integer
+        If InventoryGrid1.ActiveRow Is Nothing Then Exit Sub
 
         ' -1 marks a new record. After the dialog closes, an InvID above 0 means a product was
         ' saved under that ID.
@@ -22,28 +23,28 @@ Partial Public Class Inventory
             AddItem.LastReceived.Value = .Item("LastRec").Value
             AddItem.VID = .Item("VID").Value
             ' A blank department becomes "None". The other blank names become an empty string.
-            If String.IsNullOrWhiteSpace(.Item("Department").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Department").Value)) Then
                 AddItem.DeptName = "None"
             Else
                 AddItem.DeptName = .Item("Department").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Category").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Category").Value)) Then
                 AddItem.CatName = ""
             Else
                 AddItem.CatName = .Item("Category").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Style").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Style").Value)) Then
                 AddItem.StyleName = ""
             Else
                 AddItem.StyleName = .Item("Style").Value
             End If
-            If String.IsNullOrWhiteSpace(.Item("Size").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Size").Value)) Then
                 AddItem.SizeName = ""
             Else
                 AddItem.SizeName = .Item("Size").Value
             End If
 
-            If String.IsNullOrWhiteSpace(.Item("Color").Value) Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(.Item("Color").Value)) Then
                 AddItem.ColorName = ""
             Else
                 AddItem.ColorName = .Item("Color").Value
@@ -74,6 +75,7 @@ Partial Public Class Inventory
         Dim ItemUse As _inventoryManager
 
         ItemUse = New _inventoryManager
+        If InventoryGrid1.ActiveRow Is Nothing Then Exit Sub
         'Display warning about deleting item
         If MsgBox("Are you sure you want to delete" & vbCr & "' " & InventoryGrid1.ActiveRow.Cells.Item("Description").Value & " ' ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Delete Product") = MsgBoxResult.Yes Then
             ' Remember the position of the deleted row. After the reload, the row now at that
