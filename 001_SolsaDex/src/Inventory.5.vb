@@ -107,6 +107,7 @@ Partial Public Class Inventory
                 PrintLabels.Visible = True
                 ' Receipts default the unit cost to the current average cost.
                 UnitCost.Text = FormatNumber(.Item("AvgCost").Value, 2)
+                Qty.Text = "1"
                 TotalCost.Text = FormatNumber(CInt(Qty.Text) * CDec(UnitCost.Text), 2)
             End With
             Qty.Text = "1"
@@ -137,6 +138,7 @@ Partial Public Class Inventory
                 PrintLabels.Visible = False
                 ' Issues are priced at list price, not at cost.
                 UnitCost.Text = FormatNumber(.Item("ListPrice").Value, 2)
+                Qty.Text = "1"
                 TotalCost.Text = FormatNumber(CInt(Qty.Text) * CDec(UnitCost.Text), 2)
             End With
             Qty.Text = "1"
