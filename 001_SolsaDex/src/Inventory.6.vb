@@ -65,19 +65,21 @@ Partial Public Class Inventory
         Application.DoEvents()
 
         Dim myReport As New ReportDocument
-        If InventoryReportSetup(myReport) Then
-            oGlobal.SetDBLogonForReport(myReport)
-            ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-            ReportDisplay.ShowDialog()
-            ' ShowDialog blocks until the viewer closes, so the report is only closed after the
-            ' user is done viewing it.
+        Try
+            If InventoryReportSetup(myReport) Then
+                oGlobal.SetDBLogonForReport(myReport)
+                ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+                ReportDisplay.ShowDialog()
+                ' ShowDialog blocks until the viewer closes, so the report is only closed after the
+                ' user is done viewing it.
+            Else
+                ' Style 64 shows the information icon.
+                MsgBox("Please select Department or Product", 64, "Display Inventory")
+            End If
+        Finally
             myReport.Close() : myReport.Dispose()
-        Else
-            ' Style 64 shows the information icon.
-            MsgBox("Please select Department or Product", 64, "Display Inventory")
-        End If
-
-        Me.UseWaitCursor = False : lblLoading.Visible = False
+            Me.UseWaitCursor = False : lblLoading.Visible = False
+        End Try
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
@@ -106,9 +108,10 @@ Partial Public Class Inventory
                 End If
 
             Catch ex As Exception
-                ' Print errors only go to the console; no message is shown, and the cursor and
+                ' Print errors are written to the console and shown to the user, and the cursor and
                 ' label are still restored below.
                 Console.WriteLine(ex.Message)
+                MsgBox(ex.Message, 16, "Print Inventory")
             Finally
                 myReport.Close() : myReport.Dispose() : PageSettings = Nothing : PrinterSettings = Nothing
             End Try
