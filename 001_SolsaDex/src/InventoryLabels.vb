@@ -51,9 +51,13 @@ Public Class InventoryLabels
 
     Private Sub btnClearLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLabels.Click
         ' The update goes straight to the database, so the dataset is refilled to show it. The
-        ' refill loads all categories whatever is selected in CategoryList1.
+        ' refill follows the category selected in CategoryList1.
         ExecQueryI("UPDATE Inventory SET Labels=0 WHERE SchID=" & oGlobal.SchID)
-        InventoryTableAdapter.Fill(DBaseINDataSet.Inventory)
+        If CategoryList1.SelectedIndex = 0 Then
+            InventoryTableAdapter.Fill(DBaseINDataSet.Inventory)
+        Else
+            InventoryTableAdapter.FillBy(DBaseINDataSet.Inventory, CategoryList1.Text)
+        End If
     End Sub
 
     Private Sub InventoryGrid_AfterCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles InventoryGrid.AfterCellUpdate
@@ -256,9 +260,9 @@ Public Class InventoryLabels
 
     Private Function InventoryReportSetup(ByRef myReport As ReportDocument) As Boolean
         Dim iMGR As New _inventoryManager
-        ' The whole InvLabels table is emptied and rebuilt on every preview or print. The report
+        ' The InvLabels rows for this SchID are emptied and rebuilt on every preview or print. The report
         ' reads one row per label copy.
-        ExecQueryI("DELETE FROM InvLabels")
+        ExecQueryI("DELETE FROM InvLabels WHERE SchID=" & oGlobal.SchID)
         ' Only rows currently loaded in the grid are used. When a category is selected, products
         ' outside it get no labels even if their Labels count is set.
         For Each Row As UltraGridRow In InventoryGrid.Rows
@@ -302,7 +306,11 @@ Public Class InventoryLabels
         result = InventoryReportSetup(myReport)
         If result = True Then
             oGlobal.SetDBLogonForReport(myReport)
+            Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
             ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+            If TypeOf oldReport Is ReportDocument AndAlso Not oldReport Is myReport Then
+                CType(oldReport, ReportDocument).Dispose()
+            End If
             ReportDisplay.Show()
         End If
         Me.UseWaitCursor = False
@@ -318,6 +326,7 @@ Public Class InventoryLabels
         Dim objPrinterSettings As New PrinterSettings
         Dim objPageSettings As New PageSettings
         Dim PrintDialog1 As New PrintDialog
+        Dim printed As Boolean = False
         result = InventoryReportSetup(myReport)
         If result = True Then
             oGlobal.SetDBLogonForReport(myReport)
@@ -329,18 +338,22 @@ Public Class InventoryLabels
                     objPrinterSettings = PrintDialog1.PrinterSettings
                     objPageSettings = PrintDialog1.PrinterSettings.DefaultPageSettings
                     myReport.PrintToPrinter(objPrinterSettings, objPageSettings, False)
+                    printed = True
                 End If
             Catch ex As Exception
                 Console.WriteLine(ex.Message)
+                MessageBox.Show(ex.Message)
             Finally
                 ' The printed report is disposed here. The previewed report is left alive because
                 ' the viewer still uses it.
                 myReport.Dispose()
             End Try
         End If
-        ' Labels are zeroed for this SchID after every print attempt. This includes a cancelled
-        ' dialog or a print error.
-        btnClearLabels_Click(sender, e)
+        ' Labels are zeroed for this SchID only after the report was sent to the printer. A cancelled
+        ' dialog or a print error keeps them.
+        If printed Then
+            btnClearLabels_Click(sender, e)
+        End If
         Me.UseWaitCursor = False
         lblLoading.Visible = False
     End Sub
