@@ -431,7 +431,8 @@ Partial Public Class MainMenu
     End Sub
 
     Private Sub btnGoToAccount_Click(sender As Object, e As EventArgs) Handles btnGoToAccount.Click
-        ' Needs an active row; with none, ActiveRow is Nothing and this line throws.
+        ' Needs an active row; with none, ActiveRow is Nothing and no account is opened.
+        If AccountGrid.ActiveRow Is Nothing Then Exit Sub
         oGlobal.AcctID = CInt(AccountGrid.ActiveRow.Cells("AcctID").Value)
         Account.Show()
         ' Switching to the first tab before hiding means the menu shows that tab when it is next
@@ -501,9 +502,9 @@ Partial Public Class MainMenu
             AcctKeys.Text = ""
             KeyCnt = 0
         End If
-        ' Enter opens the account the same way as btnGoToAccount_Click and has the same need for
-        ' an active row.
-        If e.KeyCode = Keys.Enter Then
+        ' Enter opens the account the same way as btnGoToAccount_Click and, like it, does nothing
+        ' without an active row.
+        If e.KeyCode = Keys.Enter AndAlso AccountGrid.ActiveRow IsNot Nothing Then
             oGlobal.AcctID = CInt(AccountGrid.ActiveRow.Cells("AcctID").Value)
             Account.Show()
             MainMenuTabs.SelectTab(0)
