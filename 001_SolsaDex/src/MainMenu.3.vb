@@ -137,9 +137,11 @@ Partial Public Class MainMenu
     End Sub
 
     Private Sub btnGoToStudent_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGoToStudent.Click
+        If StudentGrid.ActiveRow Is Nothing Then Exit Sub
         oGlobal.StuID = StudentGrid.ActiveRow.Cells("StuID").Value
         Call Student.Show()
         Call MainMenuTabs.SelectTab(0)
+        Call Me.Hide()
     End Sub
 
 #End Region
@@ -203,9 +205,11 @@ Partial Public Class MainMenu
                 If e.Row.Cells("BirthDate").Value = "1/1/1900" Then 'BirthDate not entered
                     e.Row.Cells("Age").Value = ""
                 Else
-                    ' DateDiff counts calendar-month boundaries and ignores the day of the month.
-                    ' Integer division by 12 turns that into years: 131 months gives 10.
-                    Dim Age As Integer = DateDiff(DateInterval.Month, CDate(e.Row.Cells("BirthDate").Value), Now) \ 12
+                    ' Counts calendar-year boundaries, then takes one off when this year's
+                    ' birthday has not yet come.
+                    Dim BDate As Date = CDate(e.Row.Cells("BirthDate").Value)
+                    Dim Age As Integer = DateDiff(DateInterval.Year, BDate, Today)
+                    If BDate.AddYears(Age) > Today Then Age -= 1
                     e.Row.Cells("Age").Value = Age
                 End If
             Catch ex As Exception
@@ -233,7 +237,7 @@ Partial Public Class MainMenu
         End If
 
         ' Enter opens the active student and hides the menu.
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso StudentGrid.ActiveRow IsNot Nothing Then
             oGlobal.StuID = StudentGrid.ActiveRow.Cells("StuID").Value
             Call Student.Show()
             Call MainMenuTabs.SelectTab(0)
@@ -346,6 +350,7 @@ Partial Public Class MainMenu
 #Region " Class Tab Events "
 
     Private Sub btnGoToClass_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGoToClass.Click
+        If ClassGrid.ActiveRow Is Nothing Then Exit Sub
         oGlobal.ClID = ClassGrid.ActiveRow.Cells("ClID").Value
         Call Classes.Show()
         Call MainMenuTabs.SelectTab(0)
@@ -427,7 +432,7 @@ Partial Public Class MainMenu
         End If
 
         ' Enter opens the active class and hides the menu, like the View button.
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso ClassGrid.ActiveRow IsNot Nothing Then
             oGlobal.ClID = ClassGrid.ActiveRow.Cells("CLID").Value
             Call Classes.Show()
             Call MainMenuTabs.SelectTab(0)
