@@ -155,10 +155,13 @@ Partial Public Class MainMenu
             ATemp = ExecScalarI("SELECT AcctID FROM Student WHERE StuID=" & CInt(ACRead("StuID")))
             If ACRead("AcctID") <> ATemp Then ExecQuery("UPDATE ClRoster SET AcctID=" & ATemp & " WHERE CLRID=" & CInt(ACRead("CLRID")))
         Loop
+        ACRead.Close()
         Me.ClassGrid.Selected.Rows.Clear()
-        ' This needs at least one class row.
-        Me.ClassGrid.ActiveRow = Me.ClassGrid.Rows(0)
-        Me.ClassGrid.ActiveRowScrollRegion.ScrollRowIntoView(Me.ClassGrid.Rows(0))
+        ' The first class row is activated when there is one.
+        If Me.ClassGrid.Rows.Count > 0 Then
+            Me.ClassGrid.ActiveRow = Me.ClassGrid.Rows(0)
+            Me.ClassGrid.ActiveRowScrollRegion.ScrollRowIntoView(Me.ClassGrid.Rows(0))
+        End If
         Me.UseWaitCursor = False
         lblProcessing.Visible = False
     End Sub
@@ -176,6 +179,7 @@ Partial Public Class MainMenu
     End Sub
 
     Private Sub btnGoToStaff_Click(sender As Object, e As EventArgs) Handles btnGoToStaff.Click
+        If Me.StaffGrid.ActiveRow Is Nothing Then Exit Sub
         oGlobal.StaffID = Me.StaffGrid.ActiveRow.Cells("StaffID").Value
         If oGlobal.AccF_Staff = False Then
             oGlobal.ModuleName = "Staff Screen"
@@ -243,7 +247,7 @@ Partial Public Class MainMenu
             Me.StaffKeys.Text = ""
             KeyCnt = 0
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Me.StaffGrid.ActiveRow IsNot Nothing Then
             If oGlobal.AccF_Staff = False Then
                 oGlobal.ModuleName = "Staff Screen"
                 ChkPassword.ShowDialog()
