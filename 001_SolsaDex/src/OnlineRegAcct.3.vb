@@ -241,7 +241,7 @@ Partial Public Class OnlineRegAcct
                     StudentTableAdapter.Fill(DB_Student.Student, CInt(StuID.Text))
                     'set student defaults
                     With StudentRecord
-                        .SchID = 1
+                        .SchID = oGlobal.SchID
                         .AcctID = OLRegAcctID
                         .FName = SField0.Text
                         .LName = SField1.Text
@@ -500,9 +500,10 @@ Partial Public Class OnlineRegAcct
             Else
                 Dim x As Integer
                 Dim y As Integer
-                ' DateDiff counts month boundaries crossed, not whole months. For example, 14
-                ' months gives "1Yrs. 2Mos.", and Jan 31 to Feb 1 already counts as one month.
+                ' Whole months: DateDiff counts month boundaries crossed, so one is taken off
+                ' when this month's birthday has not yet come. For example, 14 months gives "1Yrs. 2Mos.".
                 x = DateDiff(DateInterval.Month, Bdate, Now)
+                If Bdate.AddMonths(x) > Now.Date Then x -= 1
                 StudentAge = x \ 12
                 y = x Mod 12
                 SAge.Text = StudentAge.ToString & "Yrs. " & y.ToString & "Mos."
