@@ -559,7 +559,7 @@ Partial Public Class OnlineRegAcct
                 If oGlobal.demo_OLReg Then
                     ' In demo mode the note is only displayed and is never saved.
                     MsgBox("Note Received with Registration Form" & Chr(13) & Chr(13) & OnlineRegistration.AcctNote & Chr(13) & Chr(13) & "Note can be added to Account Record.",
-                            vbAbortRetryIgnore + vbYesNo, "Add Account Note")
+                            vbInformation, "Add Account Note")
                 Else
                     If MsgBox("Note Received with Registration Form" & Chr(13) & Chr(13) & OnlineRegistration.AcctNote & Chr(13) & Chr(13) & "Add Note to Account Record?",
                               vbQuestion + vbYesNo, "Add Account Note") = vbYes Then
