@@ -329,9 +329,9 @@ AddAcct:
 
     End Sub
     Private Sub RField5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles RField5.KeyPress
-        ' Zip allows letters, digits, hyphen and space, upper-cased; any other typed character is
-        ' replaced with ChrW(0) so it is not inserted.
-        If Char.IsLetterOrDigit(e.KeyChar) Or e.KeyChar = "-" Or e.KeyChar = " " Then
+        ' Zip allows letters, digits, hyphen, space and control keys such as Backspace, upper-cased;
+        ' any other typed character is replaced with ChrW(0) so it is not inserted.
+        If Char.IsLetterOrDigit(e.KeyChar) Or e.KeyChar = "-" Or e.KeyChar = " " Or Char.IsControl(e.KeyChar) Then
             e.KeyChar = UCase(e.KeyChar)
         Else
             e.KeyChar = ChrW(0)
@@ -503,8 +503,8 @@ AddAcct:
     Private Sub ClRosterGrid_BeforeCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeCellUpdateEventArgs) Handles ClRosterGrid.BeforeCellUpdate
         If e.Cell.Column.Key = "Tuition" Then
             ' A non-numeric tuition cancels the edit and keeps the old value.
-            If IsNumeric(e.Cell.Value) = False Then
-                e.Cell.CancelUpdate()
+            If IsNumeric(e.NewValue) = False Then
+                e.Cancel = True
             End If
         End If
     End Sub
