@@ -116,11 +116,11 @@ Partial Public Class OnlineRegistration
         RegFileName.Text = RegNo1.Text & RegNo2.Text
 
         With DB_OLReg.OLRegistration(0)
+            optPmtRequired.Value = .PmtReqd
             chkMC.Checked = .MC
             chkVISA.Checked = .VISA
             chkAMEX.Checked = .AMEX
             chkDiscover.Checked = .DISCOVER
-            optPmtRequired.Value = .PmtReqd
             chkAcceptNote.Checked = .CustNote
             ' A cycle counts as offered when its saved PTerms text is non-empty;
             ' btnSaveSetup_Click saves "" for unchecked cycles.
@@ -291,7 +291,7 @@ Partial Public Class OnlineRegistration
             RegNo2.ReadOnly = True
 
         Else
-            If DB_OLReg.OLRegistration(0).FileName = "AK234200J" Then
+            If DB_OLReg.OLRegistration(0).FileName = "AK234200J" OrElse DB_OLReg.OLRegistration(0).FileName.Length <> 9 Then
                 RegNo1.Text = Microsoft.VisualBasic.Mid(oGlobal.School.SRegNo, 1, 9).Replace("-", "").ToUpper
                 RegNo2.Text = Microsoft.VisualBasic.Mid(oGlobal.School.SRegNo, oGlobal.School.SRegNo.Length, 1).ToUpper
             Else
