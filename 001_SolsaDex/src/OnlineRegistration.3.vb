@@ -32,8 +32,10 @@ Partial Public Class OnlineRegistration
         End If
         ' Row 0 becomes active after either action. The label then counts Selected.Rows, which is
         ' what the upload writes.
-        Me.ClassGrid.ActiveRow = ClassGrid.Rows(0)
-        Me.ClassGrid.ActiveRowScrollRegion.ScrollRowIntoView(ClassGrid.ActiveRow)
+        If ClassGrid.Rows.Count > 0 Then
+            Me.ClassGrid.ActiveRow = ClassGrid.Rows(0)
+            Me.ClassGrid.ActiveRowScrollRegion.ScrollRowIntoView(ClassGrid.ActiveRow)
+        End If
         lblSelectedClasses.Text = "Selected Classes: " & Me.ClassGrid.Selected.Rows.Count.ToString
     End Sub
 
@@ -81,7 +83,7 @@ Partial Public Class OnlineRegistration
         ' disabled to keep another action from starting. Every path past this point reaches the
         ' re-enable block at the end.
         Me.btnUploadLogo.Enabled = False
-        Me.btnUpload.Enabled = False
+        Me.btnUploadClasses.Enabled = False
         Me.btnCancelClasses.Enabled = False
         Me.btnSelectClasses.Enabled = False
 
@@ -92,6 +94,7 @@ Partial Public Class OnlineRegistration
 
         ' False overwrites rather than appends, so each upload rewrites the whole file.
         Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(FileName, False)
+        Try
         ' Each header record is a tag followed by one double-quoted value.
         objWriter.WriteLine("!School," & Chr(34) & oGlobal.School.SName & Chr(34))
         objWriter.WriteLine("!Session," & Chr(34) & oGlobal.School.SessionName & Chr(34))
@@ -166,7 +169,9 @@ Partial Public Class OnlineRegistration
         ' "!End" closes the record list. Close flushes the writer, so FileLen and the upload below
         ' see the complete file.
         objWriter.WriteLine("!End")
-        objWriter.Close()
+        Finally
+            objWriter.Close()
+        End Try
         ' In demo mode the file is still written locally, but nothing is sent.
         If oGlobal.demo_OLReg = True Then
             MsgBox("Online Registration must be registered to" & Chr(13) & _
@@ -355,7 +360,7 @@ FTPDone:
         ' Same reason as in the class upload: DoEvents below would otherwise let these buttons
         ' start a second action mid-transfer.
         Me.btnUploadLogo.Enabled = False
-        Me.btnUpload.Enabled = False
+        Me.btnUploadClasses.Enabled = False
         Me.btnCancelClasses.Enabled = False
         Me.lblStatus.BackColor = Color.LightYellow
         Me.lblStatus.Text = "Connecting . . ."
