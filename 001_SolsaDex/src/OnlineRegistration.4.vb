@@ -154,7 +154,7 @@ Partial Public Class OnlineRegistration
                     SSchool(count) = Mid(GetField(ReadString), 1, 20)
                     SGrade(count) = Mid(GetField(ReadString), 1, 2)
 
-                    NoClasses(count) = 0
+                    NoClasses(count) = -1
                     ' NoofStudents holds the last used index, not the count. The print loop runs 0
                     ' To NoofStudents.
                     NoofStudents = count
@@ -217,7 +217,7 @@ Partial Public Class OnlineRegistration
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Dim rdr As StreamReader
+        Dim rdr As StreamReader = Nothing
         Dim cWriter As StreamWriter
 
         Dim c As New _classManager
@@ -234,11 +234,14 @@ Partial Public Class OnlineRegistration
             ' nothing is read or written.
             cWriter = My.Computer.FileSystem.OpenTextFileWriter(oGlobal.INIPath & "\Documents\Registrations.txt", False)
         Catch exc As Exception
+            If rdr IsNot Nothing Then rdr.Close()
             MsgBox("Printing Error: " & vbCr & exc.Message, MsgBoxStyle.Information, "Print Registrations")
             Exit Sub
         End Try
+        Try
         Do While rdr.EndOfStream = False
             ' Each call reads one family. The loop ends when the file runs out.
+            ClearRegistration()
             ReadFile(rdr)
             If AFName = "" And ALName = "" Then
                 Dim k As Integer
@@ -247,7 +250,7 @@ Partial Public Class OnlineRegistration
                 k = P1Name.LastIndexOf(" ")
                 If k <= 0 Then k = P1Name.Length
                 AFName = Strings.Left(P1Name, k)
-                ALName = Mid(P1Name, P1Name.LastIndexOf(" ") + 2)
+                ALName = Mid(P1Name, k + 2)
             End If
 
             cWriter.WriteLine(" ")
@@ -318,8 +321,10 @@ Partial Public Class OnlineRegistration
             cWriter.WriteLine(vbFormFeed)
 
         Loop
+        Finally
         rdr.Close()
         cWriter.Close()
+        End Try
 
         'Now print that file
         Dim PSett As New PrinterSettings
@@ -329,6 +334,10 @@ Partial Public Class OnlineRegistration
 
         rdr = My.Computer.FileSystem.OpenTextFileReader(oGlobal.INIPath & "\Documents\Registrations.txt")
         stringToPrint = rdr.ReadToEnd
+        If stringToPrint.Length = 0 Then
+            rdr.Close()
+            Exit Sub
+        End If
         ' Drops the final character, the LF ending the last form-feed line.
         stringToPrint = Strings.Left(stringToPrint, stringToPrint.Length - 1)
         rdr.Close()
@@ -354,23 +363,35 @@ Partial Public Class OnlineRegistration
 
 
     ''' <summary>
-    ''' Prints up to the next form feed. With no form feed left, it prints as much as MeasureString
+    ''' Prints up to the next form feed, or as much as fits inside the margins when the text before
+    ''' it does not fit. With no form feed left, it prints as much as MeasureString
     ''' fits inside the margins.
     ''' </summary>
     Private Sub printDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim numChars As Integer = 0
         Dim numLines As Integer = 0
         Dim stringForPage As String = ""
+        Dim fitChars As Integer = 0
+        Dim skipChars As Integer = 1
 
         numChars = InStr(stringToPrint, vbFormFeed)
-        If numChars = 0 Then e.Graphics.MeasureString(stringToPrint, Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, numChars, numLines)
+        If numChars = 0 Then
+            e.Graphics.MeasureString(stringToPrint, Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, numChars, numLines)
+        Else
+            e.Graphics.MeasureString(Strings.Left(stringToPrint, numChars - 1), Me.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, fitChars, numLines)
+            If fitChars > 0 And fitChars < numChars - 1 Then
+                numChars = fitChars
+                skipChars = 0
+            End If
+        End If
 
         ' InStr is 1-based, so Left keeps the form feed itself.
         stringForPage = Strings.Left(stringToPrint, numChars)
         e.Graphics.DrawString(stringForPage, Me.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
-        ' This also skips the character after the page. For "AB" & FF & CRLF & "CD", InStr is 3
+        ' Unless the page was cut short by the margins, this also skips the character after the
+        ' page. For "AB" & FF & CRLF & "CD", InStr is 3
         ' and the rest becomes LF & "CD".
-        stringToPrint = stringToPrint.Substring(numChars + 1)
+        stringToPrint = stringToPrint.Substring(numChars + skipChars)
         ' A remainder of one character or less ends the job.
         e.HasMorePages = (stringToPrint.Length > 1)
     End Sub
