@@ -1,6 +1,6 @@
 ''' <summary>
 ''' One purchase-order report row. Which fields hold data from the record depends on Type. A Type 1
-''' row fills every field. A Type 2 row blanks both the costume fields and the student fields. Any
+''' row fills every field. A Type 2 row blanks the costume and student fields except CatalogNo. Any
 ''' other Type keeps the costume fields but blanks the student fields.
 ''' </summary>
 Public Class POReport
@@ -86,7 +86,7 @@ Public Class POReport
 
         ' m_Type must be read before this point because both branches below depend on it. A Type 2
         ' row goes through this branch and also through the Type <> 1 branch below. So it ends
-        ' with every costume and student field at its default.
+        ' with every costume and student field except CatalogNo at its default.
         If m_Type = 2 Then
             ' If the record is a Special/PTA order, assign zeros, 
             ' because Special and PTA items have only catalog numbers.
@@ -118,7 +118,12 @@ Public Class POReport
         ' these rows.
         If m_Type <> 1 Then
             ' If the Type is NOT 1 (Costume)
-            m_CatalogNo = " "
+            If m_Type = 2 Then
+                ' Special and PTA items are identified by their catalog numbers.
+                m_CatalogNo = dr("CatalogNo")
+            Else
+                m_CatalogNo = " "
+            End If
             ' StuID
             m_StuID = 0
             ' AcctID
