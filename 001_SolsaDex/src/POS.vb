@@ -319,6 +319,17 @@ Public Class POS
         Dim oInv As New _inventoryManager
         Dim oTrans As New _transManager
 
+        ' A sale completed as tax exempt carries no tax on any line, as each line is stored with a
+        ' tax flag of zero below.
+        If chkTaxExempt.Checked Then
+            For Each oRow As UltraGridRow In InvoiceGrid.Rows
+                oRow.Cells("Tax").Value = 0
+                oRow.Cells("ST1").Value = 0
+                oRow.Cells("ST2").Value = 0
+                oRow.Cells("STax").Value = 0
+            Next
+            Call TotalInvoice()
+        End If
 
         oPInvHdr.SchID = oGlobal.SchID
         oPInvHdr.InvoiceID = 0
@@ -415,9 +426,10 @@ Public Class POS
         ' plus " Cancel" at 7), which fits within the 25-character cap.
         Dim PmtMemo As String = Microsoft.VisualBasic.Left("POS Inv. #" & InvoiceNo.Text & " Cancel", 25)
 
-        ' Any other caption ("Cancel Return", "New Sale", "Clear Screen") only resets the screen.
-        ' Records are reversed only while the caption reads "Cancel Sale".
-        If btnCancelSale.Text <> "Cancel Sale" Then
+        ' Any other caption ("New Sale", "Clear Screen") only resets the screen.
+        ' Records are reversed only while the caption reads "Cancel Sale" or "Cancel Return" and
+        ' this sale has been recorded.
+        If (btnCancelSale.Text <> "Cancel Sale" And btnCancelSale.Text <> "Cancel Return") Or Not POSInvoiceRecorded Then
             newSale()
             Exit Sub
         End If
