@@ -180,8 +180,9 @@ Public Class POSReports
 
         Catch ex As Exception
 
-            ' Print errors go only to the console and are not shown to the user.
+            ' Print errors go to the console and are shown to the user.
             Console.WriteLine(ex.Message)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
 
