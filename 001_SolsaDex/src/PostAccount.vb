@@ -155,6 +155,8 @@ Public Class PostAccount
             Dim ClassManager As _classManager
             Dim ClRoster As OleDb.OleDbDataReader
             Dim StuDesc As String
+            Dim ChgAmt As Single = CSng(TAmt.Text)
+            Dim Mode As Integer = optCharge
 
             BaseST1 = oGlobal.School.ST1Rate
             BaseST2 = oGlobal.School.ST2Rate
@@ -186,15 +188,15 @@ Public Class PostAccount
             ' Options 0-3 walk every row of AcctGrid even while it is hidden, because the grid
             ' shows DB_Post.Account. The refill here makes sure the loop sees the full
             ' active-account list.
-            If optCharge < 4 Then       'Select Accounts or Students
+            If Mode < 4 Then       'Select Accounts or Students
                 AccountTableAdapter.Fill(DB_Post.Account, 0)
                 For Each row As UltraWinGrid.UltraGridRow In AcctGrid.Rows
                     AcctAmt = 0
                     AcctID = row.Cells("AcctID").Value
 
-                    Select Case optCharge
+                    Select Case Mode
                         Case 0  'charge each account
-                            StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                            StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                             ' The balance is recalculated once per account, after all of its
                             ' charges are posted.
                             AcctManager.setAcctBalance(AcctID)
@@ -210,7 +212,7 @@ Public Class PostAccount
                                 ' description plus " -" leaves room for only 3 letters of the
                                 ' first name.
                                 StuDesc = Mid(TDesc.Text + " -" + thisStuRow.Cells("FName").Value, 1, 25)
-                                StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, StuDesc, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                                StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, StuDesc, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                                 AcctAmt += StudentAmt
                             Next
                             AcctManager.setAcctBalance(AcctID)
@@ -224,7 +226,7 @@ Public Class PostAccount
                                 ' The amount is class count times the entered amount, so 3 classes
                                 ' at 15.00 give 45.00. A student with no classes still reaches
                                 ' addCharge, with 0.
-                                Amt = StudentManager.getStuClassCount(thisStuRow.Cells("StuID").Value) * CSng(TAmt.Text)
+                                Amt = StudentManager.getStuClassCount(thisStuRow.Cells("StuID").Value) * ChgAmt
                                 StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, StuDesc, GLNo.Text, CDec(Amt), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                                 AcctAmt += StudentAmt
                             Next
@@ -240,7 +242,7 @@ Public Class PostAccount
                                 ClRoster = AcctTrans.getClRoster(thisStuRow.Cells("StuID").Value)
                                 Do While ClRoster.Read
                                     StuDesc = Strings.Left(TDesc.Text + " -" + thisStuRow.Cells("FName").Value & " " & ClassManager.getClassClType(ClRoster!ClID), 25)
-                                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, StuDesc, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, StuDesc, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                                     AcctAmt += StudentAmt
                                 Loop
                                 ClRoster.Close()
@@ -255,13 +257,14 @@ Public Class PostAccount
                     ProgressBar1.Value = (ProgressBar1.Value + 1) Mod 100
                     Application.DoEvents()
                 Next
+                If Mode > 0 Then StudentTableAdapter.Fill(DB_Post.Student, 0)
 
-            ElseIf optCharge = 4 Then
+            ElseIf Mode = 4 Then
                 For Each thisAcctRow In AcctGrid.Rows
                     AcctGrid.ActiveRowScrollRegion.ScrollRowIntoView(thisAcctRow)
                     If CBool(thisAcctRow.Cells("Select").Value) Then
                         AcctID = thisAcctRow.Cells("AcctID").Value
-                        StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                        StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                         ' Clearing the tick after posting means running the same selection again
                         ' does not charge these rows twice.
                         thisAcctRow.Cells("Select").Value = False
@@ -274,14 +277,14 @@ Public Class PostAccount
                     ProgressBar1.Value = (ProgressBar1.Value + 1) Mod 100
                     Application.DoEvents()
                 Next
-                AcctGrid.ActiveRowScrollRegion.ScrollRowIntoView(AcctGrid.Rows(0)) 'will move to the first row in the grid
+                If AcctGrid.Rows.Count > 0 Then AcctGrid.ActiveRowScrollRegion.ScrollRowIntoView(AcctGrid.Rows(0)) 'will move to the first row in the grid
 
-            ElseIf optCharge = 5 Then
+            ElseIf Mode = 5 Then
                 For Each thisStuRow In StuGrid.Rows
                     StuGrid.ActiveRowScrollRegion.ScrollRowIntoView(thisStuRow)
                     If CBool(thisStuRow.Cells("Select").Value) Then
                         AcctID = thisStuRow.Cells("AcctID").Value
-                        StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                        StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                         thisStuRow.Cells("Select").Value = False
 
                         AcctManager.setAcctBalance(AcctID)
@@ -292,14 +295,14 @@ Public Class PostAccount
                     ProgressBar1.Value = (ProgressBar1.Value + 1) Mod 100
                     Application.DoEvents()
                 Next
-                StuGrid.ActiveRowScrollRegion.ScrollRowIntoView(StuGrid.Rows(0)) 'will move to the first row in the grid
+                If StuGrid.Rows.Count > 0 Then StuGrid.ActiveRowScrollRegion.ScrollRowIntoView(StuGrid.Rows(0)) 'will move to the first row in the grid
 
-            ElseIf optCharge = 6 Then
+            ElseIf Mode = 6 AndAlso MCGrid.ActiveRow IsNot Nothing Then
                 ' Posts for the mail code in MCGrid's active row.
                 AcctMailTableAdapter.FillByMC(DB_Post.AcctMail, MCGrid.ActiveRow.Cells("MailCode").Value)
                 For Each row As Object In DB_Post.AcctMail.Rows
                     AcctID = row("AcctID")
-                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                     AcctManager.setAcctBalance(AcctID)
                     TotAmt += StudentAmt
                     StuCnt += 1
@@ -307,11 +310,11 @@ Public Class PostAccount
                     Application.DoEvents()
                 Next
 
-            ElseIf optCharge = 7 Then
+            ElseIf Mode = 7 AndAlso MCGrid.ActiveRow IsNot Nothing Then
                 StuMailTableAdapter.FillByMC(DB_Post.StuMail, MCGrid.ActiveRow.Cells("MailCode").Value)
                 For Each row As Object In DB_Post.StuMail.Rows
                     AcctID = row("AcctID")
-                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, CSng(TAmt.Text), TxType, Tax, False, 0, BaseST1, BaseST2, 0)
+                    StudentAmt = TransManager.addCharge(SchID, AcctID, TDate.Value, TDesc.Text, GLNo.Text, ChgAmt, TxType, Tax, False, 0, BaseST1, BaseST2, 0)
                     AcctManager.setAcctBalance(AcctID)
                     TotAmt += StudentAmt
                     StuCnt += 1
@@ -331,7 +334,7 @@ Public Class PostAccount
                 ' appears in the grid at once.
                 TransManager.addChgHist(SchID, TDate.Value, TotAmt, StuCnt, 0, "A")
                 LoadHistGrid()
-                If optCharge = 5 Or optCharge = 7 Then
+                If Mode = 5 Or Mode = 7 Then
                     MsgBox("Account Charges Posted." & vbCrLf & vbCrLf & "Total Students Processed: " & StuCnt & vbCr & vbLf & "Total Amount Charged: " & FormatNumber(TotAmt, 2), vbInformation, "Post Account Charge")
                 Else
                     MsgBox("Account Charges Posted." & vbCrLf & vbCrLf & "Total Accounts Processed: " & StuCnt & vbCr & vbLf & "Total Amount Charged: " & FormatNumber(TotAmt, 2), vbInformation, "Post Account Charge")
