@@ -131,13 +131,14 @@ Public Class PostTuition
             TDesc = Me.TDesc.Text       ' Remember selected Description
         End With
         ' Result starts as Yes, so a plan with no history row posts without a second prompt. Only
-        ' the first matching row in grid order is shown.
+        ' the last matching row in grid order, the most recent, is shown.
         Dim Result As MsgBoxResult = MsgBoxResult.Yes
         btnPostTuition.Enabled = False
         Processing.Visible = True
         ProgressBar1.Visible = True
         ProgressBar1.Value = 0
-        For Each row As UltraGridRow In Me.ChgHistGrid.Rows
+        For i As Integer = Me.ChgHistGrid.Rows.Count - 1 To 0 Step -1
+            Dim row As UltraGridRow = Me.ChgHistGrid.Rows(i)
             ' Throughout this form the plan number is SelectedIndex + 1, matching the i + 1 prefix
             ' given to each combo entry.
             If row.Cells("ChgBillingCycle").Value = BillingFreqList.SelectedIndex + 1 Then
@@ -171,6 +172,7 @@ Public Class PostTuition
                         Rs = Tmgr.getStus(AcctID)
                         While Rs.Read
                             TuitionMonth = 0    ' Clear this month's tuition for this student
+                            If Not IsNothing(rsClasses) Then rsClasses.Close()
                             rsClasses = Cmgr.getClRoster(CInt(Rs("StuID")))   ' Make sure roster is open when needed
                             While rsClasses.Read()     ' Loop thru each enrolled class
                                 If chkClassesPerMonth.Checked Then
@@ -261,6 +263,7 @@ Public Class PostTuition
     Private Sub TDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TDate.ValueChanged
         ' Any date change overwrites the typed description, for example "March Tuition".
         TDesc.Text = Format(TDate.Value, "MMMM ") & "Tuition"
+        If chkClassesPerMonth.Checked Then chkClassesPerMonth_CheckedChanged(sender, e)
     End Sub
 
     Private Function DoW(ByVal DayNo As Integer) As Integer
@@ -289,8 +292,8 @@ Public Class PostTuition
         '' Count the # of Mon, Tues, Wed, etc in the Tuition Post Month
         ''   MonthFrame month calendar dates column order is 1 = Monday thru 7 - Sunday
         Dim Col(6) As Integer
-        ' Counts are taken from TDate only when the box is checked. Changing TDate afterwards does
-        ' not recount them.
+        ' Counts are taken from TDate only when the box is checked. Changing TDate while it is
+        ' checked recounts them.
         If chkClassesPerMonth.Checked = True Then
             Dim ndx, NumDaysInMonth As Integer
             For ndx = 0 To 6
@@ -463,5 +466,6 @@ Public Class PostTuition
                     Row.CT12 = -TAmt
                 End If
         End Select
+        ExecQuery("UPDATE Account SET CT" & Format(TDate.Value.Month, "00") & "=? WHERE AcctID=?", Row("CT" & Format(TDate.Value.Month, "00")), Row.AcctID)
     End Sub
 End Class
