@@ -39,6 +39,7 @@ Public Class PrintAcctTrans
 
         Dim rptDepTran As New ReportDocument
 
+        Try
         ' Index 0 selects the transactions report; any other index selects the pairs report.
         If TranOptions.CheckedIndex = 0 Then
             rptDepTran.FileName = oGlobal.ReportPath & "accttran.rpt"
@@ -61,12 +62,14 @@ Public Class PrintAcctTrans
         ReportDisplay.ShowDialog()
 
         ReportDisplay.Dispose()
+        Finally
         rptDepTran.Close()
         rptDepTran.Dispose()
         rptDepTran = Nothing
 
         Me.lblLoading.Visible = False
         Me.UseWaitCursor = False
+        End Try
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -80,6 +83,7 @@ Public Class PrintAcctTrans
         Dim PageSettings As New PageSettings
         Dim pDialog As New PrintDialog
 
+        Try
         If TranOptions.CheckedIndex = 0 Then
             rptDepTran.FileName = oGlobal.ReportPath & "accttran.rpt"
         Else
@@ -94,7 +98,6 @@ Public Class PrintAcctTrans
 
         oGlobal.SetDBLogonForReport(rptDepTran)
 
-        Try
             With pDialog
                 .AllowSelection = True
                 .AllowSomePages = True
@@ -107,11 +110,11 @@ Public Class PrintAcctTrans
                 End If
             End With
 
-            pDialog.Dispose()
         Catch exp As System.Exception
             MsgBox(exp.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
             rptDepTran.Dispose()
+            pDialog.Dispose()
         End Try
 
         Me.UseWaitCursor = False
