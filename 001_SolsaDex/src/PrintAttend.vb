@@ -41,9 +41,9 @@ Public Class PrintAttend
         Dim myPrintSettings As New Printing.PrinterSettings
         Dim myPageSettings As New Printing.PageSettings
         Dim myDialog As New PrintDialog
-        AttendSetup(myReport)
-        oGlobal.SetDBLogonForReport(myReport)
         Try
+            AttendSetup(myReport)
+            oGlobal.SetDBLogonForReport(myReport)
             myDialog.AllowSelection = True
             myDialog.AllowSomePages = True
             If myDialog.ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -51,13 +51,13 @@ Public Class PrintAttend
                 myPageSettings = myDialog.PrinterSettings.DefaultPageSettings
                 myReport.PrintToPrinter(myPrintSettings, myPageSettings, False)
             End If
-            myDialog.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
             ' Printing has finished here, so the report can be released. The display path keeps
             ' its report alive for the viewer.
             myReport.Dispose()
+            myDialog.Dispose()
         End Try
         lblLoading.Visible = False
         Me.UseWaitCursor = False
@@ -70,7 +70,11 @@ Public Class PrintAttend
         Dim myReport As New ReportDocument
         AttendSetup(myReport)
         oGlobal.SetDBLogonForReport(myReport)
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot myReport Then
+            CType(oldReport, ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
         lblLoading.Visible = False
         Me.UseWaitCursor = False
