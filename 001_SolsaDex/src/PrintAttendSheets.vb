@@ -39,13 +39,13 @@ Public Class PrintAttendSheets
         ' This lets the label and wait cursor paint before the report load blocks the UI thread.
         Application.DoEvents()
 
-        'Call procedure to set sort, and formulas
-        AttendSetup(myReport)
-
-        'Set Database Logon
-        oGlobal.SetDBLogonForReport(myReport)
-
         Try
+            'Call procedure to set sort, and formulas
+            AttendSetup(myReport)
+
+            'Set Database Logon
+            oGlobal.SetDBLogonForReport(myReport)
+
             myPrintDialog.AllowSelection = True
             myPrintDialog.AllowSomePages = True
             'Display the Print Dialog -> overrides report printer settings
@@ -58,8 +58,6 @@ Public Class PrintAttendSheets
                 'Print the report
                 myReport.PrintToPrinter(mypsSettings, myDefaultPageSettings, False)
             End If
-            'Clean up:  Release print dialog resources
-            myPrintDialog.Dispose()
 
         Catch ex As Exception
             MsgUsr = ex.Message
@@ -68,6 +66,8 @@ Public Class PrintAttendSheets
         Finally
             ' The report is disposed whether printing succeeded, failed or was cancelled.
             myReport.Dispose()
+            'Clean up:  Release print dialog resources
+            myPrintDialog.Dispose()
         End Try
 
         lblLoading.Visible = False
@@ -170,7 +170,11 @@ Public Class PrintAttendSheets
 
         'Set Database Logon
         oGlobal.SetDBLogonForReport(myReport)
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+        If TypeOf oldReport Is CrystalDecisions.CrystalReports.Engine.ReportDocument AndAlso oldReport IsNot myReport Then
+            CType(oldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
 
         lblLoading.Visible = False
