@@ -117,6 +117,7 @@ Public Class PrintConfirm
         lblLoading.Visible = True
         ' Lets the loading label paint before the report file loads.
         Application.DoEvents()
+        Try
         If ConfOption.CheckedIndex = 0 Then
             report.FileName = oGlobal.ReportPath & "acctcfrl.rpt"
         ElseIf ConfOption.CheckedIndex = 1 Then
@@ -138,7 +139,6 @@ Public Class PrintConfirm
         report.RecordSelectionFormula &= " and {Account.AcctID}=" & oGlobal.AcctID
         oGlobal.SetDBLogonForReport(report)
 
-        Try
 
             thePrintDialog.AllowSelection = True
             thePrintDialog.AllowSomePages = True
@@ -181,9 +181,9 @@ Public Class PrintConfirm
         ConfChk4.Checked = False
         Select Case ConfOption.Value
             Case 0 'long form
-                btnEMail.Enabled = True
+                btnEMail.Enabled = ToAddr.Enabled
             Case 1 'short
-                btnEMail.Enabled = True
+                btnEMail.Enabled = ToAddr.Enabled
                 ConfChk1.Enabled = False
                 ConfChk1.Checked = False
             Case 2 'postcard
