@@ -93,10 +93,12 @@ Public Class PrintRegistration
             oGlobal.SetDBLogonForReport(Rpt)
             Try
                 ' Every send overwrites the same regform.rtf. If export fails, the error is shown
-                ' and the email is still sent with this path attached.
+                ' and no email is sent.
                 Rpt.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.RichText, oGlobal.DBPath & "\Documents\regform.rtf")
             Catch ex As Exception
+                UseWaitCursor = False
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
+                Exit Sub
             Finally
                 Rpt.Dispose()
             End Try
@@ -128,6 +130,7 @@ Public Class PrintRegistration
         lblLoading.Visible = True
         Application.DoEvents()
 
+        Try
         Select Case RegFormList.CheckedIndex
             Case 0
                 Rpt.FileName = oGlobal.ReportPath & "acctregf.rpt"
@@ -148,7 +151,6 @@ Public Class PrintRegistration
         End If
 
         oGlobal.SetDBLogonForReport(Rpt)
-        Try
             pDialog.AllowSelection = False
             pDialog.AllowSomePages = False
             If pDialog.ShowDialog() = DialogResult.OK Then
