@@ -48,11 +48,11 @@ Public Class PrintStatistics
         lblLoading.Visible = True
         ' This lets the loading label paint before the report loads and blocks the form.
         Application.DoEvents()
-        ' AttendSetup sets the report file first, so the logon is applied to the loaded report.
-        AttendSetup(MyReport)
-        oGlobal.SetDBLogonForReport(MyReport)
-
         Try
+            ' AttendSetup sets the report file first, so the logon is applied to the loaded report.
+            AttendSetup(MyReport)
+            oGlobal.SetDBLogonForReport(MyReport)
+
             Pd.AllowSelection = True
             Pd.AllowSomePages = True
             If Pd.ShowDialog() = DialogResult.OK Then      'This opens the common PrintDialog settings dialog
@@ -61,13 +61,13 @@ Public Class PrintStatistics
 
                 MyReport.PrintToPrinter(myPS, Pgs, False) ' then you print the report
             End If
-            Pd.Dispose()
         Catch Ex As Exception
             ' Just catch it, since we do not know whether the "User" interrupted or there was a serious error.
             MsgBox(Ex.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
             ' The report is released whether printing finished, failed or was cancelled.
             MyReport.Dispose()
+            Pd.Dispose()
         End Try
 
         'Change mouse cursor
@@ -87,7 +87,11 @@ Public Class PrintStatistics
         oGlobal.SetDBLogonForReport(MyReport)
         ' This report is not disposed here, because the viewer keeps using it after this method
         ' returns.
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = MyReport
+        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot MyReport Then
+            CType(oldReport, ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
 
         'Change mouse cursor
