@@ -67,7 +67,7 @@ Public Class QBTransfer
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         OpenTransferFile.Title = "Select QuickBooks Interchange File Location"
-        OpenTransferFile.Filter = "QuickBooks IIF Files|iif"
+        OpenTransferFile.Filter = "QuickBooks IIF Files|*.iif"
         ' This takes the folder part of the current path. A bare file name gives "", which falls
         ' back to the Documents folder below.
         OpenTransferFile.InitialDirectory = Mid(AccountingPath.Text, 1, InStrRev(AccountingPath.Text, "\"))
@@ -340,6 +340,8 @@ Public Class QBTransfer
         'Need a summary Report.
         If CInt(RecCount.Text) = 0 Then
             MsgBox("There were no payments in the" & Chr(13) & "specified date range to transfer.", vbInformation, "QuickBooks Transfer")
+            Step1.Enabled = True
+            btnPrint.Enabled = True
             Exit Sub
         End If
 
@@ -360,7 +362,11 @@ Public Class QBTransfer
         If MsgBox("Display or Print Report?" & Chr(13) & _
             "Click 'Yes' to Display" & Chr(13) & _
             "Click 'No' to Print", vbQuestion + vbYesNo, "Display / Print Report") = vbYes Then
+            Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
             ReportDisplay.CrystalReportViewer1.ReportSource = newrpt
+            If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot newrpt Then
+                CType(oldReport, ReportDocument).Dispose()
+            End If
             ReportDisplay.Show()
         Else
             Try
