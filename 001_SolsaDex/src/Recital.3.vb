@@ -353,6 +353,10 @@ Partial Public Class Recital
                 RecitalTab.Tabs("Lighting").Enabled = True
                 RecitalTab.Tabs("Pictures").Enabled = True
                 RecitalTab.Tabs("Analysis").Enabled = True
+            Else
+                RecitalTab.Tabs("Lighting").Enabled = False
+                RecitalTab.Tabs("Pictures").Enabled = False
+                RecitalTab.Tabs("Analysis").Enabled = False
             End If
             RecitalTab.SelectedTab = RecitalTab.Tabs("Schedule")
             lblLoadingRecital.Visible = False
