@@ -46,10 +46,10 @@ Partial Public Class Recital
                 If db.getRecitalIDByName(RecitalName.Text) = 0 Then
                     RecitalID = db.addRecHdr(rec)
                     RecHdrTableAdapter.Fill(DB_Recital.RecHdr)
+                    RecitalFrame.Visible = False
                 Else
                     MsgBox(RecitalName.Text & vbCr & "is in use, please choose another name.", MsgBoxStyle.Information, "New Recital")
                 End If
-                RecitalFrame.Visible = False
             Case "C" ' Copy Recital
                 If db.getRecitalIDByName(RecitalName.Text) = 0 Then
                     ' The header is added first because its new ID is the target of the line copy
@@ -158,7 +158,7 @@ Partial Public Class Recital
             Dim newLine As Integer = ScheduleGrid.ActiveRow.Index + 1    'new RecitalT line position
             ' Save the class position before the refill and the hide, and restore it afterwards.
             Dim i As Integer = ClassGrid.ActiveRow.Index ' current ClassGrid location
-            ExecQuery("UPDATE RecitalT Set LineNo=LineNo+1 WHERE LineNo>=" & newLine)
+            ExecQuery("UPDATE RecitalT Set LineNo=LineNo+1 WHERE RecitalID=" & RecitalID & " AND LineNo>=" & newLine)
             With ClassGrid.ActiveRow
                 db.addRecitalT(RecitalID, newLine, .Cells("ClID").Value, .Cells("SongLen").Value, .Cells("SongNo").Value, .Cells("SongTitle").Value, _
                                #1/1/1900#, #1/1/1900#, "", "")
@@ -439,6 +439,7 @@ Partial Public Class Recital
         ' Using LineNo - 1 as a grid index relies on line numbers running 1, 2, 3... in grid
         ' order, which the renumbering in Remove keeps.
         LightingGrid.Rows(LineNo - 1).Cells("Lighting").Value = RLighting.Text
+        LightingGrid.Rows(LineNo - 1).Cells("SetChange").Value = RSetChange.Text
     End Sub
 #End Region
 End Class
