@@ -75,7 +75,7 @@ Partial Public Class Recital
 
             End If
             ' 1/1/1900 shows as blank date and time cells instead of a real date.
-            If CDate(e.Row.Cells("Picture").Value) = #1/1/1900# Then
+            If IsDBNull(e.Row.Cells("Picture").Value) OrElse CDate(e.Row.Cells("Picture").Value) = #1/1/1900# Then
                 e.Row.Cells("PDate").Value = ""
                 e.Row.Cells("PTime").Value = ""
 
@@ -85,7 +85,7 @@ Partial Public Class Recital
                 e.Row.Cells("PTime").Value = Format(e.Row.Cells("Picture").Value, "h:mm t")
             End If
 
-            If CDate(e.Row.Cells("Rehearsal").Value) = #1/1/1900# Then
+            If IsDBNull(e.Row.Cells("Rehearsal").Value) OrElse CDate(e.Row.Cells("Rehearsal").Value) = #1/1/1900# Then
                 e.Row.Cells("RDate").Value = ""
                 e.Row.Cells("RTime").Value = ""
             Else
@@ -232,7 +232,7 @@ Partial Public Class Recital
         CRMgr.delRecLines(RecitalID)
 
         'now loop through grid 
-        newRLine.SchID = 1
+        newRLine.SchID = oGlobal.SchID
         newRLine.RecitalID = RecitalID
 
         For i As Integer = 0 To (ScheduleGrid.Rows.Count - 1)
@@ -329,11 +329,11 @@ Partial Public Class Recital
         Dim PgSettings As New Drawing.Printing.PageSettings()
         Dim PrintDia1 As New PrintDialog()
 
+        Try
         RecitalReportSetup(repDocument)
 
         SetDBLogonForReport(repDocument)
 
-        Try
 
             PrintDia1.AllowSelection = True
             PrintDia1.AllowSomePages = True
@@ -349,6 +349,7 @@ Partial Public Class Recital
 
         Catch exp As System.Exception
             Console.WriteLine(exp.Message)
+            MsgBox(exp.Message, vbExclamation, "Print Recital Schedule")
 
         Finally
             repDocument.Close()
