@@ -273,7 +273,11 @@ Partial Public Class Recital
                 ' The conflict report is filtered by recital only.
                 RCReport.RecordSelectionFormula = "{RecitalConflict.RecitalID}=" & RecitalID
                 oGlobal.SetDBLogonForReport(RCReport)
+                Dim oldReport As Object = My.Forms.ReportDisplay.CrystalReportViewer1.ReportSource
                 My.Forms.ReportDisplay.CrystalReportViewer1.ReportSource = RCReport
+                If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot RCReport Then
+                    CType(oldReport, ReportDocument).Dispose()
+                End If
                 My.Forms.ReportDisplay.Show()
 
                 UseWaitCursor = False
@@ -282,7 +286,9 @@ Partial Public Class Recital
         End If
 
         ' The scan leaves the last row active, so the first row is made active again here.
-        ScheduleGrid.ActiveRow = ScheduleGrid.Rows(0)
+        If ScheduleGrid.Rows.Count > 0 Then
+            ScheduleGrid.ActiveRow = ScheduleGrid.Rows(0)
+        End If
         btnTestSchedule.Enabled = True
 
     End Sub
