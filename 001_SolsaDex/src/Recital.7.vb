@@ -107,7 +107,7 @@ Partial Public Class Recital
             Next intCl
 
             ' Any change from the all-star template means at least one student matched.
-            If Len(strParticipation) > 2 And strParticipation <> Strings.Left(" * * * * * *", RecitalList1.Rows.Count * 2) Then
+            If Len(strParticipation) >= 2 And strParticipation <> Strings.Left(" * * * * * *", RecitalList1.Rows.Count * 2) Then
                 ' update participation value if at least one dancer participates
                 '  add to Recital_Participation table in SQL Server
 
@@ -204,6 +204,7 @@ Partial Public Class Recital
         PaperSize = New PageSettings()
         PD = New PrintDialog()
 
+        Try
         crRpt.FileName = OGlobal.ReportPath & "\perfrmFP.rpt"
 
         crRpt.SetParameterValue("Recital1", f(0))
@@ -215,7 +216,6 @@ Partial Public Class Recital
 
         OGlobal.SetDBLogonForReport(crRpt)
 
-        Try
             PD.AllowSelection = True
             PD.AllowSomePages = True
             ' Nothing prints unless the dialog returns OK.
@@ -226,8 +226,9 @@ Partial Public Class Recital
             End If
             PD.Dispose()
         Catch myprn As Exception
-            ' Print errors only reach the console and no message is shown to the user.
+            ' Print errors are written to the console and shown to the user.
             Console.WriteLine(myprn.Message)
+            MsgBox(myprn.Message, MsgBoxStyle.Exclamation, "Print Analysis")
         Finally
             ' Finally releases the report whether printing succeeded, was cancelled or failed.
             crRpt.Close()
@@ -323,6 +324,7 @@ Partial Public Class Recital
                     If reader.Item("Rec5") Then Mid(strParticipation, 10, 1) = "5"
                     If reader.Item("Rec6") Then Mid(strParticipation, 12, 1) = "6"
                 End If
+                reader.Close()
                 ' Cut to two characters per listed recital so it matches the account column.
                 e.Row.Cells("Participation").Value = Strings.Left(strParticipation, RecitalList1.Rows.Count * 2)
 
