@@ -17,7 +17,7 @@ Public Class RecitalSong
          ' No colon means whole minutes, so "4" gives "04:00". A colon with nothing numeric after
          ' it gives zero seconds.
          If IPos = 0 Then
-            MinPart = CInt(SLen)
+            If IsNumeric(SLen) Then MinPart = CInt(SLen)
             SecPart = 0
          ElseIf IPos = 1 Then
             MinPart = 0
@@ -27,7 +27,7 @@ Public Class RecitalSong
                SecPart = 0
             End If
          Else
-            MinPart = CInt(Mid(SLen, 1, IPos - 1))
+            If IsNumeric(Mid(SLen, 1, IPos - 1)) Then MinPart = CInt(Mid(SLen, 1, IPos - 1))
             If IsNumeric(Mid(SLen, IPos + 1)) Then
                SecPart = CInt(Mid(SLen, IPos + 1))
             Else
