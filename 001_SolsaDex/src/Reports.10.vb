@@ -339,7 +339,7 @@ Partial Public Class Reports
             AttendPrintTeacher.Visible = True
             AttendPrintOptGroup.Visible = True
             AttendListTypeGroup.Visible = True
-            AttendListTypeOpt.Items(0).CheckState = True
+            AttendListTypeOpt.Items(0).CheckState = CheckState.Checked
         Else
             AttendDateChk.Visible = False
             ' Day 0 of next month rolls back to the last day of this month. In March this gives
