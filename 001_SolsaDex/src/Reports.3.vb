@@ -188,6 +188,7 @@ Partial Public Class Reports
         If oGlobal.School.EMailSrvr.ToLower = "notsetup" Or oGlobal.School.EMailSrvr.ToLower = "none" Then
             MsgBox("Your Email is not setup in DanceWorks." & Chr(13) & _
                 "Go to Setup System and click on 'Setup Email'", MsgBoxStyle.Information, "Email Not Setup")
+            Exit Sub
         End If
 
         ' Dispatch goes by the tab caption, so renaming a tab stops its email from being sent.
