@@ -119,14 +119,14 @@ Partial Public Class Reports
                     ' Only the "Account Groups" option limits the run to rows selected in the
                     ' grid. Every other option processes all rows.
                     If (StmtSelOpt2.Checked = False) Or acctRow.Selected Then
-                        AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+                        AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                         Application.DoEvents()
                         If StmtSelection(iID, chargeCode) Then
 
                             ' An account with a blank or whitespace-only e-mail is printed only
                             ' when printing was chosen (iMode 1). Otherwise it is skipped and not
                             ' counted.
-                            If Not String.IsNullOrWhiteSpace(acctRow.Cells("EMail").Value) Then
+                            If Not String.IsNullOrWhiteSpace(Convert.ToString(acctRow.Cells("EMail").Value)) Then
                                 ' Build sBody from global "Beginning" and "Ending" messages
                                 sBody = acctRow.Cells("FName").Value & " " & acctRow.Cells("LName").Value & ":" & vbCrLf & vbCrLf & oGlobal.School.EMailStm & vbCrLf & vbCrLf & oGlobal.School.EMailSig & vbCrLf
                                 '
@@ -230,6 +230,7 @@ Partial Public Class Reports
                                 oGlobal.SetDBLogonForReport(myReportDocument)
                                 Try
                                     myReportDocument.PrintToPrinter(prtSettings, pageSettings, False)
+                                    PrintCount.Text += 1
                                 Catch ex As Exception
                                     MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "Print Report Error")
                                 Finally
@@ -237,7 +238,6 @@ Partial Public Class Reports
                                     ' printing throws.
                                     myReportDocument.Dispose()
                                 End Try
-                                PrintCount.Text += 1
                             End If
                         End If
                     End If
