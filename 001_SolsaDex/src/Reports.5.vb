@@ -99,7 +99,7 @@ Partial Public Class Reports
 
                 For Each acRcd In DB_MainMenu.AccountMC.Rows
                     AcctNo = acRcd("AcctID")
-                    AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+                    AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                     Application.DoEvents()
                     ' StmtSelection decides from the account and charge filter whether this
                     ' account gets a statement at all. Accounts that fail it are neither mailed
@@ -107,7 +107,7 @@ Partial Public Class Reports
                     If StmtSelection(AcctNo, strCharge) Then
                         ' A blank or whitespace-only address routes the account to printing, and
                         ' only when PrtStatus is 1.
-                        If Not String.IsNullOrWhiteSpace(acRcd("EMail")) Then
+                        If Not String.IsNullOrWhiteSpace(Convert.ToString(acRcd("EMail"))) Then
                             strFCHLBack = acRcd("FName") & " " & acRcd("LName") & ":" & vbCrLf & vbCrLf & oGlobal.School.EMailStm & vbCrLf & vbCrLf & _
                                 oGlobal.School.EMailSig & vbCrLf
                             strPdfPath = EMailService.WriteStmt(AcctNo, StmtSDate.Value, StmtEDate.Value, _
@@ -228,15 +228,14 @@ Partial Public Class Reports
                                 ' A failure is shown in a message box, and the loop moves on to
                                 ' the next account.
                                 LtrReport.PrintToPrinter(PrtDoc, PDoc, False)
+                                ' Counted only when PrintToPrinter returns without throwing.
+                                PrintCount.Text += 1
                             Catch ex As Exception
                                 MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
                             Finally
                                 ' The report is disposed whether printing succeeded or failed.
                                 LtrReport.Dispose()
                             End Try
-                            ' This sits after the Try block, so a statement whose printing raised
-                            ' an error is still counted.
-                            PrintCount.Text += 1
                         End If
                     End If
                     Application.DoEvents()
@@ -318,12 +317,14 @@ Partial Public Class Reports
                             "to 'Active' or 'Individual' accounts.", _
                             MsgBoxStyle.Information, "E-Mail Confirmations")
                         Me.UseWaitCursor = False
+                        EmailStatus.Visible = False
                         Exit Sub
                 End Select
             Else
                 MsgBox("E-Mail Confirmations by the selected option is not supported.", _
                             MsgBoxStyle.Information, "E-Mail Confirmations")
                 Me.UseWaitCursor = False
+                EmailStatus.Visible = False
                 Exit Sub
             End If
 
@@ -344,9 +345,9 @@ Partial Public Class Reports
                 ' Account 10000 is never mailed or printed. When blnActive is True, unselected
                 ' rows are skipped as well.
                 If AcctNo <> 10000 AndAlso (Not blnActive Or AcctRow.Selected) Then
-                    AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+                    AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                     Application.DoEvents()
-                    If Not String.IsNullOrWhiteSpace(AcctRow.Cells("EMail").Value) Then
+                    If Not String.IsNullOrWhiteSpace(Convert.ToString(AcctRow.Cells("EMail").Value)) Then
                         ' The letter is built once per account, so retries resend the same text.
                         LtrStr = EMailService.WriteCfirm _
                             (oGlobal.SchID, AcctNo, blnTransAll, _
