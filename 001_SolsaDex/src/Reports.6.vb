@@ -102,12 +102,12 @@ Partial Public Class Reports
 
             Dim acctId As Integer = accountMcRow("AcctID")
 
-            AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+            AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
             Application.DoEvents()
 
             ' A blank or whitespace-only address counts as having no e-mail and goes to the print
             ' branch.
-            If Not String.IsNullOrWhiteSpace(accountMcRow("EMail")) Then
+            If Not String.IsNullOrWhiteSpace(Convert.ToString(accountMcRow("EMail"))) Then
                 ' Built once before the retry loop, so every retry resends the same body.
                 Dim mailstring As String = myMailer.WriteCfirm(oGlobal.SchID, acctId, lPrint, lAll, lRequired, lRequire, lElect)
 
@@ -329,10 +329,10 @@ Partial Public Class Reports
             ' are processed; otherwise every row is.
             If Not (AcctId = 10000) AndAlso (Not (InactiveFlag) Or accountRow.Selected) Then
 
-                AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+                AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                 Application.DoEvents()
 
-                If Not String.IsNullOrWhiteSpace(accountRow.Cells("EMail").Value) Then
+                If Not String.IsNullOrWhiteSpace(Convert.ToString(accountRow.Cells("EMail").Value)) Then
 
                     MsgText = accountRow.Cells("FName").Value & " " & accountRow.Cells("LName").Value & ":" & vbCrLf &
                               vbCrLf &
@@ -423,6 +423,7 @@ Partial Public Class Reports
 
                         Try
                             RegRprt.PrintToPrinter(PrinterSettings, PageSettings, False)
+                            Me.PrintCount.Text += 1
 
                         Catch ep As Exception
                             MsgBox(ep.Message, MsgBoxStyle.Information, "Print Report Error")
@@ -431,7 +432,6 @@ Partial Public Class Reports
                             ' Releases the report even when printing throws.
                             RegRprt.Dispose()
                         End Try
-                        Me.PrintCount.Text += 1
                     End If
                 End If
 
