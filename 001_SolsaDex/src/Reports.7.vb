@@ -74,7 +74,7 @@ Partial Public Class Reports
             Dim AcctID As Integer = AcctMCRow("AcctID")
             Dim ThisAcct As School
 
-            AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+            AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
             Application.DoEvents()
 
             If Not String.IsNullOrWhiteSpace(AcctMCRow("EMail")) Then
@@ -172,6 +172,9 @@ Partial Public Class Reports
                     oGlobal.SetDBLogonForReport(CrRptDoc)
                     Try
                         CrRptDoc.PrintToPrinter(PrintSettingsP, PageSettingsP, False)
+                        ' The label text is converted to a number and back. For example, "3" becomes
+                        ' "4".
+                        PrintCount.Text += 1
                     Catch EX As Exception
                         ' A print error is only reported, and the loop goes on to the next
                         ' account.
@@ -179,10 +182,6 @@ Partial Public Class Reports
                     Finally
                         CrRptDoc.Dispose()
                     End Try
-
-                    ' The label text is converted to a number and back. For example, "3" becomes
-                    ' "4".
-                    PrintCount.Text += 1
                 End If
             End If
 
@@ -298,7 +297,7 @@ Partial Public Class Reports
                 ' pass.
                 If Not (ActiveOnly) Or row.Selected Then
 
-                    AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+                    AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                     Application.DoEvents()
 
                     If Not String.IsNullOrWhiteSpace(row.Cells("EMail").Value) Then
@@ -383,13 +382,12 @@ Partial Public Class Reports
                             oGlobal.SetDBLogonForReport(CrRptDoc)
                             Try
                                 CrRptDoc.PrintToPrinter(PrintSettingsP, PageSettingsP, False)
+                                PrintCount.Text += 1
                             Catch EX As Exception
                                 MsgBox(EX.Message, vbInformation + vbOKOnly, "Print Report Error")
                             Finally
                                 CrRptDoc.Dispose()
                             End Try
-
-                            PrintCount.Text += 1
                         End If
                     End If
                 End If
