@@ -69,7 +69,7 @@ Partial Public Class Reports
 
         For Each row In DB_MainMenu.AccountMC.Rows
             Dim AcctID As Integer = row("AcctID")
-            AcctsProcessed.Value = AcctsProcessed.Value Mod 100
+            AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
             Application.DoEvents()
             ' An address that is blank or only spaces counts as no address, so the account goes to
             ' the print branch.
@@ -138,13 +138,13 @@ Partial Public Class Reports
                             ' A print failure is shown to the user and the loop continues with the
                             ' next account.
                             .PrintToPrinter(DefPrintSettings, DefPageSettings, False)
+                            PrintCount.Text += 1
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
                         Finally
                             .Dispose()
                         End Try
                     End With
-                    PrintCount.Text += 1
                 End If
             End If
             Application.DoEvents()
@@ -255,6 +255,8 @@ Done:
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
+            Report.Close()
+            Report.Dispose()
             DefPrintSettings = Nothing
             DefPageSettings = Nothing
         End Try
@@ -325,7 +327,7 @@ Done:
                 StuStatusList.SelectedIndex = 1
             Case "Mailing Labels"
                 MLStatus.SelectedIndex = 1
-                LabelTab.SelectedTab.Name = "StudentLabels"
+                LabelTab.SelectTab(StuidentLabels)
                 ' The handler is called directly so the label options are refreshed for the
                 ' current label tab.
                 LabelTab_SelectedIndexChanged(sender, e)
