@@ -432,12 +432,14 @@ Partial Public Class Reports
                 End If
             Next
             If TaxRec.EndsWith(" or ") Then
-                TaxRec = Microsoft.VisualBasic.Left(TaxRec, TaxRec.Length - 4) & " )"
+                TaxRec = Microsoft.VisualBasic.Left(TaxRec, TaxRec.Length - 4) & " ) and "
+            Else
+                TaxRec = ""
             End If
 
             ' The checked charge codes are ORed together, then ANDed in front of the existing
             ' formula. A trailing " and " is left for the status clause.
-            myReport.RecordSelectionFormula = TaxRec & " and " & myReport.RecordSelectionFormula & " and "
+            myReport.RecordSelectionFormula = TaxRec & myReport.RecordSelectionFormula & " and "
             myReport.SetParameterValue("SDate", TaxFDate.Value)
             myReport.SetParameterValue("EDate", TaxTDate.Value)
             myReport.SummaryInfo.ReportTitle = "AccountTaxCredit"
