@@ -182,9 +182,9 @@ Partial Public Class SetupSystem
 
             'Credit Card Processor
             If .CCProcessor = "PPAY" Then
-                CCProcessorList.SelectedIndex = 0
-                CCUserName.Text = ""
-                CCPassword.Text = ""
+                CCProcessorList.SelectedIndex = 1
+                CCUserName.Text = .CCUserName
+                CCPassword.Text = .CCPassword
             ElseIf .CCProcessor = "EVO" Then
                 CCProcessorList.SelectedIndex = 2
             Else
