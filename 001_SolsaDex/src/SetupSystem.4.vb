@@ -344,7 +344,7 @@ Partial Public Class SetupSystem
 
         Dim ofg As New OpenFileDialog
         ofg.Title = "Select QuickBooks Interchange File Location"
-        ofg.Filter = "QuickBooks IIF Files|iif"
+        ofg.Filter = "QuickBooks IIF Files|*.iif"
         ' This takes the text up to and including the last backslash. With no backslash, InStrRev
         ' returns 0 and the start folder is empty.
         ofg.InitialDirectory = Mid(AcctLinkPath.Text, 1, InStrRev(AcctLinkPath.Text, "\"))
@@ -353,8 +353,7 @@ Partial Public Class SetupSystem
         ofg.DefaultExt = "iif"
         ofg.CheckFileExists = False
         ofg.CheckPathExists = True
-        ofg.ShowDialog()
-        If ofg.FileName.Length > 0 Then
+        If ofg.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso ofg.FileName.Length > 0 Then
             ' Only the folder, with its trailing backslash, is kept. The file name is dropped, and
             ' FileName is preset, so it is normally non-empty.
             AcctLinkPath.Text = Mid(ofg.FileName, 1, InStrRev(ofg.FileName, "\"))
