@@ -380,6 +380,9 @@ Partial Public Class SetupSystem
     End Sub
 
     Private Sub TCTuition_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TCTuition.LostFocus
+        If IsNumeric(TCTuition.Text) = False Then
+            TCTuition.Text = "0"
+        End If
         TCTuition.Text = FormatNumber(CDec(TCTuition.Text), 2)
     End Sub
 
@@ -438,6 +441,9 @@ Partial Public Class SetupSystem
     End Sub
 
     Private Sub TTTuition_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TTTuition.LostFocus
+        If IsNumeric(TTTuition.Text) = False Then
+            TTTuition.Text = "0"
+        End If
         TTTuition.Text = FormatNumber(CDec(TTTuition.Text), 2)
     End Sub
 
