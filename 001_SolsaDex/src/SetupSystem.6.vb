@@ -122,7 +122,7 @@ Partial Public Class SetupSystem
     Private Sub btnCCTest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCCTest.Click
         If CCProcessorList.SelectedIndex = 2 Then
             Dim xTrans As New _transManager
-            If Microsoft.VisualBasic.Left(CCUserName.Text, CCUserName.TextLength - 2) = Microsoft.VisualBasic.Left(CCPassword.Text, CCPassword.TextLength - 2) Then
+            If CCUserName.TextLength >= 2 AndAlso CCPassword.TextLength >= 2 AndAlso Microsoft.VisualBasic.Left(CCUserName.Text, CCUserName.TextLength - 2) = Microsoft.VisualBasic.Left(CCPassword.Text, CCPassword.TextLength - 2) Then
                 CCUserName.Focus()
                 Me.UseWaitCursor = True
                 Me.Refresh()
@@ -207,19 +207,20 @@ Partial Public Class SetupSystem
 
             Dim oRDR As OleDb.OleDbDataReader = ExecQueryReturnDR("SELECT * FROM Account WHERE Status=0 and CCType>0 and CCConsentID=0 ORDER BY LName,FName")
             If oRDR.HasRows = False Then
+                oRDR.Close()
                 oRDR = ExecQueryReturnDR("SELECT * FROM Account WHERE Status=0 and CCNumber<>'' and CCConsentID=0 ORDER BY LName,FName")
             End If
             Do While oRDR.Read
                 iAcctID = oRDR.Item("AcctID")
                 sFName = oRDR.Item("FName")
                 sLName = oRDR.Item("LName")
-                sAdr = oRDR.Item("Address")
-                sCity = oRDR.Item("City")
+                sAdr = oRDR.Item("Address").ToString
+                sCity = oRDR.Item("City").ToString
                 sState = oRDR.Item("State")
-                sZip = oRDR.Item("ZipCode")
+                sZip = oRDR.Item("ZipCode").ToString
                 iCCType = oRDR.Item("CCType")
                 sCCNumber = oRDR.Item("CCNumber")
-                sCCExpire = oRDR.Item("CCExpire")
+                sCCExpire = oRDR.Item("CCExpire").ToString
                 If Not IsDBNull(oRDR.Item("CCCVV")) Then
                     sCCCVV = oRDR.Item("CCCVV")
                 Else
@@ -358,7 +359,7 @@ Partial Public Class SetupSystem
             Exit Sub
         End If
         Me.UseWaitCursor = True
-        If Microsoft.VisualBasic.Left(CCUserName.Text, CCUserName.TextLength - 2) = Microsoft.VisualBasic.Left(CCPassword.Text, CCPassword.TextLength - 2) Then
+        If CCUserName.TextLength >= 2 AndAlso CCPassword.TextLength >= 2 AndAlso Microsoft.VisualBasic.Left(CCUserName.Text, CCUserName.TextLength - 2) = Microsoft.VisualBasic.Left(CCPassword.Text, CCPassword.TextLength - 2) Then
             sCCType = Microsoft.VisualBasic.Left(CCUserName.Text, CCUserName.TextLength - 2)
             xCards = xSnapConvert.getSnapConvertData(sCCType)
             If xCards.Count = 0 Then
@@ -428,11 +429,14 @@ Partial Public Class SetupSystem
                         End Try
                         Try
                             ExecQuery("CREATE TABLE EVOSnap (SchID Integer, ServiceID Text(20), MerchantIDCardPresent Text(20), MerchantIDCardNotPresent Text(20))")
-                            ExecQuery("UPDATE EVOSnap SET SchID=1, ServiceID='" & Replace(oGlobal.EVOServiceID, "'", "''") & "', MerchantIDCardPresent='" & Replace(oGlobal.EVOMerchantIDCardPresent, "'", "''") & "', MerchantIDCardNotPresent='" & Replace(oGlobal.EVOMerchantIDCardNotPresent, "'", "''") & "'")
+                            ExecQuery("INSERT INTO EVOSnap (SchID, ServiceID, MerchantIDCardPresent, MerchantIDCardNotPresent) VALUES (?, ?, ?, ?)", oGlobal.SchID, oGlobal.EVOServiceID, oGlobal.EVOMerchantIDCardPresent, oGlobal.EVOMerchantIDCardNotPresent)
                         Catch ex2 As Exception
                             MsgBox("Error updating DBase" & iDBNumber.ToString("00") & vbCr & _
                             "Unable to add table 'EVOSnap'" & vbCr & _
                             ex2.Message)
+                            oGlobal.ConnectionString = sConnect
+                            resetConnections()
+                            Me.UseWaitCursor = False
                             Exit Sub
                         End Try
                     End Try
@@ -456,6 +460,7 @@ Partial Public Class SetupSystem
                                 End If
                             Catch ex As Exception
                                 ConvertProgress.Value = 0
+                                MsgBox("Error updating DBase" & iDBNumber.ToString("00") & vbCr & ex.Message, MsgBoxStyle.Critical, "Snap* Convert")
                                 Exit For
                             End Try
                         Next
