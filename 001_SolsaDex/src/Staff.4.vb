@@ -87,6 +87,7 @@ Partial Public Class Staff
         If StaffHours = 0 Then
             MsgBox("'Hours Worked' must not be zero.", MsgBoxStyle.Information)
             Hours.Focus()
+            Exit Sub
         Else
             ' Now is used as a fallback for whichever start or end text does not parse as a date.
             dSD = Now
@@ -327,11 +328,11 @@ Partial Public Class Staff
         ' DoEvents lets the wait cursor appear before the report loads.
         Me.UseWaitCursor = True : Application.DoEvents()
 
-        oRpt.FileName = oGlobal.ReportPath & "stfnote.rpt"
-        ' This limits the report to the current staff member.
-        oRpt.RecordSelectionFormula = "{Staff.StaffID}=" & CStr(oGlobal.StaffID)
-        oGlobal.SetDBLogonForReport(oRpt)
         Try
+            oRpt.FileName = oGlobal.ReportPath & "stfnote.rpt"
+            ' This limits the report to the current staff member.
+            oRpt.RecordSelectionFormula = "{Staff.StaffID}=" & CStr(oGlobal.StaffID)
+            oGlobal.SetDBLogonForReport(oRpt)
             PD.AllowSelection = False
             PD.AllowSomePages = False
             If PD.ShowDialog = DialogResult.OK Then
@@ -369,7 +370,7 @@ Partial Public Class Staff
 
     Private Sub SHr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SHr.SelectedIndexChanged
         ' While the end hour is still linked, it follows the start hour.
-        If SameHr Then EHr.SelectedIndex = SHr.SelectedIndex
+        If SameHr Then EHr.SelectedIndex = SHr.SelectedIndex : SameHr = True
         GetHours()
     End Sub
 
@@ -385,7 +386,7 @@ Partial Public Class Staff
     End Sub
 
     Private Sub SMin_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMin.SelectedIndexChanged
-        If SameMin Then EMin.SelectedIndex = SMin.SelectedIndex
+        If SameMin Then EMin.SelectedIndex = SMin.SelectedIndex : SameMin = True
         GetHours()
     End Sub
 
@@ -397,7 +398,7 @@ Partial Public Class Staff
     End Sub
 
     Private Sub SAmPm_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAmPm.SelectedIndexChanged
-        If SameAmPm Then EAmPm.SelectedIndex = SAmPm.SelectedIndex
+        If SameAmPm Then EAmPm.SelectedIndex = SAmPm.SelectedIndex : SameAmPm = True
         GetHours()
     End Sub
 
@@ -413,7 +414,8 @@ Partial Public Class Staff
 
     Private Sub EHr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EHr.SelectedIndexChanged
         GetHours()
-        ' This runs after GetHours. Any end-hour change unlinks it from the start hour.
+        ' This runs after GetHours. An end-hour change unlinks it from the start hour; the start-hour
+        ' handler links it again after its own change.
         SameHr = False
     End Sub
 
