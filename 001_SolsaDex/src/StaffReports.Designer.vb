@@ -245,7 +245,7 @@ Partial Class StaffReports
         Me.PhoneListGroup.Controls.Add(Me.chkEMail)
         Me.PhoneListGroup.Controls.Add(Me.chkAddress)
         Me.PhoneListGroup.Controls.Add(Me.chkPhone)
-        Me.PhoneListGroup.Location = New System.Drawing.Point(0, 8)
+        Me.PhoneListGroup.Location = New System.Drawing.Point(8, 200)
         Me.PhoneListGroup.Name = "PhoneListGroup"
         Me.PhoneListGroup.Size = New System.Drawing.Size(272, 100)
         Me.PhoneListGroup.TabIndex = 1
@@ -293,7 +293,6 @@ Partial Class StaffReports
         Me.TimeCardGroup.Controls.Add(Me.TimeCardGroupList)
         Me.TimeCardGroup.Controls.Add(Me.Label3)
         Me.TimeCardGroup.Controls.Add(Me.Label1)
-        Me.TimeCardGroup.Controls.Add(Me.PhoneListGroup)
         Me.TimeCardGroup.Controls.Add(Me.Label2)
         Me.TimeCardGroup.Controls.Add(Me.EDate)
         Me.TimeCardGroup.Controls.Add(Me.SDate)
@@ -613,6 +612,7 @@ Partial Class StaffReports
         Me.Controls.Add(Me.lblLoading)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.TimeCardGroup)
+        Me.Controls.Add(Me.PhoneListGroup)
         Me.Controls.Add(Me.btnPrint)
         Me.Controls.Add(Me.btnDisplay)
         Me.Controls.Add(Me.StaffReportGroup)
