@@ -74,7 +74,7 @@ Partial Public Class Student
         DB_Student.Student(0).School = Microsoft.VisualBasic.Left(StuSchool.Text, 20)
         DB_Student.Student(0).Discount = chkDiscount.Checked
         DB_Student.Student(0).TuitionSel = TuitionCalc.SelectedIndex
-        If IsDBNull(BirthDate.Value) Or BirthDate.Value = Nothing Then
+        If IsDBNull(BirthDate.Value) OrElse BirthDate.Value = Nothing Then
             DB_Student.Student(0).BirthDate = #01/01/1900#
         Else
             DB_Student.Student(0).BirthDate = BirthDate.Value
