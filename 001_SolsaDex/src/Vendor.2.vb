@@ -14,17 +14,17 @@ Partial Public Class Vendor
             DB_Vendor.Vendor(0).CustNo = CustNo.Text
             ' A blank date is stored as 1/1/1900. Vendor_Load turns that value back into DBNull,
             ' so the editor shows it as empty.
-            If IsDBNull(OrderDate.Value) Or OrderDate.Value = Nothing Then
+            If IsDBNull(OrderDate.Value) OrElse OrderDate.Value = Nothing Then
                 DB_Vendor.Vendor(0).OrderDate = #1/1/1900#
             Else
                 DB_Vendor.Vendor(0).OrderDate = OrderDate.Value
             End If
-            If IsDBNull(ReqDate.Value) Or ReqDate.Value = Nothing Then
+            If IsDBNull(ReqDate.Value) OrElse ReqDate.Value = Nothing Then
                 DB_Vendor.Vendor(0).ReqDate = #1/1/1900#
             Else
                 DB_Vendor.Vendor(0).ReqDate = ReqDate.Value
             End If
-            If IsDBNull(PictureDate.Value) Or PictureDate.Value = Nothing Then
+            If IsDBNull(PictureDate.Value) OrElse PictureDate.Value = Nothing Then
                 DB_Vendor.Vendor(0).PictureDate = #1/1/1900#
             Else
                 DB_Vendor.Vendor(0).PictureDate = PictureDate.Value
