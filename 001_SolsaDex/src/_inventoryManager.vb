@@ -9,7 +9,7 @@ Public Class _inventoryManager
 	''' </summary>
 	Public Sub newProduct(ByRef oProd As Product)
 		With oProd
-			.SchID = 1
+			.SchID = oGlobal.SchID
 			.InvID = 0
 			.VID = 0
 			.ProdCode = ""
@@ -35,11 +35,11 @@ Public Class _inventoryManager
 		End With
 	End Sub
 	Public Function addProduct(ByRef oInv As Product) As Integer
-		' The new InvID is one more than the highest InvID in SchID 1, e.g. 41 gives 42. It is
+		' The new InvID is one more than the highest InvID in the school, e.g. 41 gives 42. It is
 		' written back to oInv, which is ByRef, and also returned.
-		oInv.InvID = __DataBaseCore.ExecScalarII("SELECT MAX(InvID) FROM Inventory WHERE SchID=1") + 1
-		' SchID is always written as 1, whatever oInv.SchID holds.
-		__DataBaseCore.ExecQueryI("INSERT INTO Inventory (SchID, InvID, VID, ProdCode, Description, Department, Category, Style, [Size], Color, OnHand, MinQty, OrderQty, AvgCost, ListPrice, SalePrice, TotalSold, TotalRec, OnSale, Tax, LastSold, LastRec, Labels) VALUES ( 1, " & oInv.InvID & ", " & oInv.VID & ", '" & oInv.ProdCode.Replace("'", "''") & "', '" & oInv.Description.Replace("'", "''") & "', '" & oInv.Department.Replace("'", "''") & "', '" & oInv.Category.Replace("'", "''") & "', '" & oInv.Style.Replace("'", "''") & "', '" & oInv.Size.Replace("'", "''") & "', '" & oInv.Color.Replace("'", "''") & "', " & oInv.OnHand & ", " & oInv.MinQty & ", " & oInv.OrderQty & ", " & oInv.AvgCost & ", " & oInv.ListPrice & ", " & oInv.SalePrice & ", " & oInv.TotalSold & ", " & oInv.TotalRec & ", " & oInv.OnSale & ", " & oInv.Tax & ", '" & oInv.LastSold & "', '" & oInv.LastRec & "', " & oInv.Labels & " )")
+		oInv.InvID = __DataBaseCore.ExecScalarII("SELECT MAX(InvID) FROM Inventory WHERE SchID=" & oGlobal.SchID) + 1
+		' SchID is written as oGlobal.SchID, whatever oInv.SchID holds.
+		__DataBaseCore.ExecQueryI("INSERT INTO Inventory (SchID, InvID, VID, ProdCode, Description, Department, Category, Style, [Size], Color, OnHand, MinQty, OrderQty, AvgCost, ListPrice, SalePrice, TotalSold, TotalRec, OnSale, Tax, LastSold, LastRec, Labels) VALUES ( " & oGlobal.SchID & ", " & oInv.InvID & ", " & oInv.VID & ", '" & oInv.ProdCode.Replace("'", "''") & "', '" & oInv.Description.Replace("'", "''") & "', '" & oInv.Department.Replace("'", "''") & "', '" & oInv.Category.Replace("'", "''") & "', '" & oInv.Style.Replace("'", "''") & "', '" & oInv.Size.Replace("'", "''") & "', '" & oInv.Color.Replace("'", "''") & "', " & oInv.OnHand & ", " & oInv.MinQty & ", " & oInv.OrderQty & ", " & oInv.AvgCost & ", " & oInv.ListPrice & ", " & oInv.SalePrice & ", " & oInv.TotalSold & ", " & oInv.TotalRec & ", " & oInv.OnSale & ", " & oInv.Tax & ", '" & oInv.LastSold & "', '" & oInv.LastRec & "', " & oInv.Labels & " )")
 		Return oInv.InvID
 	End Function
 	''' <summary>
@@ -85,6 +85,7 @@ Public Class _inventoryManager
 		Dim tCn1 As ADODB.Connection = New ADODB.Connection
 		tCn1.Mode = ADODB.ConnectModeEnum.adModeReadWrite
 		tCn1.Open(tConn)
+		Try
 		Dim iRecs As ADODB.Recordset
 		iRecs = New ADODB.Recordset
 		iRecs.ActiveConnection = tCn1
@@ -105,7 +106,9 @@ Public Class _inventoryManager
 		iRecs.Fields.Item("Description").Value = Desc
 		iRecs.Update()
 		iRecs.Close()
-		tCn1.Close()
+		Finally
+			tCn1.Close()
+		End Try
 		tCn1 = Nothing
 		' OnHand falls and TotalSold rises by the positive Qty. The receipt row is written first,
 		' on its own connection, which is closed before this update.
@@ -117,6 +120,7 @@ Public Class _inventoryManager
 		Dim tCn1 As ADODB.Connection = New ADODB.Connection
 		tCn1.Mode = ADODB.ConnectModeEnum.adModeReadWrite
 		tCn1.Open(tConn)
+		Try
 		Dim iRecs As ADODB.Recordset
 		iRecs = New ADODB.Recordset
 		iRecs.ActiveConnection = tCn1
@@ -135,7 +139,9 @@ Public Class _inventoryManager
 		iRecs.Fields.Item("Description").Value = Desc
 		iRecs.Update()
 		iRecs.Close()
-		tCn1.Close()
+		Finally
+			tCn1.Close()
+		End Try
 		tCn1 = Nothing
 		' Received quantity is added to both OnHand and TotalRec, e.g. OnHand 5 plus 12 gives 17.
 		__DataBaseCore.ExecQueryI("Update Inventory Set LastRec='" & RDate & "', OnHand=OnHand+" & Qty & ", TotalRec=TotalRec+" & Qty & " where InvID=" & InvID)
