@@ -172,7 +172,7 @@ Partial Public Class SetupSystem
             If Classes > 0 Then
                 MsgBox("Class Room '" & Room & "' is used by " & Classes.ToString & " classes" & vbCr & "and cannot be deleted.", MsgBoxStyle.Information, "Delete Class Room")
             ElseIf MsgBox("Delete Class Room '" & Room & "' ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete Class Room") = MsgBoxResult.Yes Then
-                cSet.deleteClRoom(CInt(e.Cell.Row.Cells("RoomID").Value))
+                cSet.deleteClRoom(CInt(e.Cell.Row.Cells("RoomID").Value), oGlobal.SchID)
                 ClRoomTableAdapter.Fill(Me.DB_Setup.ClRoom)
             End If
         End If

@@ -94,7 +94,7 @@ Public Class _setupManager
     End Function
 
     Public Sub deleteAcctSource(ByVal SourceID As Integer, ByVal Source As String, ByVal SchID As Integer)
-        __DataBaseCore.ExecQuery("Delete from AcctSource where SourceID=" & SourceID)
+        __DataBaseCore.ExecQuery("Delete from AcctSource where SourceID=" & SourceID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Account Set Source='' where Source='" & Source.Replace("'", "''") & "' and SchID=" & SchID)
     End Sub
 
@@ -104,10 +104,10 @@ Public Class _setupManager
 
         Check = __DataBaseCore.ExecScalarI("SELECT SourceID FROM AcctSource WHERE Source='" & Source.Replace("'", "''") & "' and SchID=" & SchID)
         If Check = 0 Or Check = SourceID Then
-            oldSource = __DataBaseCore.ExecScalarStr("SELECT Source FROM AcctSource where SourceID=" & SourceID)
+            oldSource = __DataBaseCore.ExecScalarStr("SELECT Source FROM AcctSource where SourceID=" & SourceID & " and SchID=" & SchID)
             oldSource = Replace(oldSource, "'", "''")
             __DataBaseCore.ExecQuery("Update Account Set Source='" & Source.Replace("'", "''") & "' where Source='" & oldSource & "' and SchID=" & SchID)
-            __DataBaseCore.ExecQuery("Update AcctSource Set Source='" & Source.Replace("'", "''") & "' where SourceID=" & SourceID)
+            __DataBaseCore.ExecQuery("Update AcctSource Set Source='" & Source.Replace("'", "''") & "' where SourceID=" & SourceID & " and SchID=" & SchID)
             Return True
         Else
             Return False
@@ -135,18 +135,18 @@ Public Class _setupManager
     End Function
 
     Public Sub deleteAcctStuFee(ByVal FeeID As Integer, ByVal FeeDesc As String, ByVal SchID As Integer)
-        __DataBaseCore.ExecQuery("Delete from AcctStuFee where FeeID=" & FeeID)
+        __DataBaseCore.ExecQuery("Delete from AcctStuFee where FeeID=" & FeeID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Account Set AccountFee='<none>', AccountFeeAmount=0 where AccountFee='" & FeeDesc.Replace("'", "''") & "' and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set StudentFee='<none>', StudentFeeAmount=0 where StudentFee='" & FeeDesc.Replace("'", "''") & "' and SchID=" & SchID)
     End Sub
 
     Public Function updateAcctStuFee(ByVal SchID As Integer, ByVal FeeDesc As String, ByVal Amount As Decimal, ByVal FeeID As Integer) As Integer
         Dim oldFeeDesc As String
-        oldFeeDesc = __DataBaseCore.ExecScalarStr("Select FeeDesc from AcctStuFee where FeeID=" & FeeID)
+        oldFeeDesc = __DataBaseCore.ExecScalarStr("Select FeeDesc from AcctStuFee where FeeID=" & FeeID & " and SchID=" & SchID)
         oldFeeDesc = Replace(oldFeeDesc, "'", "''")
         __DataBaseCore.ExecQuery("Update Account Set AccountFee='" & FeeDesc.Replace("'", "''") & "' where AccountFee='" & oldFeeDesc & "' and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set StudentFee='" & FeeDesc.Replace("'", "''") & "' where StudentFee='" & oldFeeDesc & "' and SchID=" & SchID)
-        __DataBaseCore.ExecQuery("Update AcctStuFee Set FeeDesc='" & FeeDesc.Replace("'", "''") & "' , Amount=" & Amount & " where FeeID=" & FeeID)
+        __DataBaseCore.ExecQuery("Update AcctStuFee Set FeeDesc='" & FeeDesc.Replace("'", "''") & "' , Amount=" & Amount & " where FeeID=" & FeeID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -172,17 +172,17 @@ Public Class _setupManager
         Return ckClass
     End Function
 
-    Public Sub deleteClRoom(ByVal RoomID As Integer)
-        __DataBaseCore.ExecQuery("Delete from ClRoom where RoomID=" & RoomID)
+    Public Sub deleteClRoom(ByVal RoomID As Integer, ByVal SchID As Integer)
+        __DataBaseCore.ExecQuery("Delete from ClRoom where RoomID=" & RoomID & " and SchID=" & SchID)
     End Sub
 
     Public Function updateClRoom(ByVal SchID As Integer, ByVal RoomID As Integer, ByVal Room As String, ByVal Desc As String) As Integer
         Dim oldRoom As String
         oldRoom = Replace(Desc, "'", "''")
 
-        oldRoom = __DataBaseCore.ExecScalarStr("Select RoomName from ClRoom where RoomID=" & RoomID)
+        oldRoom = __DataBaseCore.ExecScalarStr("Select RoomName from ClRoom where RoomID=" & RoomID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Class Set ClRoom='" & Replace(Room, "'", "''") & "' where ClRoom='" & Replace(oldRoom, "'", "''") & "' and SchID=" & SchID)
-        __DataBaseCore.ExecQuery("Update ClRoom Set RoomName='" & Replace(Room, "'", "''") & "', Description='" & Desc.Replace("'", "''") & "' where RoomID=" & RoomID)
+        __DataBaseCore.ExecQuery("Update ClRoom Set RoomName='" & Replace(Room, "'", "''") & "', Description='" & Desc.Replace("'", "''") & "' where RoomID=" & RoomID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -210,16 +210,16 @@ Public Class _setupManager
     End Function
 
     Public Sub deleteStuDoctor(ByVal DoctorID As Integer, ByVal Doctor As String, ByVal SchID As Integer)
-        __DataBaseCore.ExecQuery("Delete from StuDoctor where DoctorID=" & DoctorID)
+        __DataBaseCore.ExecQuery("Delete from StuDoctor where DoctorID=" & DoctorID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set DrName='', DrPhone='' where DrName='" & Doctor.Replace("'", "''") & "' and SchID=" & SchID)
     End Sub
 
     Public Function updateStuDoctor(ByVal SchID As Integer, ByVal Doctor As String, ByVal newPhone As String, ByVal DoctorID As Integer) As Integer
         Dim oldDoctor As String
 
-        oldDoctor = __DataBaseCore.ExecScalarStr("Select Doctor from StuDoctor where DoctorID=" & DoctorID)
+        oldDoctor = __DataBaseCore.ExecScalarStr("Select Doctor from StuDoctor where DoctorID=" & DoctorID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set DrName='" & Doctor.Replace("'", "''") & "', DrPhone='" & Replace(newPhone, "'", "''") & "' where DrName='" & oldDoctor.Replace("'", "''") & "' and SchID=" & SchID)
-        __DataBaseCore.ExecQuery("Update StuDoctor Set Doctor='" & Doctor.Replace("'", "''") & "', Phone='" & Replace(newPhone, "'", "''") & "' where DoctorID=" & DoctorID)
+        __DataBaseCore.ExecQuery("Update StuDoctor Set Doctor='" & Doctor.Replace("'", "''") & "', Phone='" & Replace(newPhone, "'", "''") & "' where DoctorID=" & DoctorID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -247,17 +247,17 @@ Public Class _setupManager
     End Function
 
     Public Sub deleteStuSchool(ByVal SchoolID As Integer, ByVal School As String, ByVal SchID As Integer)
-        __DataBaseCore.ExecQuery("Delete from StuSchool where SchoolID=" & SchoolID)
+        __DataBaseCore.ExecQuery("Delete from StuSchool where SchoolID=" & SchoolID & " and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set School='' where School='" & School.Replace("'", "''") & "' and SchID=" & SchID)
     End Sub
 
     Public Function updateStuSchool(ByVal SchID As Integer, ByVal School As String, ByVal SchoolID As Integer) As Integer
         Dim oldSchool As String
 
-        oldSchool = __DataBaseCore.ExecScalarStr("Select School from StuSchool where SchoolID=" & SchoolID)
+        oldSchool = __DataBaseCore.ExecScalarStr("Select School from StuSchool where SchoolID=" & SchoolID & " and SchID=" & SchID)
 
         __DataBaseCore.ExecQuery("Update Student Set School='" & School.Replace("'", "''") & "' where School='" & Replace(oldSchool, "'", "''") & "' and SchID=" & SchID)
-        __DataBaseCore.ExecQuery("Update StuSchool Set School='" & School.Replace("'", "''") & "' where SchoolID=" & SchoolID)
+        __DataBaseCore.ExecQuery("Update StuSchool Set School='" & School.Replace("'", "''") & "' where SchoolID=" & SchoolID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -438,7 +438,7 @@ Public Class _setupManager
         Dim ck As Integer
         ck = __DataBaseCore.ExecScalarI("Select ChgID from ChgCode where GLNo='" & Replace(GLNo, "'", "''") & "' and SchID=" & SchID)
         If ck = 0 Or ck = ChgID Then
-            __DataBaseCore.ExecQuery("Update ChgCode set GLNo='" & Replace(GLNo, "'", "''") & "', ChgDesc='" & ChgDesc.Replace("'", "''") & "', Kind='" & Kind & "', Amount=" & Amt & ", Tax=" & Tax & " where ChgID=" & ChgID)
+            __DataBaseCore.ExecQuery("Update ChgCode set GLNo='" & Replace(GLNo, "'", "''") & "', ChgDesc='" & ChgDesc.Replace("'", "''") & "', Kind='" & Kind & "', Amount=" & Amt & ", Tax=" & Tax & " where ChgID=" & ChgID & " and SchID=" & SchID)
             __DataBaseCore.ExecQuery("Update Trans set GLNo='" & Replace(GLNo, "'", "''") & "' where (Type='C' or Type='R') and SchID=" & SchID & " and GLNo='" & Replace(OldGLNo, "'", "''") & "'")
             Return 0
         Else
@@ -509,7 +509,7 @@ Public Class _setupManager
 
     Public Function getUsers(ByVal SchID As Integer) As OleDb.OleDbDataReader
         Dim dr As OleDb.OleDbDataReader
-        dr = __DataBaseCore.ExecQueryReturnDR("Select UserName, Password, EMailAddr from Users where SchID=" & SchID & " order by UserName")
+        dr = __DataBaseCore.ExecQueryReturnDR("Select UserName, [Password], Email from Users where SchID=" & SchID & " order by UserName")
         Return dr
     End Function
 
