@@ -91,9 +91,9 @@ Public Class ClassMakeup
         For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In StudentGrid.Rows
             ' Stops on the first row, in display order, whose upper-cased name sorts at or after
             ' the typed text. This lands on the intended name only if rows are in ascending name
-            ' order. Roster-hidden rows are scanned too. Typing "SM" with no "SM" names stops on
+            ' order. Roster-hidden rows are skipped. Typing "SM" with no "SM" names stops on
             ' the next name after it, such as "SNOW".
-            If row.Cells("StuName").Value.ToString.ToUpper >= StuKeys.Text Then
+            If Not row.Hidden AndAlso row.Cells("StuName").Value.ToString.ToUpper >= StuKeys.Text Then
                 StudentGrid.Selected.Rows.Clear()
                 StudentGrid.ActiveRowScrollRegion.ScrollRowIntoView(row)
                 StudentGrid.ActiveRow = row
