@@ -381,14 +381,14 @@ Public Class MainMenu
         Else
             h = 0
         End If
-        m = Hours.Text.Substring(tlen)
+        m = Val(Hours.Text.Substring(tlen))
         m = m + h * 60
         h = m \ 60
         m = m Mod 60
         Hours.Text = Format(h, "#0") & ":" & Format(m, "00")
         StaffHours = h + m / 60
         ' PadRight(3) supplies the space before am/pm, e.g. "9:30 pm".
-        Dim dt As DateTime = DateAdd(DateInterval.Hour, StaffHours, CDate(SDate.Text & " " & SHr.Text & ":" & SMin.Text.PadRight(3) & SAmPm.Text))
+        Dim dt As DateTime = DateAdd(DateInterval.Minute, h * 60 + m, CDate(SDate.Text & " " & SHr.Text & ":" & SMin.Text.PadRight(3) & SAmPm.Text))
         Dim r As Integer
         Dim i As Integer = Math.DivRem(dt.Hour, 12, r)
         If r = 12 Or r = 0 Then
@@ -599,9 +599,9 @@ Public Class MainMenu
     Private Sub SHr_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SHr.LostFocus
         ' Typed text that isn't an hour from 1 to 12 is replaced from the current time.
         If IsNumeric(SHr.Text) = False Then
-            SHr.SelectedIndex = Now.Hour Mod 12 - 1
+            SHr.SelectedIndex = (Now.Hour + 11) Mod 12
         ElseIf CInt(SHr.Text) < 1 Or CInt(SHr.Text) > 12 Then
-            SHr.SelectedIndex = Now.Hour Mod 12 - 1
+            SHr.SelectedIndex = (Now.Hour + 11) Mod 12
         End If
     End Sub
 
@@ -643,9 +643,9 @@ Public Class MainMenu
 
     Private Sub EHr_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles EHr.LostFocus
         If IsNumeric(EHr.Text) = False Then
-            EHr.SelectedIndex = Now.Hour Mod 12 - 1
+            EHr.SelectedIndex = (Now.Hour + 11) Mod 12
         ElseIf CInt(EHr.Text) < 1 Or CInt(EHr.Text) > 12 Then
-            EHr.SelectedIndex = Now.Hour Mod 12 - 1
+            EHr.SelectedIndex = (Now.Hour + 11) Mod 12
         End If
     End Sub
 
