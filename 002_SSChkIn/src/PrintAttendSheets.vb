@@ -42,6 +42,7 @@ Public Class PrintAttendSheets
         Dim myPrinterSettings As PrinterSettings = New PrinterSettings
         Dim myPageSettings As PageSettings = New PageSettings
         Dim printDialog As PrintDialog = New PrintDialog
+        Try
 
         ' Option values 0 to 3 map to the 10, 6, 17 and 1 column layouts; any other value leaves
         ' FileName unset.
@@ -109,7 +110,6 @@ Public Class PrintAttendSheets
         ' Done after FileName is set, since the logon applies to the loaded report.
         oGlobal.SetDBLogonForReport(rpt)
 
-        Try
             printDialog.AllowSelection = False
             printDialog.AllowSomePages = False
 
@@ -119,13 +119,13 @@ Public Class PrintAttendSheets
                 myPageSettings = printDialog.PrinterSettings.DefaultPageSettings
                 rpt.PrintToPrinter(myPrinterSettings, myPageSettings, False)
             End If
-            ' Clean up the printer dialog.
-            printDialog.Dispose()
         Catch Ex As Exception
             ' The error is shown and swallowed, so the loading label and wait cursor are still
             ' reset below.
             MsgBox(Ex.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
+            ' Clean up the printer dialog.
+            printDialog.Dispose()
             rpt.Dispose()
         End Try
         lblLoading.Visible = False
@@ -140,7 +140,7 @@ Public Class PrintAttendSheets
         Application.DoEvents()
 
         Dim rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-
+        Try
 
         Select Case AttendListTypeOpt.Value
             Case 0
@@ -203,6 +203,10 @@ Public Class PrintAttendSheets
         ' viewer still reads from it.
         ReportDisplay.CrystalReportViewer1.ReportSource = rpt
         ReportDisplay.Show()
+        Catch Ex As Exception
+            MsgBox(Ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            rpt.Dispose()
+        End Try
         lblLoading.Visible = False
         Me.UseWaitCursor = False
 
