@@ -29,11 +29,12 @@ Public Class PrintCheckIn
 
         Dim IGMgr As New _chkinManager
         Dim dr As Data.OleDb.OleDbDataReader
-        ' DISTINCT lists each date once, newest first, and only rows for SchID 1.
-        dr = __DataBaseCore.ExecQueryReturnDR("SELECT DISTINCT(CDate) FROM SChkInLog WHERE SchID=1 ORDER BY CDate DESC")
+        ' DISTINCT lists each date once, newest first, and only rows for oGlobal.SchID.
+        dr = __DataBaseCore.ExecQueryReturnDR("SELECT DISTINCT(CDate) FROM SChkInLog WHERE SchID=? ORDER BY CDate DESC", oGlobal.SchID)
         Do While dr.Read
             ChkInDateList.Items.Add(dr.Item("CDate"))
         Loop
+        dr.Close()
         ' Saved for the FormClosing handler; it must be read before any list click changes the
         ' main screen's date.
         ChkInDate = StudentCheckIn.ChkInDate.Value
@@ -64,6 +65,7 @@ Public Class PrintCheckIn
                 StudentCheckIn.UltraGridPrintDocument1.DocumentName = "Student Check In Log"
                 StudentCheckIn.UltraGridPrintDocument1.Grid = StudentCheckIn.ChkInGrid
                 StudentCheckIn.UltraGridPrintDocument1.PrinterSettings = printDialog1.PrinterSettings
+                StudentCheckIn.UltraGridPrintDocument1.DefaultPageSettings = pageSetup
                 StudentCheckIn.UltraGridPrintDocument1.Print()
             End If
         Catch ex As Exception
