@@ -343,14 +343,21 @@ Public Class StudentCheckIn
         ' This polling loop runs on the UI thread, so Load does not return until the port closes.
         ' DoEvents keeps the form responsive meanwhile. Closing the port in FormClosing or Cancel
         ' ends the loop.
+        Dim SerialBuf As String = ""
         Do
             Try
                 Do
                     If CommPort.BytesToRead > 0 Then
-                        ScanKey.Text = CommPort.ReadExisting
+                        SerialBuf &= CommPort.ReadExisting
+                    End If
+                    ' A scan may arrive in several reads, so characters are collected until the
+                    ' scanner's terminator (a control character) has been received.
+                    If SerialBuf.Length > 0 AndAlso Char.IsControl(SerialBuf(SerialBuf.Length - 1)) Then
+                        ScanKey.Text = SerialBuf
+                        SerialBuf = ""
                         ' The last character read is dropped as the scanner's terminator. For
                         ' example, a read of "12345" plus one terminator character leaves "12345"
-                        ' in the box. BytesToRead > 0 guarantees at least one character, so the
+                        ' in the box. The buffer holds at least one character here, so the
                         ' length never goes below 0.
                         ScanKey.Text = Microsoft.VisualBasic.Left(ScanKey.Text, ScanKey.Text.Length - 1)
                         GotScanKey()
