@@ -155,7 +155,7 @@ Public Class AddItem
             Description.Text = "-"
         End If
 
-        IO.SchID = 1
+        IO.SchID = oGlobal.SchID
         IO.InvID = 0
         IO.VID = VendorList.SelectedValue
         IO.ProdCode = ProdCode.Text
