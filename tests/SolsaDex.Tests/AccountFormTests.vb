@@ -263,6 +263,18 @@ Public Class AccountFormTests
         Assert.Equal("Denver|Smyth", Row("SELECT City, LName FROM Account WHERE AcctID=?", Smith))
     End Sub
 
+    ''' <summary>Parent e-mail addresses stored on the account are kept when the account is saved.</summary>
+    <Fact>
+    Public Sub ParentEMailsAreKeptOnSave()
+        TestDb.NewSession()
+        Seed()
+        ExecQuery("UPDATE Account SET P1EMail=?, P2EMail=? WHERE AcctID=?", "mom@example.com", "dad@example.com", Jones)
+        Dim f As Account = OpenAccount(Jones)
+        f.City.Text = "Ogden"
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("mom@example.com|dad@example.com|Ogden", Row("SELECT P1EMail, P2EMail, City FROM Account WHERE AcctID=?", Jones))
+    End Sub
+
     ''' <summary>Loading keeps the account's own fee amount; only a fee the user picks takes the list amount.</summary>
     <Fact>
     Public Sub FeeTakesTheListAmountOnlyWhenPicked()
