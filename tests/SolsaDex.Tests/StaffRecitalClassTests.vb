@@ -297,6 +297,20 @@ Public Class StaffRecitalClassTests
         Assert.Equal(2, ExecScalarI("SELECT COUNT(*) FROM ClRoster WHERE ClID=?", ballet))
     End Sub
 
+    ''' <summary>After Clear, a new class saved with the copy box still checked takes no students.</summary>
+    <Fact>
+    Public Sub ClearedCopyTakesNoRoster()
+        TestDb.NewSession()
+        NewStudent("Sue", "Smith", NewClass("BALLET", 1, "1600"))
+        Dim ac As AddClasses = OpenAddClasses()
+        Click(ac.ClassGrid, 0, "Copy")
+        ac.ChkCopyEnroll.Checked = True
+        Press(ac.btnClear)
+        FillClass(ac, "TAP", 3, #1/1/1900 4:00:00 PM#, 0, 0)
+        Press(ac.btnSave)
+        Assert.Equal(0, ExecScalarI("SELECT COUNT(*) FROM ClRoster WHERE ClID=(SELECT MAX(ClID) FROM Class)"))
+    End Sub
+
     <Fact>
     Public Sub ClassEditedOnClassScreenIsSavedWithItsNewTeacher()
         TestDb.NewSession()
