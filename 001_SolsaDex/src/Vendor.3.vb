@@ -73,7 +73,9 @@ Partial Public Class Vendor
     End Sub
 
     Private Sub SalesTax_LostFocus(sender As Object, e As EventArgs) Handles SalesTax.LostFocus
-        If IsNumeric(SalesTax.Text) Then
+        If SalesTax.Text = FormatPercent(STaxAmt, 3) Then
+            ' Text still shows the current rate as formatted, so the rate is kept.
+        ElseIf IsNumeric(SalesTax.Text) Then
             STaxAmt = SalesTax.Text
             ' A value of 1 or more is read as a whole percent and a smaller one as a fraction.
             ' 7.25 and 0.0725 both store 0.0725 and show "7.250%". An entry of 0.5 therefore means
