@@ -29,7 +29,10 @@ Partial Public Class OnlineRegAcct
     Private Sub DiscountTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.LostFocus
         ' The key filter allows more than one ".", so text like "1.2.3" can get here. It falls
         ' back to a zero discount.
-        If Not IsNumeric(DiscountTextBox.Text) Then
+        If DiscountTextBox.Text.EndsWith("%") AndAlso IsNumeric(DiscountTextBox.Text.TrimEnd("%"c)) Then
+            ' Text already shown as a percent is read back as its fraction.
+            DiscAmount = CSng(DiscountTextBox.Text.TrimEnd("%"c)) / 100
+        ElseIf Not IsNumeric(DiscountTextBox.Text) Then
             DiscAmount = 0
         Else
             DiscAmount = CSng(DiscountTextBox.Text)
