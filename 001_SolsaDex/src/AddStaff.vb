@@ -46,7 +46,7 @@ Public Class AddStaff
             FName.Text = "-"
         End If
 
-        Rec.SchID = 1
+        Rec.SchID = oGlobal.SchID
         ' The stored staff type is the list position, so reordering the combo items changes saved
         ' values; 0 is "Teacher".
         Rec.StaffType = StfType.SelectedIndex
