@@ -127,6 +127,53 @@ Public Class StudentClassTests
         Assert.Equal(1, DbInt("SELECT ClWait FROM Class WHERE ClID=?", ballet))
     End Sub
 
+    ''' <summary>Opened for the wait list, a class button still wait-lists after the sort order reloads the classes.</summary>
+    <Fact>
+    Public Sub TheWaitListWindowStillWaitListsAfterASortChange()
+        TestDb.NewSession()
+        Dim amy As Integer = Stu(Acct("Ann", "Smith"), "Amy")
+        Dim ballet As Integer = Cls("Ballet", 1, "1600", 60, 40)
+        ProgramIcons()
+        oGlobal.StuID = amy
+        Dim screen As SolsaDex.Student = SolsaDex.My.MyProject.Forms.Student
+        screen.Show()
+        screen.StudentTab.SelectedTab = screen.StudentTab.Tabs("StuWaitList")
+        Application.DoEvents()
+        Ui.Run(Sub() screen.btnWaitList.PerformClick(), onForm:=OnDialog(Of Enroll)(
+            Sub(e)
+                e.ClSortOpt.CheckedIndex = (e.ClSortOpt.CheckedIndex + 1) Mod 4
+                ClickCell(e.ClassGrid, "Enroll", RowOf(e.ClassGrid, "ClID", ballet))
+                e.btnExit.PerformClick()
+            End Sub))
+        screen.Dispose()
+        Assert.Equal(0, DbInt("SELECT COUNT(*) FROM ClRoster WHERE StuID=?", amy))
+        Assert.Equal(1, DbInt("SELECT COUNT(*) FROM ClWaitList WHERE StuID=? AND ClID=?", amy, ballet))
+    End Sub
+
+    ''' <summary>The school's percent discount, shown as a percent, is kept when the user leaves its box unedited.</summary>
+    <Fact>
+    Public Sub APercentDiscountLeftUneditedIsKept()
+        TestDb.NewSession()
+        oGlobal.School.DiscType = False
+        oGlobal.School.DiscAmount = 0.1
+        Dim amy As Integer = Stu(Acct("Ann", "Smith"), "Amy")
+        __DataBaseCore.ExecQuery("UPDATE Student SET Discount=1 WHERE StuID=?", amy)
+        Dim ballet As Integer = Cls("Ballet", 1, "1600", 60, 40)
+        ProgramIcons()
+        oGlobal.StuID = amy
+        Dim screen As SolsaDex.Student = SolsaDex.My.MyProject.Forms.Student
+        screen.Show()
+        Application.DoEvents()
+        Ui.Run(Sub() screen.btnEnroll.PerformClick(), onForm:=OnDialog(Of Enroll)(
+            Sub(e)
+                GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(e.DiscountTextBox, {EventArgs.Empty})
+                ClickCell(e.ClassGrid, "Enroll", RowOf(e.ClassGrid, "ClID", ballet))
+                e.btnExit.PerformClick()
+            End Sub))
+        screen.Dispose()
+        Assert.Equal(36D, Roster(amy, ballet))
+    End Sub
+
     ''' <summary>Enrolling twice in a class is refused; a class at an overlapping time is reported and skipped on No.</summary>
     <Fact>
     Public Sub EnrollRefusesTheSameClassAndReportsATimeConflict()
