@@ -458,7 +458,7 @@ Public Class ProcessCCards
         End If
         ' The # delimiters are Jet/Access date syntax. Oldest charges come first, so the payment
         ' settles them in date order within the From/To range.
-        strq = strq & " and TDate>=#" & FDate.Value & "# and TDate<=#" & TDate.Value & "# and AcctID=" & AcctID & " order by TDate"
+        strq = strq & " and TDate>=#" & FDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and TDate<=#" & TDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and AcctID=" & AcctID & " order by TDate"
         tdata = oTrans.getTrans(strq)
         While tdata.Read
             tid = CInt(tdata.Item("TID"))
