@@ -246,8 +246,8 @@ Public Class ClearDBase
                 ' InactiveDate is set to today. If the inactive delete cutoff is left at today,
                 ' accounts marked here are not removed in the same run, because that test needs a
                 ' date at least one day earlier.
-                ExecQuery("UPDATE Account SET Status=1, InactiveDate=#" & Now.Date & "# WHERE Status=0 and SchID=" & oGlobal.SchID)
-                ExecQuery("UPDATE Student SET Status=1, InactiveDate=#" & Now.Date & "# WHERE Status=0 and SchID=" & oGlobal.SchID)
+                ExecQuery("UPDATE Account SET Status=1, InactiveDate=#" & Now.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# WHERE Status=0 and SchID=" & oGlobal.SchID)
+                ExecQuery("UPDATE Student SET Status=1, InactiveDate=#" & Now.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# WHERE Status=0 and SchID=" & oGlobal.SchID)
                 ExecQuery("UPDATE Class SET ClCur=0 WHERE SchID=" & oGlobal.SchID)
             End If
             ProgressBar1.PerformStep()
