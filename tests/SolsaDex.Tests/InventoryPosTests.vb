@@ -207,6 +207,21 @@ Public Class InventoryPosTests
         Assert.Equal(100, DbInt("SELECT Drawer FROM School WHERE SchID=1"))
     End Sub
 
+    ''' <summary>On a machine whose culture writes a decimal comma, an invoice header is stored with its cents.</summary>
+    <Fact>
+    Public Sub InvoiceAmountsAreStoredUnderADecimalCommaCulture()
+        TestDb.NewSession()
+        Dim was As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim invoice As Integer
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            invoice = New _posManager().addPInvHdr(1, New PInvHdr With {.SchID = 1, .AcctID = 10000, .InvDate = Today, .PmtTotal = 30D, .InvTotal = 26.5D, .ST1 = 1.5D, .Change = 3.5D, .Status = "N"c})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = was
+        End Try
+        Assert.Equal({2650, 150, 350}, {DbInt("SELECT InvTotal*100 FROM PInvHdr WHERE InvoiceID=?", invoice), DbInt("SELECT ST1*100 FROM PInvHdr WHERE InvoiceID=?", invoice), DbInt("SELECT Change*100 FROM PInvHdr WHERE InvoiceID=?", invoice)})
+    End Sub
+
     <Fact>
     Public Sub ShowsPOSReports()
         TestDb.NewSession()
