@@ -251,6 +251,15 @@ Public Class UpkeepTests
         Assert.Equal({"""Last Name"",", """Smith"","}, File.ReadAllLines(csv))
     End Sub
 
+    ''' <summary>Export by class with no class row chosen asks for a class instead of failing.</summary>
+    <Fact>
+    Public Sub ExportByClassAsksForAClassWhenNoneIsChosen()
+        Dim csv As String = Path.Combine(TestDb.NewSession(), "class.csv")
+        Dim de As DataExport = OpenExport(2)
+        de.optActiveClass.Checked = True
+        Assert.Equal("Please select a class.", Export(de, csv).Single())
+    End Sub
+
 #End Region
 
 #Region "QuickBooks transfer"
