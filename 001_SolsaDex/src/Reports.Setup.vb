@@ -998,7 +998,10 @@ Partial Public Class Reports
             End Select
             ' A birth date of 1/1/1900 or none means it was never entered.
             If IsDate(e.Row.Cells("BirthDate").Value) AndAlso Year(e.Row.Cells("BirthDate").Value) > 1900 Then
-                e.Row.Cells("Age").Value = DateDiff(DateInterval.Month, CDate(e.Row.Cells("BirthDate").Value), Now) \ 12
+                Dim BDate As Date = CDate(e.Row.Cells("BirthDate").Value)
+                Dim Age As Integer = DateDiff(DateInterval.Year, BDate, Today)
+                If BDate.AddYears(Age) > Today Then Age -= 1
+                e.Row.Cells("Age").Value = Age
             Else
                 e.Row.Cells("Age").Value = ""
             End If
