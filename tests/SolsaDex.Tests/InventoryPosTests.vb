@@ -172,6 +172,19 @@ Public Class InventoryPosTests
     End Sub
 
     <Fact>
+    Public Sub CancelledLabelPrintKeepsTheLabels()
+        TestDb.NewSession()
+        Dim invID As Integer = Stock("TUTU", 25D, 10, 1)
+        Call New _inventoryManager().updateProductLabels(invID, 3)
+        Dim l As InventoryLabels = SolsaDex.My.MyProject.Forms.InventoryLabels
+        l.Show()
+        Application.DoEvents()
+        Ui.Run(AddressOf l.btnPrint.PerformClick, DialogResult.Cancel)
+        l.Close()
+        Assert.Equal(3, __DataBaseCore.ExecScalarII("SELECT Labels FROM Inventory WHERE InvID=?", invID))
+    End Sub
+
+    <Fact>
     Public Sub SellsForCashAndClosesOutTheDay()
         TestDb.NewSession()
         Dim invID As Integer = Stock("TUTU", 25D, 5, 1)
@@ -415,6 +428,23 @@ Public Class InventoryPosTests
         Dim row As Integer = RowOf(inv.DepartmentGrid, "Department", "DEPT1")
         Assert.Contains("in use", Ui.Run(Sub() ClickCell(inv.DepartmentGrid, "Delete", row)).Single())
         Assert.Equal(1, __DataBaseCore.ExecScalarII("SELECT COUNT(*) FROM InvDepartment WHERE Department='DEPT1'"))
+    End Sub
+
+    ''' <summary>Receive after an Adjust left the count in the box: the total is one unit at the average cost.</summary>
+    <Fact>
+    Public Sub ReceiveAfterAdjustTotalsOneUnit()
+        TestDb.NewSession()
+        Stock("LEO", 25D, 10, 1)
+        Dim inv As Inventory = SolsaDex.My.MyProject.Forms.Inventory
+        inv.Show()
+        Application.DoEvents()
+        inv.InventoryTab.SelectedIndex = 1
+        inv.btnAdjust.PerformClick()
+        inv.btnCancel.PerformClick()
+        inv.btnReceive.PerformClick()
+        Assert.Equal("12.50", inv.TotalCost.Text)
+        Press(inv.btnReceiveIssue)
+        Assert.Equal(12.5D, CDec(inv.InventoryGrid2.ActiveRow.Cells("AvgCost").Value))
     End Sub
 
     ''' <summary>
