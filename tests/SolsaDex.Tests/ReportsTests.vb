@@ -223,6 +223,23 @@ Public Class ReportsTests
         Assert.Equal({"ann@example.com"}, Recipients(before))
     End Sub
 
+    ''' <summary>An account whose e-mail is null in the data is passed over like one with a blank address.</summary>
+    <Fact>
+    Public Sub ConfirmationsPassOverANullEMail()
+        TestDb.NewSession()
+        Seed()
+        ExecQuery("UPDATE Account SET EMail=NULL WHERE AcctID=?", Brown)
+        ExecQuery("INSERT INTO AcctMail (SchID, AcctID, MCode) VALUES (1,?,?)", Brown, "NEWS")
+        UseTestMailServer()
+        Dim r As Reports = Open()
+        ChooseTab(r, 2)
+        r.AcctRepOpt1.Checked = True
+        Assert.Contains("Confirmations E-Mailed: 2" & vbCr & "Confirmations Printed:  0", EMail(r))
+        r.AcctSelOpt2.Checked = True
+        r.MailCodeGrid.ActiveRow = r.MailCodeGrid.Rows(0)
+        Assert.Contains("Confirmations E-Mailed: 1" & vbCr & "Confirmations Printed:  0", EMail(r))
+    End Sub
+
     <Fact>
     Public Sub EMailsTaxCreditReportsToAccountsThatPaid()
         TestDb.NewSession()
