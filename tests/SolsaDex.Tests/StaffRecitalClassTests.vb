@@ -684,6 +684,23 @@ Public Class StaffRecitalClassTests
         Assert.Equal(" 1 2", Rows(r.AcctList1).Single(Function(x) Not x.Hidden).Cells("Participation").Value)
     End Sub
 
+    ''' <summary>Participation counts with one recital listed (the other removed); its students are recorded.</summary>
+    <Fact>
+    Public Sub ParticipationInOneRecitalIsRecorded()
+        TestDb.NewSession()
+        Dim ballet As Integer = NewClass("BALLET", 1, "1600")
+        Dim sue As Integer = NewStudent("Sue", "Smith", ballet)
+        NewRecital("Spring", ballet)
+        NewRecital("Summer")
+        Dim r As Recital = OpenRecital()
+        r.RecitalTab.SelectedTab = r.RecitalTab.Tabs("Analysis")
+        Click(r.RecitalGrid1, RowOf(r.RecitalGrid1, "RecitalName", "Spring"), "Add")
+        Click(r.RecitalGrid1, RowOf(r.RecitalGrid1, "RecitalName", "Summer"), "Add")
+        Click(r.RecitalList1, 1, "Remove")
+        Assert.Contains("1 accounts participating", Press(r.btnTryParticipation).Single())
+        Assert.Equal(sue & " 1", ExecScalarStr("SELECT StuID || ' ' || ABS(Rec1) FROM RecitalFamily"))
+    End Sub
+
     <Fact>
     Public Sub ViewOnAScheduledSongShowsThatClassRoster()
         TestDb.NewSession()
