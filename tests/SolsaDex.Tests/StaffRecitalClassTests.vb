@@ -764,6 +764,18 @@ Public Class StaffRecitalClassTests
         Assert.Equal(String.Join(" ", spring, sue, ballet, 1, tap, 3), ExecScalarStr("SELECT RecitalID || ' ' || StuID || ' ' || ClID1 || ' ' || Seq1 || ' ' || ClID2 || ' ' || Seq2 FROM RecitalConflict"))
     End Sub
 
+    ''' <summary>After a recital with songs, one with none: the line tabs close and the schedule test finds nothing.</summary>
+    <Fact>
+    Public Sub EmptyScheduleClosesLineTabsAndTestsClean()
+        TestDb.NewSession()
+        NewRecital("Spring", NewClass("BALLET", 1, "1600"))
+        NewRecital("Summer")
+        Dim r As Recital = OpenRecital("Spring")
+        Click(r.RecitalGrid, RowOf(r.RecitalGrid, "RecitalName", "Summer"), "Load")
+        Assert.False(r.RecitalTab.Tabs("Lighting").Enabled)
+        Assert.Equal({"There are no costume change conflicts in this schedule."}, Press(r.btnTestSchedule))
+    End Sub
+
     ''' <summary>A recital name is taken once: new, copied and renamed recitals may not reuse another's name, nor be blank.</summary>
     <Fact>
     Public Sub RecitalNamesAreTakenOnce()
