@@ -614,7 +614,7 @@ Public Class ProcessCCards
                 id = row.Cells("PmtID").Value   ' TID for Payment
                 AcctID = row.Cells("AcctID").Value
                 ' Check if parent has an email address - If yes then send an email
-                If String.IsNullOrWhiteSpace(row.Cells("EMail").Value) = False Then
+                If String.IsNullOrWhiteSpace(Convert.ToString(row.Cells("EMail").Value)) = False Then
                     Dim greeting As String = row.Cells("FName").Value & " " & row.Cells("LName").Value & ":" & "<br />" & vbCrLf &
                              "<br />" & vbCrLf
 
@@ -673,12 +673,12 @@ Public Class ProcessCCards
                         oGlobal.SetDBLogonForReport(rpt)
                         Try
                             rpt.PrintToPrinter(settings, pSettings, False)
+                            printCount += 1
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
                         Finally
                             rpt.Dispose()
                         End Try
-                        printCount += 1
                     Else
                         attach &= row.Cells("AcctName").Value & vbCrLf
                     End If
@@ -720,6 +720,7 @@ Public Class ProcessCCards
         lblLoading.BringToFront()
         Application.DoEvents()
 
+        Try
         mPrint.FileName = oGlobal.ReportPath & "ccPayment.rpt"
         mPrint.SetParameterValue("SchID", oGlobal.SchID)
         mPrint.SetParameterValue("ProcDate", PDate)
@@ -727,7 +728,6 @@ Public Class ProcessCCards
         mPrint.SetParameterValue("Select", "All")
 
         oGlobal.SetDBLogonForReport(mPrint)
-        Try
             dlg.AllowSelection = True
             dlg.AllowSomePages = True
             If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -759,13 +759,13 @@ Public Class ProcessCCards
         lblLoading.BringToFront()
         Application.DoEvents()
 
+        Try
         mPrint.FileName = oGlobal.ReportPath & "ccPayment.rpt"
         mPrint.SetParameterValue("SchID", oGlobal.SchID)
         mPrint.SetParameterValue("ProcDate", PDate)
         mPrint.SetParameterValue("Select", "App")
 
         oGlobal.SetDBLogonForReport(mPrint)
-        Try
             dlg.AllowSelection = True
             dlg.AllowSomePages = True
             If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -797,13 +797,13 @@ Public Class ProcessCCards
         lblLoading.BringToFront()
         Application.DoEvents()
 
+        Try
         mPrint.FileName = oGlobal.ReportPath & "ccPayment.rpt"
         mPrint.SetParameterValue("SchID", oGlobal.SchID)
         mPrint.SetParameterValue("ProcDate", PDate)
         mPrint.SetParameterValue("Select", "Dec")
 
         oGlobal.SetDBLogonForReport(mPrint)
-        Try
             dlg.AllowSelection = True
             dlg.AllowSomePages = True
             If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
