@@ -36,6 +36,7 @@ Public Class PrintCoupon
         ' thread.
         Application.DoEvents()
 
+        Try
         crReportDocument.FileName = oGlobal.ReportPath & "coupbook.rpt"
 
         'Set the report parameters.
@@ -53,7 +54,6 @@ Public Class PrintCoupon
         'Set the logon information for the report
         oGlobal.SetDBLogonForReport(crReportDocument)
 
-        Try
             'prompt the user to select a printer first
             promptPrinterSetting.AllowSelection = True
             promptPrinterSetting.AllowSomePages = True
