@@ -109,6 +109,7 @@ Public Class PrintReceipt
         ' Lets the loading label paint before the report load blocks the UI thread.
         Application.DoEvents()
 
+        Try
         If Column80.Checked Then
             oReport.FileName = oGlobal.ReportPath & "receipt.rpt"
         Else
@@ -120,7 +121,6 @@ Public Class PrintReceipt
 
         oGlobal.SetDBLogonForReport(oReport)
 
-        Try
             If Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(oGlobal.Computer.ReceiptPtr) Then PtrDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
             PtrDialog.PrinterSettings.Copies = oGlobal.Computer.ReceiptCopies
             PtrDialog.AllowSelection = False
