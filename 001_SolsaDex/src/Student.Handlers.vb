@@ -182,10 +182,10 @@ Partial Public Class Student
         Dim prtSSettings As New Drawing.Printing.PageSettings
         Dim dlgPrint As New PrintDialog
 
+        Try
         rptDoc.FileName = oGlobal.ReportPath & ReportFile
         rptDoc.RecordSelectionFormula = "{Student.StuID}=" & oGlobal.StuID
         oGlobal.SetDBLogonForReport(rptDoc)
-        Try
             dlgPrint.AllowSelection = False
             dlgPrint.AllowSomePages = False
             If dlgPrint.ShowDialog = DialogResult.OK Then
