@@ -139,7 +139,11 @@ Public Class StaffReports
         oGlobal.SetDBLogonForReport(myReport)
 
         ' The report is not disposed here because the viewer keeps using it.
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot myReport Then
+            CType(oldReport, ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
 
         lblLoading.Visible = False
@@ -156,10 +160,10 @@ Public Class StaffReports
         Dim myDocSettings As New System.Drawing.Printing.PageSettings
         Dim dlgPrint As New PrintDialog
 
+        Try
         Call StaffReportSetup(myReport)
 
         oGlobal.SetDBLogonForReport(myReport)
-        Try
             'Display the dialog.
             dlgPrint.AllowSelection = True
             dlgPrint.AllowSomePages = True
