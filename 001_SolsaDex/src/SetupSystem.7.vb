@@ -42,11 +42,11 @@ Partial Public Class SetupSystem
         ' DoEvents lets the wait cursor appear before the report loads.
         Application.DoEvents()
 
+        Try
         cryRpt.FileName = oGlobal.ReportPath & "\" & "SchSetup.rpt"
         ' SchID is joined into the formula as-is, so it must be a bare numeric value.
         cryRpt.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(cryRpt)
-        Try
             With dlgSettings
                 .AllowSelection = True
                 .AllowSomePages = True
@@ -76,7 +76,11 @@ Partial Public Class SetupSystem
         cryRpt.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(cryRpt)
         ' The viewer keeps using this report after Show, so it must not be disposed here.
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = cryRpt
+        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot cryRpt Then
+            CType(oldReport, ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
 
         UseWaitCursor = False
