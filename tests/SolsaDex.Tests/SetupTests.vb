@@ -37,6 +37,17 @@ Public Class SetupTests
         Assert.Equal(25, __DataBaseCore.ExecScalarI("SELECT RegStu01 FROM School WHERE SchID=1"))
     End Sub
 
+    ''' <summary>A school on the EasyPay processor keeps it, and its log-in, when setup is left.</summary>
+    <Fact>
+    Public Sub KeepsTheEasyPayProcessorOnLeaving()
+        TestDb.NewSession()
+        __DataBaseCore.ExecQuery("UPDATE School SET CCProcessor='PPAY', CCUserName=?, CCPassword=?", "epuser", "eppass")
+        Dim ss As SetupSystem = OpenSetup(0)
+        ss.btnMainMenu.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("PPAY epuser eppass", __DataBaseCore.ExecScalarStr("SELECT CCProcessor || ' ' || CCUserName || ' ' || CCPassword FROM School WHERE SchID=1"))
+    End Sub
+
     ''' <summary>Every setup list works alike; the skills stand for them.</summary>
     <Fact>
     Public Sub AListAddsUpdatesAndCancels()
