@@ -73,6 +73,17 @@ Public Class SetupTests
         Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM Skills"))
     End Sub
 
+    ''' <summary>An emptied tuition box is read as 0.00 when it is left.</summary>
+    <Fact>
+    Public Sub EmptiedTuitionIsZeroWhenLeft()
+        TestDb.NewSession()
+        Dim ss As SetupSystem = OpenSetup(3)
+        ss.btnTCAdd.PerformClick()
+        ss.TCTuition.Text = ""
+        ss.btnTCCancel.Focus()
+        Assert.Equal("0.00", ss.TCTuition.Text)
+    End Sub
+
     ''' <summary>The rights ticked for a user are the rights Login gives that user, and show again on Edit.</summary>
     <Fact>
     Public Sub UserRightsAreTheRightsLoginGives()
