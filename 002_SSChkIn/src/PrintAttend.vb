@@ -32,18 +32,18 @@ Public Class PrintAttend
         Application.DoEvents()
         Dim myReport As New ReportDocument
         Dim myDialog As New PrintDialog
-        AttendSetup(myReport)
-        oGlobal.SetDBLogonForReport(myReport)
         Try
+            AttendSetup(myReport)
+            oGlobal.SetDBLogonForReport(myReport)
             myDialog.AllowSelection = True
             myDialog.AllowSomePages = True
             If myDialog.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 myReport.PrintToPrinter(myDialog.PrinterSettings, myDialog.PrinterSettings.DefaultPageSettings, False)
             End If
-            myDialog.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Print Report Error")
         Finally
+            myDialog.Dispose()
             myReport.Dispose()
         End Try
         lblLoading.Visible = False
@@ -55,10 +55,15 @@ Public Class PrintAttend
         lblLoading.Visible = True
         Application.DoEvents()
         Dim myReport As New ReportDocument
-        AttendSetup(myReport)
-        oGlobal.SetDBLogonForReport(myReport)
-        ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-        ReportDisplay.Show()
+        Try
+            AttendSetup(myReport)
+            oGlobal.SetDBLogonForReport(myReport)
+            ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+            ReportDisplay.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            myReport.Dispose()
+        End Try
         lblLoading.Visible = False
         Me.UseWaitCursor = False
     End Sub
