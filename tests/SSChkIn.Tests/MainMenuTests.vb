@@ -18,6 +18,22 @@ Public Class MainMenuTests
         Assert.Equal({"1:30"}, Ui.Column(menu.HoursGrid, "HoursD"))
     End Sub
 
+    ''' <summary>A duration typed with minutes moves the end time by the whole duration.</summary>
+    <Fact>
+    Public Sub TypedHoursWithMinutesAreSaved()
+        TestDb.NewSession()
+        TestDb.AddStaff(3, "ANN", "PW1")
+        TestDb.AddClass(1, "Ballet", TestDb.DayNo(Today), "4:00pm", "5:30pm", 3)
+        TestDb.LogIn("ANN", "PW1")
+        Dim menu As MainMenu = TestDb.Menu()
+        menu.ClassGrid.ActiveRow = menu.ClassGrid.Rows(0)
+        menu.Hours.Text = "2:15"
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu.Hours, {EventArgs.Empty})
+        Assert.Empty(Ui.Run(Sub() menu.btnSave.PerformClick()))
+        Assert.Equal(Today.AddHours(18.25), __DataBaseCore.ExecScalarDate("SELECT EDate FROM StaffHours WHERE StaffID=3"))
+        Assert.Equal(1, __DataBaseCore.ExecScalarI("SELECT COUNT(*) FROM StaffHours WHERE StaffID=3 AND Hours=2.25"))
+    End Sub
+
     ''' <summary>An assistant's hours are of the Assistant type unless another is picked.</summary>
     <Fact>
     Public Sub AssistantHoursDefaultToAssistant()
