@@ -34,6 +34,7 @@ Public Class _recitalManager
         Dim Cn As New ADODB.Connection
         Cn.Mode = ADODB.ConnectModeEnum.adModeReadWrite
         Cn.Open(ConStr)
+        Try
         Dim rs As New ADODB.Recordset
         rs.Open("RecitalFamily", Cn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic, -1)
         rs.AddNew()
@@ -48,7 +49,9 @@ Public Class _recitalManager
         rs.Fields("Rec6").Value = Rec6
         rs.Update()
         rs.Close()
-        Cn.Close()
+        Finally
+            Cn.Close()
+        End Try
         Cn = Nothing
     End Sub
     ''' <summary>
