@@ -35,8 +35,8 @@ Partial Public Class Classes
             DB_Class._Class(0).ClSLen2 = ClSLen2.Text
             DB_Class._Class(0).ClSLen3 = ClSLen3.Text
             DB_Class._Class(0).ClSLen4 = ClSLen4.Text
-            DB_Class._Class(0).ClStart = Microsoft.VisualBasic.Left(Format(ClStart.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
-            DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+            DB_Class._Class(0).ClStart = Microsoft.VisualBasic.Left(Format(ClStart.Value, "h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
+            DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
             ' Saves to oGlobal.ClID, so callers must save before moving oGlobal.ClID to another
             ' class.
             cm.updateClass(oGlobal.ClID, DB_Class._Class(0))
@@ -433,17 +433,17 @@ Partial Public Class Classes
     End Sub
 
     Private Sub ClStart_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClStart.LostFocus
-        ' For 9:05 AM, "h:mmtt" gives "9:05AM", padded and lowered to " 9:05am"; periods are
-        ' removed for cultures that write "a.m.", and the result is capped at 7 characters.
-        DB_Class._Class(0).ClStart = Microsoft.VisualBasic.Left(Format(ClStart.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+        ' For 9:05 AM, "h:mmtt" gives "9:05AM", lowered to "9:05am"; periods are removed for
+        ' cultures that write "a.m.", then it is padded and capped to 7 characters: " 9:05am".
+        DB_Class._Class(0).ClStart = Microsoft.VisualBasic.Left(Format(ClStart.Value, "h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
         ' The stop time follows the stored length, e.g. a start of 4:30pm with a length of 45
         ' gives " 5:15pm".
         ClStop.Value = DateAdd(DateInterval.Minute, DB_Class._Class(0).ClLength, ClStart.Value)
-        DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+        DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
     End Sub
 
     Private Sub ClStop_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClStop.LostFocus
-        DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+        DB_Class._Class(0).ClStop = Microsoft.VisualBasic.Left(Format(ClStop.Value, "h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
         ' Editing the stop time recomputes the length in minutes instead of moving the start.
         DB_Class._Class(0).ClLength = CShort(DateDiff(DateInterval.Minute, ClStart.Value, ClStop.Value))
 
