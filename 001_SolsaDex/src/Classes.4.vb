@@ -61,6 +61,7 @@ Partial Public Class Classes
                 __DataBaseCore.ExecQuery("UPDATE ClRoster SET AcctID=" & StuAcctID & " WHERE CLRID=" & dtr("CLRID"))
             End If
         End While
+        dtr.Close()
         ' Filled after the AcctID pass so the grid picks up the rows just updated.
         ClRosterTableAdapter.Fill(DB_Class.ClRoster, oGlobal.ClID)
         For ROWID = ClRosterGrid.Rows.Count - 1 To 0 Step -1
