@@ -415,6 +415,16 @@ Public Class StaffRecitalClassTests
     End Sub
 
     <Fact>
+    Public Sub AttendanceSaveAndMakeUpWorkOnAClassWithNoDates()
+        TestDb.NewSession()
+        Dim c As Classes = OpenClass(NewClass("TAP", 1, "1600"))
+        c.ClassOptionsTab.SelectedTab = c.ClassOptionsTab.Tabs("Attendance")
+        Press(c.btnAttendSave)
+        Press(c.btnAttendMakeup, onForm:=Sub(f) CType(f, ClassMakeup).btnClose.PerformClick())
+        Assert.Equal(0, c.AttendGrid.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub RosterChangesAStudentsRecitalPartAndStatus()
         TestDb.NewSession()
         Dim tap As Integer = NewClass("TAP", 1, "1600")
