@@ -156,7 +156,7 @@ DownloadDone:
                 Dim k As Integer = P1Name.LastIndexOf(" ")
                 If k <= 0 Then k = P1Name.Length
                 AFName = Strings.Left(P1Name, k)
-                ALName = Mid(P1Name, P1Name.LastIndexOf(" ") + 2)
+                ALName = Mid(P1Name, k + 2)
             End If
             For i = 0 To NoofStudents
                 StuName(i) = SFName(i) & " " & SLName(i)
