@@ -304,6 +304,22 @@ Public Class InventoryPosTests
         Assert.Equal(2 * refund, DbInt("SELECT ChgID+PmtID FROM PInvHdr WHERE InvTotal<0"))
     End Sub
 
+    ''' <summary>A return whose refund is not entered is cancelled: the return is undone and its stock goes out again.</summary>
+    <Fact>
+    Public Sub CancelledReturnIsUndone()
+        TestDb.NewSession()
+        Dim invID As Integer = Stock("LEO", 25D, 5, 1)
+        Dim pos As POS = OpenPOS()
+        Scan(pos, "LEO")
+        ClickCell(pos.InvoiceGrid, "Return", 0)
+        Dim said As List(Of String) = Ui.Run(AddressOf pos.btnEnterPayment.PerformClick, onForm:=OnDialog(Of EnterRefund)(Sub(r) Press(r.btnCancel)))
+        Assert.Contains("Refund Not Recorded", said.Last())
+        Assert.Equal("Cancel Return", pos.btnCancelSale.Text)
+        pos.btnCancelSale.PerformClick()
+        Assert.Equal(5, OnHand(invID))
+        Assert.Equal(0, DbInt("SELECT COUNT(*) FROM PInvHdr") + DbInt("SELECT COUNT(*) FROM PInvLines"))
+    End Sub
+
     ''' <summary>
     ''' A sale left unpaid is cancelled; a paid invoice is deleted unless it went to QuickBooks; either way the stock
     ''' comes back and the money is undone.
@@ -335,6 +351,18 @@ Public Class InventoryPosTests
         Assert.Equal(5, OnHand(invID))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM PInvHdr"))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM Trans WHERE Status<>'V'"))
+    End Sub
+
+    ''' <summary>Cancelling a sale not yet recorded leaves alone the invoice another station stored under the number shown.</summary>
+    <Fact>
+    Public Sub CancellingAnUnrecordedSaleKeepsAnotherStationsInvoice()
+        TestDb.NewSession()
+        Stock("LEO", 25D, 5, 1)
+        Dim pos As POS = OpenPOS()
+        Scan(pos, "LEO")
+        __DataBaseCore.ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvTotal, Status) VALUES (1, ?, 10000, 10, 'N')", CInt(pos.InvoiceNo.Text))
+        pos.btnCancelSale.PerformClick()
+        Assert.Equal(1, DbInt("SELECT COUNT(*) FROM PInvHdr"))
     End Sub
 
     ''' <summary>On an unregistered install the first use of point of sale starts its 30-day trial: the notice tells its end,
@@ -471,6 +499,23 @@ Public Class InventoryPosTests
         Assert.Equal({300, 106}, {DbInt("SELECT ST1*100 FROM PInvHdr WHERE InvoiceID=?", invoice), DbInt("SELECT ST2*100 FROM PInvHdr WHERE InvoiceID=?", invoice)})
         Assert.Equal({300, 106}, {DbInt("SELECT STax1*100 FROM Trans WHERE Type='C'"), DbInt("SELECT STax2*100 FROM Trans WHERE Type='C'")})
         Assert.Equal(0, DbInt("SELECT Tax FROM PInvLines WHERE ProdCode='BAG'"))
+    End Sub
+
+    ''' <summary>Tax exempt ticked after the items were scanned: the sale completed so is charged no tax.</summary>
+    <Fact>
+    Public Sub TaxExemptTickedAfterScanningTakesTheTaxOff()
+        TestDb.NewSession()
+        Stock("LEO", 25D, 5, 4)
+        Dim acct As Integer = New _accountManager().addAccount(1, "Ann", "Smith", 0)
+        Dim pos As POS = OpenPOS()
+        FindCustomer(pos, acct)
+        Scan(pos, "LEO")
+        pos.chkTaxExempt.Checked = True
+        pos.btnOnAccount.PerformClick()
+        pos.chkTaxExempt.Checked = False
+        Assert.Equal({"25.00", "0.00", "25.00"}, Totals(pos))
+        Assert.Equal(0, DbInt("SELECT (ST1+ST2)*100 FROM PInvHdr"))
+        Assert.Equal(2500, DbInt("SELECT Amount*100 FROM Trans WHERE AcctID=? AND Type='C'", acct))
     End Sub
 
     ''' <summary>
