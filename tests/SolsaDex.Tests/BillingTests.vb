@@ -128,6 +128,26 @@ Public Class BillingTests
         Assert.Contains(said, Function(s) s.StartsWith("Tuition was last Posted for:"))
     End Sub
 
+    ''' <summary>Custom monthly tuition is charged once: the month's amount is marked posted, so posting again charges nothing.</summary>
+    <Fact>
+    Public Sub CustomTuitionIsPostedOncePerMonth()
+        TestDb.NewSession()
+        Dim ann As Integer = Acct("Ann", "Smith")
+        __DataBaseCore.ExecQuery("UPDATE Account SET TuitionSel=5, CT05=80 WHERE AcctID=?", ann)
+        Dim post As Action(Of Form) = OnDialog(Of PostTuition)(
+            Sub(p)
+                p.BillingFreqList.SelectedIndex = 0
+                p.TDate.Value = #5/1/2024#
+                p.btnPostTuition.PerformClick()
+                p.btnCancel.PerformClick()
+            End Sub)
+        Dim menu As MainMenu = Application.OpenForms.OfType(Of MainMenu)().Single()
+        Ui.Run(Sub() menu.MMPostTuition.PerformClick(), DialogResult.Yes, post)
+        Ui.Run(Sub() menu.MMPostTuition.PerformClick(), DialogResult.Yes, post)
+        Assert.Equal(80D, Num("SELECT SUM(Amount) FROM Trans WHERE AcctID=? AND Kind='T'", ann))
+        Assert.Equal(-80D, Num("SELECT CT05 FROM Account WHERE AcctID=?", ann))
+    End Sub
+
     <Fact>
     Public Sub EnterChargeAddsTheChargeToTheAccount()
         TestDb.NewSession()
