@@ -145,6 +145,7 @@ DownloadDone:
             MsgBox("Processing Error: " & vbCr & exc.Message, MsgBoxStyle.Information, "Process Registrations")
             Exit Sub
         End Try
+        Try
         Do While rdr.EndOfStream = False
             ClearRegistration()
             ReadFile(rdr)
@@ -197,7 +198,9 @@ DownloadDone:
                 .Dispose()
             End With
         Loop
+        Finally
         rdr.Close()
+        End Try
 
         My.Computer.FileSystem.MoveFile(registrations, oGlobal.INIPath & "\Documents\" & RegFileName.Text & "_" & Format(Now, "yyyyMMddHHmmss") & ".reg")
         ListBox1.Visible = False
