@@ -69,6 +69,7 @@ Partial Public Class Account
         Dim prtSSettings As New Drawing.Printing.PageSettings
         Dim dlgPrint As New PrintDialog
 
+        Try
         rptDoc.FileName = oGlobal.ReportPath & "acctnote.rpt"
 
         rptDoc.RecordSelectionFormula = "{Account.AcctID}=" & oGlobal.AcctID
@@ -76,7 +77,6 @@ Partial Public Class Account
         oGlobal.SetDBLogonForReport(rptDoc)
 
 
-        Try
             dlgPrint.AllowSelection = False
             dlgPrint.AllowSomePages = False
             If dlgPrint.ShowDialog = DialogResult.OK Then
@@ -115,6 +115,7 @@ Partial Public Class Account
         UseWaitCursor = True
         Application.DoEvents()
 
+        Try
         rptDoc.FileName = oGlobal.ReportPath & "envelopa.rpt"
 
         If iMsg = MsgBoxResult.Yes Then
@@ -132,7 +133,6 @@ Partial Public Class Account
         oGlobal.SetDBLogonForReport(rptDoc)
 
 
-        Try
 
             dlgPrint.AllowSelection = False
             dlgPrint.AllowSomePages = False
