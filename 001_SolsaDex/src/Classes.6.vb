@@ -402,6 +402,7 @@ Partial Public Class Classes
 			Dim ClassWaitPrintDlg As New PrintDialog
 
 			' Setup Class Wait List Report
+			Try
 			ClassWaitRpt.FileName = oGlobal.ReportPath & "claswait.rpt"
 			ClassWaitRpt.SetParameterValue("pagebreak", False)
 			ClassWaitRpt.SetParameterValue("Title", "Class Wait List - Selected Class")
@@ -410,7 +411,6 @@ Partial Public Class Classes
 			ClassWaitRpt.RecordSelectionFormula = "{Class.ClID}=" & oGlobal.ClID
 			oGlobal.SetDBLogonForReport(ClassWaitRpt)
 
-			Try
 				' Print Class Wait List Report
 				ClassWaitPrintDlg.AllowSelection = False
 				ClassWaitPrintDlg.AllowSomePages = False
