@@ -375,11 +375,11 @@ Partial Public Class Classes
         Me.UseWaitCursor = True
         ' Lets the wait cursor appear before the report loads.
         Application.DoEvents()
+        Try
         ClassNote.FileName = ReportPath & "clasnote.rpt"
         ' Limits the report to this class.
         ClassNote.RecordSelectionFormula = "{Class.ClID}=" & CStr(ClID)
         SetDBLogonForReport(ClassNote)
-        Try
             DlgSettings.AllowSelection = False
             DlgSettings.AllowSomePages = False
             ' Cancelling the dialog prints nothing. The page settings always come from the chosen
@@ -409,13 +409,13 @@ Partial Public Class Classes
 
         Me.UseWaitCursor = True
         Application.DoEvents()
+        Try
         CostumeMeasurementList.FileName = ReportPath & "costsizc.rpt"
         CostumeMeasurementList.SetParameterValue("firstlast", True)
         CostumeMeasurementList.SetParameterValue("classsort", 0)
         CostumeMeasurementList.SetParameterValue("nodefinition", True)
         CostumeMeasurementList.RecordSelectionFormula = "{Class.ClID}=" & CStr(ClID)
         SetDBLogonForReport(CostumeMeasurementList)
-        Try
             DlgSettings.AllowSelection = False
             DlgSettings.AllowSomePages = False
             If DlgSettings.ShowDialog() = Windows.Forms.DialogResult.OK Then
