@@ -93,10 +93,10 @@ Partial Public Class Inventory
         Dim PageSettings As New System.Drawing.Printing.PageSettings
         Dim myPrintDialog As New PrintDialog
 
+        Try
         If InventoryReportSetup(myReport) Then
             oGlobal.SetDBLogonForReport(myReport)
             'get the printer settings from the dialog
-            Try
                 myPrintDialog.AllowSelection = True
                 myPrintDialog.AllowSomePages = True
                 ' If the dialog is cancelled nothing prints, but Finally still closes and disposes
@@ -107,18 +107,17 @@ Partial Public Class Inventory
                     myReport.PrintToPrinter(PrinterSettings, PageSettings, False)
                 End If
 
-            Catch ex As Exception
+        Else
+            MsgBox("Please select Department or Product", 64, "Print Inventory")
+        End If
+        Catch ex As Exception
                 ' Print errors are written to the console and shown to the user, and the cursor and
                 ' label are still restored below.
                 Console.WriteLine(ex.Message)
                 MsgBox(ex.Message, 16, "Print Inventory")
-            Finally
+        Finally
                 myReport.Close() : myReport.Dispose() : PageSettings = Nothing : PrinterSettings = Nothing
-            End Try
-
-        Else
-            MsgBox("Please select Department or Product", 64, "Print Inventory")
-        End If
+        End Try
 
         'Restore the wait cursor, make the "Loading..." label invisible, force a GUI update
         Me.UseWaitCursor = False : lblLoading.Visible = False
