@@ -327,10 +327,10 @@ Public Class InventoryLabels
         Dim objPageSettings As New PageSettings
         Dim PrintDialog1 As New PrintDialog
         Dim printed As Boolean = False
+        Try
         result = InventoryReportSetup(myReport)
         If result = True Then
             oGlobal.SetDBLogonForReport(myReport)
-            Try
                 ' Code in the following lines displays the printer dialog.
                 PrintDialog1.AllowSelection = True
                 PrintDialog1.AllowSomePages = True
@@ -340,15 +340,15 @@ Public Class InventoryLabels
                     myReport.PrintToPrinter(objPrinterSettings, objPageSettings, False)
                     printed = True
                 End If
-            Catch ex As Exception
+        End If
+        Catch ex As Exception
                 Console.WriteLine(ex.Message)
                 MessageBox.Show(ex.Message)
-            Finally
+        Finally
                 ' The printed report is disposed here. The previewed report is left alive because
                 ' the viewer still uses it.
                 myReport.Dispose()
-            End Try
-        End If
+        End Try
         ' Labels are zeroed for this SchID only after the report was sent to the printer. A cancelled
         ' dialog or a print error keeps them.
         If printed Then
