@@ -934,6 +934,7 @@ Public Class POS
         oPOS.getPConfig(oGlobal.SchID, oPConfig)
 
 
+        Try
         If oPConfig.Rec40Col Then
             rpt.FileName = oGlobal.ReportPath & "POSRec40.rpt"
         Else
@@ -943,7 +944,6 @@ Public Class POS
         rpt.SetParameterValue("InvoiceID", CInt(InvoiceNo.Text))
         oGlobal.SetDBLogonForReport(rpt)
 
-        Try
             If PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(oGlobal.Computer.ReceiptPtr) Then pDialog.PrinterSettings.PrinterName = oGlobal.Computer.ReceiptPtr
             pDialog.PrinterSettings.Copies = oGlobal.Computer.ReceiptCopies
             pDialog.AllowSelection = False
