@@ -137,7 +137,11 @@ Public Class POSReports
         oGlobal.SetDBLogonForReport(myReport)
 
         'Display the report
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = myReport
+        If TypeOf oldReport Is CrystalDecisions.CrystalReports.Engine.ReportDocument AndAlso oldReport IsNot myReport Then
+            CType(oldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
+        End If
         ' The report is not disposed here because the viewer keeps it as its ReportSource. Show is
         ' not modal, so the label hides as soon as the window opens.
         ReportDisplay.Show()
@@ -158,11 +162,11 @@ Public Class POSReports
 
         Dim printerDialog As New System.Windows.Forms.PrintDialog()
 
+        Try
         SetupPOSReports(myReport)
 
         oGlobal.SetDBLogonForReport(myReport)
 
-        Try
 
             printerDialog.AllowSelection = True
             printerDialog.AllowSomePages = True
