@@ -65,10 +65,10 @@ Partial Public Class SetupSystem
         System.Windows.Forms.Application.DoEvents()
 
 
+        Try
         oReport.FileName = oGlobal.ReportPath & "\SchGLNos.rpt"
         oReport.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(oReport)
-        Try
             dlgPrint.AllowSelection = True
             dlgPrint.AllowSomePages = True
             If dlgPrint.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -93,7 +93,11 @@ Partial Public Class SetupSystem
         oReport.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(oReport)
 
+        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
         ReportDisplay.CrystalReportViewer1.ReportSource = oReport
+        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot oReport Then
+            CType(oldReport, ReportDocument).Dispose()
+        End If
         ReportDisplay.Show()
         Me.UseWaitCursor = False
     End Sub
