@@ -77,13 +77,13 @@ Partial Public Class Reports
             AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
             Application.DoEvents()
 
-            If Not String.IsNullOrWhiteSpace(AcctMCRow("EMail")) Then
+            If Not String.IsNullOrWhiteSpace(Convert.ToString(AcctMCRow("EMail"))) Then
                 ' do EMail Code
                 EmailBody = AcctMCRow("FName") & " " & AcctMCRow("LName") & ":" & vbCrLf & vbCrLf & _
                             "Your Registration Form is below." & vbCrLf & vbCrLf & _
                             oGlobal.School.EMailSig & vbCrLf & vbCrLf
 
-                ' The printed form at 162 uses the same rule, so the e-mailed and printed copies
+                ' The printed form at 163 uses the same rule, so the e-mailed and printed copies
                 ' get the same date.
                 If RegDateChk.Checked Then
                     EParasAtch = MailLogMgr.WriteRegNoClasses(AcctID, RDate.Value)
@@ -154,6 +154,7 @@ Partial Public Class Reports
                     ' printing throws.
                     Dim CrRptDoc As New ReportDocument
 
+                    Try
                     CrRptDoc.FileName = oGlobal.ReportPath & "acctregc.rpt"
 
                     If RegDateChk.Checked Then
@@ -170,7 +171,6 @@ Partial Public Class Reports
                     ' The database logon is set after the formula and before printing, so the
                     ' filtered query runs with those credentials.
                     oGlobal.SetDBLogonForReport(CrRptDoc)
-                    Try
                         CrRptDoc.PrintToPrinter(PrintSettingsP, PageSettingsP, False)
                         ' The label text is converted to a number and back. For example, "3" becomes
                         ' "4".
@@ -300,7 +300,7 @@ Partial Public Class Reports
                     AcctsProcessed.Value = (AcctsProcessed.Value + 1) Mod 100
                     Application.DoEvents()
 
-                    If Not String.IsNullOrWhiteSpace(row.Cells("EMail").Value) Then
+                    If Not String.IsNullOrWhiteSpace(Convert.ToString(row.Cells("EMail").Value)) Then
 
                         EmailBody = row.Cells("FName").Value & " " & row.Cells("LName").Value & ":" & vbCrLf & vbCrLf & _
                                     "Your Tax Credit Report is below" & vbCrLf & vbCrLf & _
@@ -370,6 +370,7 @@ Partial Public Class Reports
                         If PrintType = 1 Then
                             Dim CrRptDoc As New ReportDocument
 
+                            Try
                             CrRptDoc.FileName = oGlobal.ReportPath & "accttaxc.rpt"
                             CrRptDoc.SetParameterValue("SDate", TaxFDate.Value)
                             CrRptDoc.SetParameterValue("EDate", TaxTDate.Value)
@@ -380,7 +381,6 @@ Partial Public Class Reports
                             ' must be non-empty for the combined formula to parse.
                             CrRptDoc.RecordSelectionFormula &= " and {Account.AcctID}=" & AcctID
                             oGlobal.SetDBLogonForReport(CrRptDoc)
-                            Try
                                 CrRptDoc.PrintToPrinter(PrintSettingsP, PageSettingsP, False)
                                 PrintCount.Text += 1
                             Catch EX As Exception
