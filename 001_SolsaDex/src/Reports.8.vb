@@ -73,7 +73,7 @@ Partial Public Class Reports
             Application.DoEvents()
             ' An address that is blank or only spaces counts as no address, so the account goes to
             ' the print branch.
-            If String.IsNullOrWhiteSpace(row("EMail")) = False Then
+            If String.IsNullOrWhiteSpace(Convert.ToString(row("EMail"))) = False Then
                 TaxCSub = row("FName") & " " & row("LName") & ":" & vbCrLf & _
                 vbCrLf & "Your Tax Credit Report is below." & vbCrLf & vbCrLf & oGlobal.School.EMailSig & vbCrLf & vbCrLf
                 TaxCreditStr = MailManager.WriteTaxC(AcctID, TaxFDate.Value, TaxTDate.Value)
@@ -126,6 +126,7 @@ Partial Public Class Reports
                 If PSize = 1 Then
                     Dim o4rpt As New ReportDocument
                     With o4rpt
+                        Try
                         .FileName = oGlobal.ReportPath & "accttaxc.rpt"
                         .SetParameterValue("SDate", TaxFDate.Value)
                         .SetParameterValue("EDate", TaxTDate.Value)
@@ -134,7 +135,6 @@ Partial Public Class Reports
                         .RecordSelectionFormula = .RecordSelectionFormula & " and {Account.AcctID}=" & AcctID
                         oGlobal.SetDBLogonForReport(o4rpt)
 
-                        Try
                             ' A print failure is shown to the user and the loop continues with the
                             ' next account.
                             .PrintToPrinter(DefPrintSettings, DefPageSettings, False)
