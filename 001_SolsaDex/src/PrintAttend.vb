@@ -68,6 +68,7 @@ Public Class PrintAttend
         lblLoading.Visible = True
         Application.DoEvents()
         Dim myReport As New ReportDocument
+        Try
         AttendSetup(myReport)
         oGlobal.SetDBLogonForReport(myReport)
         Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
@@ -76,6 +77,10 @@ Public Class PrintAttend
             CType(oldReport, ReportDocument).Dispose()
         End If
         ReportDisplay.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            myReport.Dispose()
+        End Try
         lblLoading.Visible = False
         Me.UseWaitCursor = False
     End Sub
