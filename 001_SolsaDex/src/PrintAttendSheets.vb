@@ -165,6 +165,7 @@ Public Class PrintAttendSheets
         ' returns.
         Dim myReport As New CrystalDecisions.CrystalReports.Engine.ReportDocument
 
+        Try
         'Call procedure to set sort, and formulas
         AttendSetup(myReport)
 
@@ -176,6 +177,10 @@ Public Class PrintAttendSheets
             CType(oldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
         End If
         ReportDisplay.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            myReport.Dispose()
+        End Try
 
         lblLoading.Visible = False
         Me.UseWaitCursor = False
