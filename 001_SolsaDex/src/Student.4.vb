@@ -309,9 +309,11 @@ Partial Public Class Student
 
                 Dim months As Integer
                 ' Whole months are split into years and months. For example, 125 months gives 10
-                ' Yrs. 5 Mos. DateDiff by month counts month boundaries crossed and ignores the
-                ' day, so a birth on the 31st adds a month on the 1st of the next month.
-                StudentAge = Math.DivRem(CInt(DateDiff(DateInterval.Month, Me.DB_Student.Student(0).BirthDate, Now)), 12, months)
+                ' Yrs. 5 Mos. DateDiff by month counts month boundaries crossed, so one is taken off
+                ' when this month's birthday has not yet come.
+                months = DateDiff(DateInterval.Month, Me.DB_Student.Student(0).BirthDate, Now)
+                If Me.DB_Student.Student(0).BirthDate.AddMonths(months) > Now.Date Then months -= 1
+                StudentAge = Math.DivRem(months, 12, months)
                 StuAge.Text = StudentAge.ToString & "Yrs. " & months.ToString & "Mos." '9/22/16 Added StudentAge variable
                 BirthDate.Value = Me.DB_Student.Student(0).BirthDate
             End If
