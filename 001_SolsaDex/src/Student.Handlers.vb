@@ -344,7 +344,9 @@ Partial Public Class Student
         If Not IsNothing(BirthDate.Value) AndAlso Not IsDBNull(BirthDate.Value) Then
             If DateDiff(DateInterval.Day, CDate(BirthDate.Value), #1/1/1900#) < 0 Then
                 Dim months As Integer
-                StudentAge = Math.DivRem(CInt(DateDiff(DateInterval.Month, CDate(BirthDate.Value), Now)), 12, months)
+                months = DateDiff(DateInterval.Month, CDate(BirthDate.Value), Now)
+                If CDate(BirthDate.Value).AddMonths(months) > Now.Date Then months -= 1
+                StudentAge = Math.DivRem(months, 12, months)
                 StuAge.Text = StudentAge.ToString & "Yrs. " & months.ToString & "Mos."
             End If
         End If
