@@ -56,9 +56,12 @@ Public Class ClassRoster
             Else
                 Dim lngMonths As Long
                 Dim intYears As Integer
-                ' DateDiff counts month boundaries crossed, not whole months, and DivRem splits
-                ' that count into years and leftover months. For example, 27 months shows as 2.03.
-                intYears = Math.DivRem(DateDiff(DateInterval.Month, e.Row.Cells.Item("BirthDate").Value, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), 12, lngMonths)
+                ' DateDiff counts month boundaries crossed, so one is taken off when this month's
+                ' birthday has not yet come, and DivRem splits the whole months into years and
+                ' leftover months. For example, 27 months shows as 2.03.
+                lngMonths = DateDiff(DateInterval.Month, e.Row.Cells.Item("BirthDate").Value, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+                If CDate(e.Row.Cells.Item("BirthDate").Value).AddMonths(lngMonths) > Now.Date Then lngMonths -= 1
+                intYears = Math.DivRem(lngMonths, 12, lngMonths)
                 e.Row.Cells.Item("Age").Value = intYears & "." & Format(lngMonths, "00")
             End If
         End If
