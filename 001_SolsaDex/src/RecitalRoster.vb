@@ -45,6 +45,7 @@ Public Class RecitalRoster
     Private Function Age(ByVal BirthDate As Object) As String
         If IsDBNull(BirthDate) OrElse CDate(BirthDate).Year <= 1900 Then Return ""
         Dim Months As Long = DateDiff(DateInterval.Month, CDate(BirthDate), Now)
+        If CDate(BirthDate).AddMonths(Months) > Now.Date Then Months -= 1
         Return (Months \ 12) & "." & Format(Months Mod 12, "00")
     End Function
 
