@@ -73,9 +73,10 @@ Partial Public Class Classes
                 ' in the class but left out of the average age.
                 If ClRosterGrid.Rows(ROWID).Cells("BirthDate").Value <> #1/1/1900# Then
                     MemCnt = MemCnt + 1
-                    ' DateDiff by month counts calendar month boundaries crossed, not completed
-                    ' months, so a birthday later in the current month still adds that month.
+                    ' DateDiff by month counts calendar month boundaries crossed, so one is taken
+                    ' off when this month's birthday has not yet come.
                     TotAge = TotAge + DateDiff(DateInterval.Month, ClRosterGrid.Rows(ROWID).Cells("BirthDate").Value, Now.Date)
+                    If CDate(ClRosterGrid.Rows(ROWID).Cells("BirthDate").Value).AddMonths(DateDiff(DateInterval.Month, ClRosterGrid.Rows(ROWID).Cells("BirthDate").Value, Now.Date)) > Now.Date Then TotAge -= 1
                 End If
             End If
         Next
