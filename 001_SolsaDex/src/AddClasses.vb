@@ -195,8 +195,8 @@ Public Class AddClasses
             .ClTime = ClStart.Value.ToString("HHmm")
             ' Padded to 7 characters and lowercased, so 9:30 AM becomes " 9:30am" and 12:00 PM
             ' becomes "12:00pm".
-            .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
-            .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+            .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
+            .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
             ' The length is in minutes between the two pickers, so 12:00 to 12:45 gives 45.
             .ClLength = DateDiff(DateInterval.Minute, ClStart.Value, ClStop.Value)
             .ClCur = 0
@@ -330,8 +330,8 @@ Public Class AddClasses
                     .ClRoom = ClRoom.Text
                     .ClDay = ClDay.Text
                     .ClTime = ClStart.Value.ToString("HHmm")
-                    .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
-                    .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").PadLeft(7).ToLower.Replace(".", ""), 7)
+                    .ClStart = Microsoft.VisualBasic.Left(ClStart.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
+                    .ClStop = Microsoft.VisualBasic.Left(ClStop.Value.ToString("h:mmtt").ToLower.Replace(".", "").PadLeft(7), 7)
                     .ClMax = ClMax.Value
                     .ClTuition = ClTuition.Value
                     .ClKey = ClKey.Text
