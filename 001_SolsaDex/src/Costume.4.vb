@@ -341,8 +341,8 @@ Partial Public Class Costume
 
     Private Sub POStudentGrid_BeforeCellUpdate(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeCellUpdateEventArgs) Handles POStudentGrid.BeforeCellUpdate
         If e.Cell.Column.Key = "Cost" Or e.Cell.Column.Key = "Price" Then
-            If Not IsNumeric(e.Cell.Value) Then
-                e.Cell.CancelUpdate()
+            If Not IsNumeric(e.NewValue) Then
+                e.Cancel = True
             End If
         End If
     End Sub
