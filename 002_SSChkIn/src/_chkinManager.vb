@@ -10,7 +10,7 @@ Public Class _chkinManager
 #Region "Staff"
 
     Public Sub addStaffHours(ByVal SchID As Integer, ByVal StaffID As Integer, ByVal SDate As Date, ByVal EDate As Date, ByVal Hours As Single, ByVal Type As Integer, ByVal Comment As String)
-        Dim NewID As Integer = ExecScalarI("SELECT MAX(HourID) FROM StaffHours WHERE SchID=1") + 1
+        Dim NewID As Integer = ExecScalarI("SELECT MAX(HourID) FROM StaffHours WHERE SchID=?", SchID) + 1
         ExecQuery("INSERT INTO StaffHours (SchID, StaffID, SDate, EDate, Hours, Type, Comment, HourID) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", _
                   SchID, StaffID, SDate, EDate, Hours, Type, Text(Comment), NewID)
     End Sub
@@ -55,8 +55,8 @@ Public Class _chkinManager
 
     Public Sub updateSChkIn(ByVal EachClass As Boolean, ByVal PriorTo As Integer, ByVal AbsentAfter As Integer, ByVal ComPort As String, ByVal BaudRate As Integer, _
                             ByVal Parity As Integer, ByVal DataBits As Integer, ByVal StopBits As Integer, ByVal FlowControl As Integer)
-        ExecQuery("UPDATE SChkIn SET EachClass=?, PriorTo=?, AbsentAfter=?, ComPort=?, BaudRate=?, Parity=?, DataBits=?, StopBits=?, FlowControl=? WHERE SchID=1", _
-                  EachClass, PriorTo, AbsentAfter, Left(Text(ComPort), 10), BaudRate, Parity, DataBits, StopBits, FlowControl)
+        ExecQuery("UPDATE SChkIn SET EachClass=?, PriorTo=?, AbsentAfter=?, ComPort=?, BaudRate=?, Parity=?, DataBits=?, StopBits=?, FlowControl=? WHERE SchID=?", _
+                  EachClass, PriorTo, AbsentAfter, Left(Text(ComPort), 10), BaudRate, Parity, DataBits, StopBits, FlowControl, oGlobal.SchID)
     End Sub
 
     ''' <summary>
@@ -64,15 +64,15 @@ Public Class _chkinManager
     ''' when there is no class.
     ''' </summary>
     Public Sub addSChkInLog(ByVal LogDate As Date, ByVal LogTime As Date, ByVal ScanKey As String, ByVal StuID As Integer, ByVal ClID As Integer, ByVal ClTime As String, ByVal Comment As String)
-        ExecQuery("INSERT INTO SChkInLog (SchID, CDate, [Time], ScanKey, StuID, ClID, ClTime, Comment) VALUES (1, ?, ?, ?, ?, ?, ?, ?)", _
-                  LogDate.Date, LogTime, Left(Text(ScanKey), 6), StuID, ClID, Left(Text(ClTime), 4), Left(Text(Comment), 255))
+        ExecQuery("INSERT INTO SChkInLog (SchID, CDate, [Time], ScanKey, StuID, ClID, ClTime, Comment) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", _
+                  oGlobal.SchID, LogDate.Date, LogTime, Left(Text(ScanKey), 6), StuID, ClID, Left(Text(ClTime), 4), Left(Text(Comment), 255))
     End Sub
 
     ''' <summary>
     ''' Deletes the log entries of the days before LogDate.
     ''' </summary>
     Public Sub clearSChkInLog(ByVal LogDate As Date)
-        ExecQuery("DELETE FROM SChkInLog WHERE SchID=1 AND CDate<?", LogDate.Date)
+        ExecQuery("DELETE FROM SChkInLog WHERE SchID=? AND CDate<?", oGlobal.SchID, LogDate.Date)
     End Sub
 
 #End Region
@@ -85,7 +85,7 @@ Public Class _chkinManager
     ''' </summary>
     Public Function getStudentfromScanKey(ByVal ScanKey As String, ByRef StuName As String, ByRef AcctID As Integer) As Integer
         If Text(ScanKey).Trim = "" Then Return 0
-        Using dr As OleDbDataReader = ExecQueryReturnDR("SELECT StuID, AcctID, FName, LName FROM Student WHERE SchID=1 AND ScanKey=?", ScanKey.Trim)
+        Using dr As OleDbDataReader = ExecQueryReturnDR("SELECT StuID, AcctID, FName, LName FROM Student WHERE SchID=? AND ScanKey=?", oGlobal.SchID, ScanKey.Trim)
             If dr.Read Then
                 StuName = (Text(dr.Item("FName")) & " " & Text(dr.Item("LName"))).Trim
                 AcctID = CInt(dr.Item("AcctID"))
