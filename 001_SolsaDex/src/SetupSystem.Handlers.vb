@@ -301,7 +301,7 @@ Partial Public Class SetupSystem
         ElseIf e.Cell.Column.Key = "Delete" Then
             ' Deleting a skill also deletes it from every student's skills.
             If MsgBox("Skill '" & Skill & "' is held by " & cSet.chkStuSkill(ID).ToString & " students." & vbCr & "Do you want to delete it?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete Skill") = MsgBoxResult.Yes Then
-                cSet.deleteStuSkill(ID)
+                cSet.deleteStuSkill(ID, oGlobal.SchID)
                 SkillsTableAdapter.Fill(Me.DB_Setup.Skills)
             End If
         End If
@@ -330,7 +330,7 @@ Partial Public Class SetupSystem
                 Exit Sub
             End If
         Else
-            cSet.updateStuSkill(CInt(SkillID.Text), SkillName.Text.Trim)
+            cSet.updateStuSkill(CInt(SkillID.Text), SkillName.Text.Trim, oGlobal.SchID)
         End If
         SkillsTableAdapter.Fill(Me.DB_Setup.Skills)
         SkillFrame.Visible = False

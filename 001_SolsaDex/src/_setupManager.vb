@@ -24,11 +24,11 @@ Public Class _setupManager
         Dim newName As String
         newName = Replace(CycleName, "'", "''")
 
-        __DataBaseCore.ExecQuery("Insert into AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleName) Values (" & SchID & ", " & CycleNo & ", " & Multiply & ", '" & DiscType & "', " & DiscAmount & ", '" & newName & "')")
+        __DataBaseCore.ExecQuery("Insert into AcctBilling (SchID, CycleNo, Multiply, DiscType, DiscAmount, CycleName) Values (" & SchID & ", " & CycleNo & ", " & Multiply.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & DiscType & "', " & DiscAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & newName & "')")
     End Sub
 
     Public Sub updateAcctBilling(ByVal SchID As Integer, ByVal CycleNo As Integer, ByVal Multiply As Single, ByVal DiscType As Boolean, ByVal DiscAmount As Single, ByVal CycleName As String)
-        __DataBaseCore.ExecQuery("Update AcctBilling Set Multiply=" & Multiply & ", DiscType=" & DiscType & ", DiscAmount=" & DiscAmount & ", CycleName='" & CycleName.Replace("'", "''") & "' where CycleNo=" & CycleNo & " and SchID=" & SchID)
+        __DataBaseCore.ExecQuery("Update AcctBilling Set Multiply=" & Multiply.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", DiscType=" & DiscType & ", DiscAmount=" & DiscAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", CycleName='" & CycleName.Replace("'", "''") & "' where CycleNo=" & CycleNo & " and SchID=" & SchID)
     End Sub
 
     Public Sub addAcctAlert(ByVal SchID As Integer, ByVal Alert As String, ByVal Color As Integer, ByVal PopUp As Boolean)
@@ -123,7 +123,7 @@ Public Class _setupManager
         ck = __DataBaseCore.ExecScalarI("Select FeeID from AcctStuFee where FeeDesc='" & FeeDesc.Replace("'", "''") & "' and SchID=" & SchID)
         If ck = 0 Then
             newFeeID = __DataBaseCore.ExecScalarI("SELECT MAX(FeeID) FROM AcctStuFee WHERE SchID=" & SchID) + 1
-            __DataBaseCore.ExecQuery("Insert into AcctStuFee (SchID, FeeID, FeeDesc, Amount) Values (" & SchID & ", " & newFeeID & ", '" & FeeDesc.Replace("'", "''") & "', " & Amount & ")")
+            __DataBaseCore.ExecQuery("Insert into AcctStuFee (SchID, FeeID, FeeDesc, Amount) Values (" & SchID & ", " & newFeeID & ", '" & FeeDesc.Replace("'", "''") & "', " & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
         End If
         Return ck
     End Function
@@ -146,7 +146,7 @@ Public Class _setupManager
         oldFeeDesc = Replace(oldFeeDesc, "'", "''")
         __DataBaseCore.ExecQuery("Update Account Set AccountFee='" & FeeDesc.Replace("'", "''") & "' where AccountFee='" & oldFeeDesc & "' and SchID=" & SchID)
         __DataBaseCore.ExecQuery("Update Student Set StudentFee='" & FeeDesc.Replace("'", "''") & "' where StudentFee='" & oldFeeDesc & "' and SchID=" & SchID)
-        __DataBaseCore.ExecQuery("Update AcctStuFee Set FeeDesc='" & FeeDesc.Replace("'", "''") & "' , Amount=" & Amount & " where FeeID=" & FeeID & " and SchID=" & SchID)
+        __DataBaseCore.ExecQuery("Update AcctStuFee Set FeeDesc='" & FeeDesc.Replace("'", "''") & "' , Amount=" & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where FeeID=" & FeeID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -283,13 +283,13 @@ Public Class _setupManager
         Return ckcount
     End Function
 
-    Public Sub deleteStuSkill(ByVal SkillID As Integer)
-        __DataBaseCore.ExecQuery("Delete from StuSkill where SkillID=" & SkillID)
-        __DataBaseCore.ExecQuery("Delete from Skills where SkillID=" & SkillID)
+    Public Sub deleteStuSkill(ByVal SkillID As Integer, ByVal SchID As Integer)
+        __DataBaseCore.ExecQuery("Delete from StuSkill where SkillID=" & SkillID & " and SchID=" & SchID)
+        __DataBaseCore.ExecQuery("Delete from Skills where SkillID=" & SkillID & " and SchID=" & SchID)
     End Sub
 
-    Public Function updateStuSkill(ByVal SkillID As Integer, ByVal Skill As String) As Integer
-        __DataBaseCore.ExecQuery("Update Skills Set SkillName='" & Skill.Replace("'", "''") & "' where SkillID=" & SkillID)
+    Public Function updateStuSkill(ByVal SkillID As Integer, ByVal Skill As String, ByVal SchID As Integer) As Integer
+        __DataBaseCore.ExecQuery("Update Skills Set SkillName='" & Skill.Replace("'", "''") & "' where SkillID=" & SkillID & " and SchID=" & SchID)
         Return 0
     End Function
 
@@ -298,7 +298,7 @@ Public Class _setupManager
 #Region "TuitionClass"
 
     Public Function addTuitionTbl(ByVal SchID As Integer, ByVal ClNo As Integer, ByVal Amount As Decimal) As Integer
-        __DataBaseCore.ExecQuery("Insert into TuitionClass (SchID, ClNo, Amount, Total) Values (" & SchID & ", " & ClNo & ", " & Amount & ", 0)")
+        __DataBaseCore.ExecQuery("Insert into TuitionClass (SchID, ClNo, Amount, Total) Values (" & SchID & ", " & ClNo & ", " & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", 0)")
         recalcTuitionTbl(SchID)
         Return 0
     End Function
@@ -330,13 +330,13 @@ Public Class _setupManager
             Count = Count + 1
             Total = Total + Amount
 
-            __DataBaseCore.ExecQuery("Update TuitionClass Set ClNo=" & Count & ", Total=" & Total & " where SchID=" & SchID & " and ClNo=" & ClNo)
+            __DataBaseCore.ExecQuery("Update TuitionClass Set ClNo=" & Count & ", Total=" & Total.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where SchID=" & SchID & " and ClNo=" & ClNo)
         End While
         dr.Close()
     End Sub
 
     Public Function updateTuitionTbl(ByVal SchID As Integer, ByVal ClNo As Integer, ByVal Amount As Decimal) As Integer
-        __DataBaseCore.ExecQuery("UPDATE TuitionClass SET Amount=" & Amount & " WHERE SchID=" & SchID & " and ClNo=" & ClNo)
+        __DataBaseCore.ExecQuery("UPDATE TuitionClass SET Amount=" & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE SchID=" & SchID & " and ClNo=" & ClNo)
         recalcTuitionTbl(SchID)
         Return 0
     End Function
@@ -348,7 +348,7 @@ Public Class _setupManager
     Public Function addTuitionTime(ByVal SchID As Integer, ByVal TStart As Single, ByVal TStop As Single, ByVal Amount As Decimal) As Integer
         Dim nvrID As Integer
         nvrID = 0
-        __DataBaseCore.ExecQuery("INSERT INTO TuitionTime (SchID, Start, Stop, Amount) VALUES (" & SchID & ", " & TStart & ", " & TStop & ", " & Amount & ")")
+        __DataBaseCore.ExecQuery("INSERT INTO TuitionTime (SchID, Start, Stop, Amount) VALUES (" & SchID & ", " & TStart.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & TStop.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
         Return nvrID
     End Function
 
@@ -358,7 +358,7 @@ Public Class _setupManager
     End Sub
 
     Public Sub deleteTuitionTime(ByVal SchID As Integer, ByVal TStart As Single)
-        __DataBaseCore.ExecQuery("DELETE FROM TuitionTime WHERE SchID=" & SchID & " and Start=" & TStart)
+        __DataBaseCore.ExecQuery("DELETE FROM TuitionTime WHERE SchID=" & SchID & " and Start=" & TStart.ToString(System.Globalization.CultureInfo.InvariantCulture))
         recalcTuitionTime(SchID)
     End Sub
 
@@ -371,14 +371,14 @@ Public Class _setupManager
         dr = __DataBaseCore.ExecQueryReturnDR("SELECT Start, Stop FROM TuitionTime WHERE SchID=" & SchID & " order by Start")
         While dr.Read
             OldStart = CSng(dr("Start"))
-            __DataBaseCore.ExecQuery("UPDATE TuitionTime SET Start=" & NewStart & " WHERE SchID=" & SchID & " and Start=" & OldStart)
+            __DataBaseCore.ExecQuery("UPDATE TuitionTime SET Start=" & NewStart.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE SchID=" & SchID & " and Start=" & OldStart.ToString(System.Globalization.CultureInfo.InvariantCulture))
             NewStart = CSng(dr("Stop"))
         End While
         dr.Close()
     End Sub
 
     Public Function updateTuitionTime(ByVal SchID As Integer, ByVal TStart As Single, ByVal TStop As Single, ByVal Amount As Decimal) As Integer
-        __DataBaseCore.ExecQuery("UPDATE TuitionTime SET Stop=" & TStop & ", Amount=" & Amount & " WHERE SchID=" & SchID & " and Start=" & TStart)
+        __DataBaseCore.ExecQuery("UPDATE TuitionTime SET Stop=" & TStop.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Amount=" & Amount.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE SchID=" & SchID & " and Start=" & TStart.ToString(System.Globalization.CultureInfo.InvariantCulture))
         recalcTuitionTime(SchID)
         Return 0
     End Function
@@ -419,7 +419,7 @@ Public Class _setupManager
         ck = __DataBaseCore.ExecScalarI("Select ChgID from ChgCode where GLNo='" & Replace(GLNo, "'", "''") & "' and SchID=" & SchID)
         If ck = 0 Then
             newChgID = __DataBaseCore.ExecScalarI("SELECT MAX(ChgID) FROM ChgCode WHERE SchID=" & SchID) + 1
-            __DataBaseCore.ExecQuery("Insert into ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) Values (" & SchID & ", " & newChgID & ", '" & Replace(GLNo, "'", "''") & "', '" & ChgDesc.Replace("'", "''") & "', '" & Kind & "', " & Amt & ", " & Tax & ")")
+            __DataBaseCore.ExecQuery("Insert into ChgCode (SchID, ChgID, GLNo, ChgDesc, Kind, Amount, Tax) Values (" & SchID & ", " & newChgID & ", '" & Replace(GLNo, "'", "''") & "', '" & ChgDesc.Replace("'", "''") & "', '" & Kind & "', " & Amt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & Tax & ")")
         End If
         Return ck
     End Function
@@ -438,7 +438,7 @@ Public Class _setupManager
         Dim ck As Integer
         ck = __DataBaseCore.ExecScalarI("Select ChgID from ChgCode where GLNo='" & Replace(GLNo, "'", "''") & "' and SchID=" & SchID)
         If ck = 0 Or ck = ChgID Then
-            __DataBaseCore.ExecQuery("Update ChgCode set GLNo='" & Replace(GLNo, "'", "''") & "', ChgDesc='" & ChgDesc.Replace("'", "''") & "', Kind='" & Kind & "', Amount=" & Amt & ", Tax=" & Tax & " where ChgID=" & ChgID & " and SchID=" & SchID)
+            __DataBaseCore.ExecQuery("Update ChgCode set GLNo='" & Replace(GLNo, "'", "''") & "', ChgDesc='" & ChgDesc.Replace("'", "''") & "', Kind='" & Kind & "', Amount=" & Amt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Tax=" & Tax & " where ChgID=" & ChgID & " and SchID=" & SchID)
             __DataBaseCore.ExecQuery("Update Trans set GLNo='" & Replace(GLNo, "'", "''") & "' where (Type='C' or Type='R') and SchID=" & SchID & " and GLNo='" & Replace(OldGLNo, "'", "''") & "'")
             Return 0
         Else
