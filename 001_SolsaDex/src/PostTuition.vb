@@ -22,6 +22,7 @@ Public Class PostTuition
         Dim Connection As ADODB.Connection = New ADODB.Connection
         Connection.Mode = ADODB.ConnectModeEnum.adModeReadWrite
         Connection.Open(ConnectionString)
+        Try
         ' Create a recordset variable.
         Dim rs As ADODB.Recordset, rsTID As Object
         ' The new TID is one past the highest TID in Trans, or 1 when Trans is empty. For example,
@@ -60,7 +61,9 @@ Public Class PostTuition
         rs.Fields("Closed").Value = False
         rs.Update()
         rs.Close()
-        Connection.Close()
+        Finally
+            Connection.Close()
+        End Try
         Connection = Nothing
         ' The caller adds this stored amount to TotalPosted, so the history total follows what was
         ' written to Trans.
