@@ -306,6 +306,7 @@ Public Class CCClose
                 UltraGridPrintDocument1.DocumentName = "Captured Transactions"
                 UltraGridPrintDocument1.Grid = EVOGrid
                 UltraGridPrintDocument1.PrinterSettings = pd.PrinterSettings
+                UltraGridPrintDocument1.DefaultPageSettings = ps
                 UltraGridPrintDocument1.Print()
             End If
         Catch ex As Exception
