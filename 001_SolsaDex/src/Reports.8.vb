@@ -166,6 +166,7 @@ Done:
 
         ' The tab index must line up with these setup routines. An index outside 0 to 8 leaves
         ' Report unconfigured.
+        Try
         Select Case ReportTab.SelectedTab.Index
             Case 0 ' Class Reports
                 ClassReportSetup(Report)
@@ -189,6 +190,9 @@ Done:
         oGlobal.SetDBLogonForReport(Report)
         ReportDisplay.CrystalReportViewer1.ReportSource = Report
         ReportDisplay.ShowDialog()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+        End Try
         ' ShowDialog blocks until the viewer closes, so the report is closed and disposed only
         ' after viewing ends.
         Report.Close()
@@ -206,6 +210,7 @@ Done:
         Dim DefPageSettings As New System.Drawing.Printing.PageSettings
         Dim PrintDialog As New PrintDialog
         Dim EnvelopID As Integer
+        Try
         Select Case ReportTab.SelectedTab.Index
             Case 0 ' Class Reports
                 ClassReportSetup(Report)
@@ -231,7 +236,6 @@ Done:
         ' InStr returns a 1-based position, or 0 when not found. With the default binary compare,
         ' only this exact capitalisation is treated as an envelope report.
         EnvelopID = InStr(Report.FileName, "Envelop")
-        Try
             PrintDialog.AllowSelection = True
             PrintDialog.AllowSomePages = True
             If PrintDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
