@@ -303,6 +303,7 @@ Public Class InventoryLabels
         Application.DoEvents()
         Dim myReport As New ReportDocument
         Dim result As Boolean = 0
+        Try
         result = InventoryReportSetup(myReport)
         If result = True Then
             oGlobal.SetDBLogonForReport(myReport)
@@ -313,6 +314,10 @@ Public Class InventoryLabels
             End If
             ReportDisplay.Show()
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            myReport.Dispose()
+        End Try
         Me.UseWaitCursor = False
         lblLoading.Visible = False
     End Sub
