@@ -129,6 +129,7 @@ Public Class POSReports
 
         Dim myReport As New CrystalDecisions.CrystalReports.Engine.ReportDocument
 
+        Try
         ' FileName is set before any parameters and before the logon so that both apply to the
         ' loaded report file.
         SetupPOSReports(myReport)
@@ -145,6 +146,10 @@ Public Class POSReports
         ' The report is not disposed here because the viewer keeps it as its ReportSource. Show is
         ' not modal, so the label hides as soon as the window opens.
         ReportDisplay.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            myReport.Dispose()
+        End Try
 
         lblLoading.Visible = False
 
