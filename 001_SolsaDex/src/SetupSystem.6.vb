@@ -89,6 +89,7 @@ Partial Public Class SetupSystem
         Me.UseWaitCursor = True
         System.Windows.Forms.Application.DoEvents()
 
+        Try
         oReport.FileName = oGlobal.ReportPath & "\SchGLNos.rpt"
         oReport.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(oReport)
@@ -99,6 +100,10 @@ Partial Public Class SetupSystem
             CType(oldReport, ReportDocument).Dispose()
         End If
         ReportDisplay.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
+            oReport.Dispose()
+        End Try
         Me.UseWaitCursor = False
     End Sub
 
