@@ -8,8 +8,8 @@ Public Class PostTuition
     Dim DiscAmt As Single
 
     ''' <summary>
-    ''' Opens its own ADODB connection for each charge and writes one Trans row with SchID fixed at
-    ''' 1, Type "C" and Kind "T".
+    ''' Opens its own ADODB connection for each charge and writes one Trans row with SchID
+    ''' oGlobal.SchID, Type "C" and Kind "T".
     ''' </summary>
     Private Function EnterCharge(ByVal AcctID As Integer, ByVal TDate As Date, ByVal TDesc As String, ByVal GLNo As String, ByVal Amount As Decimal, ByVal Kind As String, ByVal STax As Integer, ByVal ST1Rate As Single, ByVal ST2Rate As Single) As Single
         Dim Tax, Tax1, Tax2 As Decimal
@@ -38,7 +38,7 @@ Public Class PostTuition
         rs.Open("Trans")
         ' add the new record
         rs.AddNew()
-        rs.Fields("SchID").Value = 1
+        rs.Fields("SchID").Value = oGlobal.SchID
         rs.Fields("TID").Value = TNo
         rs.Fields("AcctID").Value = AcctID
         rs.Fields("TDate").Value = TDate
