@@ -307,12 +307,7 @@ Public Class InventoryLabels
         result = InventoryReportSetup(myReport)
         If result = True Then
             oGlobal.SetDBLogonForReport(myReport)
-            Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-            ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-            If TypeOf oldReport Is ReportDocument AndAlso Not oldReport Is myReport Then
-                CType(oldReport, ReportDocument).Dispose()
-            End If
-            ReportDisplay.Show()
+            ReportDisplay.ShowReport(myReport)
         End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")

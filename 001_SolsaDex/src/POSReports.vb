@@ -138,14 +138,9 @@ Public Class POSReports
         oGlobal.SetDBLogonForReport(myReport)
 
         'Display the report
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-        If TypeOf oldReport Is CrystalDecisions.CrystalReports.Engine.ReportDocument AndAlso oldReport IsNot myReport Then
-            CType(oldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
-        End If
         ' The report is not disposed here because the viewer keeps it as its ReportSource. Show is
         ' not modal, so the label hides as soon as the window opens.
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(myReport)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
             myReport.Dispose()

@@ -71,12 +71,7 @@ Public Class PrintAttend
         Try
         AttendSetup(myReport)
         oGlobal.SetDBLogonForReport(myReport)
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot myReport Then
-            CType(oldReport, ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(myReport)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
             myReport.Dispose()

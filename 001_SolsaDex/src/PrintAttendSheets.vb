@@ -171,12 +171,7 @@ Public Class PrintAttendSheets
 
         'Set Database Logon
         oGlobal.SetDBLogonForReport(myReport)
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-        If TypeOf oldReport Is CrystalDecisions.CrystalReports.Engine.ReportDocument AndAlso oldReport IsNot myReport Then
-            CType(oldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(myReport)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
             myReport.Dispose()

@@ -87,12 +87,7 @@ Public Class PrintStatistics
         oGlobal.SetDBLogonForReport(MyReport)
         ' This report is not disposed here, because the viewer keeps using it after this method
         ' returns.
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = MyReport
-        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot MyReport Then
-            CType(oldReport, ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(MyReport)
 
         'Change mouse cursor
         lblLoading.Visible = False

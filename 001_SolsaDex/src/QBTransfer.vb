@@ -362,12 +362,7 @@ Public Class QBTransfer
         If MsgBox("Display or Print Report?" & Chr(13) & _
             "Click 'Yes' to Display" & Chr(13) & _
             "Click 'No' to Print", vbQuestion + vbYesNo, "Display / Print Report") = vbYes Then
-            Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-            ReportDisplay.CrystalReportViewer1.ReportSource = newrpt
-            If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot newrpt Then
-                CType(oldReport, ReportDocument).Dispose()
-            End If
-            ReportDisplay.Show()
+            ReportDisplay.ShowReport(newrpt)
         Else
             Try
                 pdialog.AllowSelection = True

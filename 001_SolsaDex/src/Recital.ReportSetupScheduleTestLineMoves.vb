@@ -273,12 +273,7 @@ Partial Public Class Recital
                 ' The conflict report is filtered by recital only.
                 RCReport.RecordSelectionFormula = "{RecitalConflict.RecitalID}=" & RecitalID
                 oGlobal.SetDBLogonForReport(RCReport)
-                Dim oldReport As Object = My.Forms.ReportDisplay.CrystalReportViewer1.ReportSource
-                My.Forms.ReportDisplay.CrystalReportViewer1.ReportSource = RCReport
-                If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot RCReport Then
-                    CType(oldReport, ReportDocument).Dispose()
-                End If
-                My.Forms.ReportDisplay.Show()
+                My.Forms.ReportDisplay.ShowReport(RCReport)
 
                 UseWaitCursor = False
 

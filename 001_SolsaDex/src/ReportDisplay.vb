@@ -16,4 +16,16 @@ Partial Public Class ReportDisplay
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Puts NewReport in the viewer, disposes the report it replaces, and shows the window.
+    ''' </summary>
+    Public Sub ShowReport(ByVal NewReport As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Dim OldReport As Object = CrystalReportViewer1.ReportSource
+        CrystalReportViewer1.ReportSource = NewReport
+        If TypeOf OldReport Is CrystalDecisions.CrystalReports.Engine.ReportDocument AndAlso OldReport IsNot NewReport Then
+            CType(OldReport, CrystalDecisions.CrystalReports.Engine.ReportDocument).Dispose()
+        End If
+        Show()
+    End Sub
 End Class

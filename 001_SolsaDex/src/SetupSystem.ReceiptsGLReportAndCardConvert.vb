@@ -94,12 +94,7 @@ Partial Public Class SetupSystem
         oReport.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(oReport)
 
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = oReport
-        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot oReport Then
-            CType(oldReport, ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(oReport)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Display Report Error")
             oReport.Dispose()

@@ -76,12 +76,7 @@ Partial Public Class SetupSystem
         cryRpt.RecordSelectionFormula = "{School.SchID}=" & oGlobal.SchID
         oGlobal.SetDBLogonForReport(cryRpt)
         ' The viewer keeps using this report after Show, so it must not be disposed here.
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = cryRpt
-        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot cryRpt Then
-            CType(oldReport, ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(cryRpt)
 
         UseWaitCursor = False
     End Sub

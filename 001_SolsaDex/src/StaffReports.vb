@@ -139,12 +139,7 @@ Public Class StaffReports
         oGlobal.SetDBLogonForReport(myReport)
 
         ' The report is not disposed here because the viewer keeps using it.
-        Dim oldReport As Object = ReportDisplay.CrystalReportViewer1.ReportSource
-        ReportDisplay.CrystalReportViewer1.ReportSource = myReport
-        If TypeOf oldReport Is ReportDocument AndAlso oldReport IsNot myReport Then
-            CType(oldReport, ReportDocument).Dispose()
-        End If
-        ReportDisplay.Show()
+        ReportDisplay.ShowReport(myReport)
 
         lblLoading.Visible = False
         Me.UseWaitCursor = False
