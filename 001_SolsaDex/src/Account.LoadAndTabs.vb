@@ -188,16 +188,8 @@ Partial Public Class Account
             DB_Account.Account.Item(0).P1Work = ""
             P1Work.Text = ""
         End Try
-        Try
-            If DB_Account.Account.Item(0).P1EMail Is Nothing Then DB_Account.Account.Item(0).P1EMail = ""
-        Catch ex As Exception
-            DB_Account.Account.Item(0).P1EMail = ""
-        End Try
-        Try
-            If DB_Account.Account.Item(0).P2EMail Is Nothing Then DB_Account.Account.Item(0).P2EMail = ""
-        Catch ex As Exception
-            DB_Account.Account.Item(0).P2EMail = ""
-        End Try
+        If IsDBNull(DB_Account.Account.Item(0)("P1EMail")) Then DB_Account.Account.Item(0).P1EMail = ""
+        If IsDBNull(DB_Account.Account.Item(0)("P2EMail")) Then DB_Account.Account.Item(0).P2EMail = ""
         Try
             P2Name.Text = DB_Account.Account.Item(0).P2Name
         Catch ex As Exception
