@@ -42,7 +42,7 @@ Public Class StaffRecitalClassTests
 
     Private Shared Function NewStaff(ByVal FName As String, ByVal LName As String) As Integer
         Dim r As New StaffRec With {.SchID = 1, .FName = FName, .LName = LName, .Address = "", .City = "", .State = "", .ZipCode = "",
-                                    .EMail = "", .Phone = "", .Cell = "", .WorkPhone = ""}
+                                    .EMail = "", .Phone = "", .Cell = "", .WorkPhone = "", .Login = "", .Password = ""}
         Call New _staffManager().addStaff(r)
         Return r.StaffID
     End Function
@@ -105,6 +105,7 @@ Public Class StaffRecitalClassTests
                 a.btnAdd.PerformClick()
             End Sub)
         Assert.Equal("Jane Doe 1", ExecScalarStr("SELECT FName || ' ' || LName || ' ' || StaffType FROM Staff"))
+        Assert.Equal("|", ExecScalarStr("SELECT Login || '|' || [Password] FROM Staff"))
         Assert.Equal("Assistant", Rows(m.StaffGrid).Single().Cells("SType").Value)
     End Sub
 
