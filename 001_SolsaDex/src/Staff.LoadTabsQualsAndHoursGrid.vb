@@ -45,7 +45,7 @@ Partial Public Class Staff
         ' Staff(0) is read right after this fill, so a row must exist for oGlobal.StaffID or the
         ' load fails.
         Me.StaffTableAdapter.Fill(Me.DB_Staff.Staff, oGlobal.StaffID)
-        If IsDBNull(Me.DB_Staff.Staff(0).Password) Then Me.DB_Staff.Staff(0).Password = ""
+        If IsDBNull(Me.DB_Staff.Staff(0).Item("Password")) Then Me.DB_Staff.Staff(0).Password = ""
 
         Me.Phone.Mask = oGlobal.School.PhoneMask
         Me.WorkPhone.Mask = oGlobal.School.PhoneMask

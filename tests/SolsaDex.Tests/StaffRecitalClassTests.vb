@@ -113,6 +113,7 @@ Public Class StaffRecitalClassTests
     Public Sub StaffDetailsAndNotesAreSavedOnLeaving()
         TestDb.NewSession()
         Dim id As Integer = NewStaff("Jane", "Doe")
+        ExecQuery("UPDATE Staff SET [Password]=NULL WHERE StaffID=?", id)
         Dim s As Staff = OpenStaff(id)
         Assert.Equal("Doe", s.LName.Text)
         Type(s.EMail, "jane@x.test", s.City)
