@@ -534,7 +534,7 @@ Partial Public Class Staff
         x = InStr(CType(Me.Hours, TextBox).Text, ":")
         ' A leading colon means no hours, e.g. ":45" is 0 hours and 45 minutes.
         If x > 1 Then hrs = CType(CType(Me.Hours, TextBox).Text.Substring(0, x - 1), Integer) Else hrs = 0
-        min = CType(CType(Me.Hours, TextBox).Text.Substring(x), Integer)
+        min = Val(CType(Me.Hours, TextBox).Text.Substring(x))
         ' Minutes above 59 carry into hours: "1:90" is 150 minutes, shown as "2:30" with
         ' StaffHours 2.5.
         min = min + (hrs * 60)

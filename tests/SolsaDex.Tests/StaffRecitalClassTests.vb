@@ -166,6 +166,10 @@ Public Class StaffRecitalClassTests
         Assert.Equal("1.5 Cover for Ann", ExecScalarStr("SELECT Hours || ' ' || Comment FROM StaffHours"))
         Assert.Equal(#3/2/2026 9:15:00 AM#, ExecScalarDate("SELECT SDate FROM StaffHours"))
         Assert.False(s.HoursFrame.Visible)
+
+        s.btnHoursAdd.PerformClick()
+        Type(s.Hours, "1:2:3", s.HoursComment)
+        Assert.Equal("1:02", s.Hours.Text)
     End Sub
 
     <Fact>
