@@ -269,8 +269,8 @@ Partial Public Class Classes
             btnTeacher.Enabled = True
         End If
 
-        ' When the class is not in a recital, the song fields of the row are blanked rather than
-        ' shown.
+        ' When the class is not in a recital, the song fields of the row and their boxes are
+        ' blanked rather than shown.
         If DB_Class._Class(0).Recital = False Then
             With DB_Class._Class(0)
                 .ClSong1 = ""
@@ -282,6 +282,14 @@ Partial Public Class Classes
                 .ClSLen3 = ""
                 .ClSLen4 = ""
             End With
+            ClSong1.Text = ""
+            ClSong2.Text = ""
+            ClSong3.Text = ""
+            ClSong4.Text = ""
+            ClSLen1.Text = ""
+            ClSLen2.Text = ""
+            ClSLen3.Text = ""
+            ClSLen4.Text = ""
         Else
             ' Reading a null column from a typed row throws, so each field is read on its own and
             ' shown empty on any failure.

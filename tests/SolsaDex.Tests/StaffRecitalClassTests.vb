@@ -341,7 +341,8 @@ Public Class StaffRecitalClassTests
     <Fact>
     Public Sub ClassNotesRequirementsAndSongsAreSavedOnLeaving()
         TestDb.NewSession()
-        Dim c As Classes = OpenClass(NewClass("TAP", 1, "1600"))
+        Dim tap As Integer = NewClass("TAP", 1, "1600")
+        Dim c As Classes = OpenClass(tap)
         c.ClassOptionsTab.SelectedTab = c.ClassOptionsTab.Tabs("Notes")
         Type(c.Notes, "Bring shoes", c.btnInsertDate)
         c.ClassOptionsTab.SelectedTab = c.ClassOptionsTab.Tabs("Requirements")
@@ -353,6 +354,14 @@ Public Class StaffRecitalClassTests
         Press(c.btnMainMenu)
         Assert.Equal("Bring shoes|Tights|Finale|02:05| 4:00pm| 5:00pm", ExecScalarStr("SELECT Notes || '|' || ClRequirements || '|' || ClSong2 || '|' || ClSLen2 || '|' || ClStart || '|' || ClStop FROM Class"))
         Assert.Equal(1, SolsaDex.My.MyProject.Forms.MainMenu.ClassGrid.Rows.Count)
+
+        Dim jazz As Integer = NewClass("JAZZ", 2, "1700")
+        ExecQuery("UPDATE Class SET Recital=False, ClSong1='', ClSLen1='' WHERE ClID=?", jazz)
+        c = OpenClass(tap)
+        Press(c.btnClPrev)
+        Assert.Equal(jazz, oGlobal.ClID)
+        Press(c.btnMainMenu)
+        Assert.Equal("||", ExecScalarStr("SELECT ClSong1 || '|' || ClSong2 || '|' || ClSLen2 FROM Class WHERE ClID=?", jazz))
     End Sub
 
     <Fact>
