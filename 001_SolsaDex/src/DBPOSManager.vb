@@ -76,17 +76,18 @@ Public Class _posManager
     End Sub
 
     ''' <summary>
-    ''' Links an invoice to a charge and a payment by ID. The row is found by InvoiceID alone.
+    ''' Links an invoice to a charge and a payment by ID. The row is found by InvoiceID in the
+    ''' current school.
     ''' </summary>
     Public Sub updatePInvHdr(ByVal InvoiceID As Integer, ByVal ChgID As Integer, ByVal PmtID As Integer)
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET ChgID=" & ChgID & ", PmtID=" & PmtID & " WHERE InvoiceID=" & InvoiceID)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET ChgID=" & ChgID & ", PmtID=" & PmtID & " WHERE InvoiceID=" & InvoiceID & " AND SchID=" & oGlobal.SchID)
     End Sub
 
     ''' <summary>
     ''' Overwrites the paid total and the change given, rather than adding to them.
     ''' </summary>
     Public Sub updatePInvPmtAmt(ByVal InvoiceID As Integer, ByVal PaymentAmt As Decimal, ByVal ChangeAmt As Decimal)
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET PmtTotal=" & PaymentAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Change=" & ChangeAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE InvoiceID=" & InvoiceID)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET PmtTotal=" & PaymentAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", Change=" & ChangeAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE InvoiceID=" & InvoiceID & " AND SchID=" & oGlobal.SchID)
     End Sub
 
     ''' <summary>
@@ -94,9 +95,10 @@ Public Class _posManager
     ''' invoice.
     ''' </summary>
     Public Sub updatePOSInvoiceStatus(ByVal InvoiceID As Integer, ByVal NStatus As Char)
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='" & NStatus & "' WHERE InvoiceID=" & InvoiceID)
-        ' Lines are matched by InvoiceID alone, so every line of that invoice gets the new status.
-        __DataBaseCore.ExecQuery("UPDATE PInvLines SET Status='" & NStatus & "' WHERE InvoiceID=" & InvoiceID)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='" & NStatus & "' WHERE InvoiceID=" & InvoiceID & " AND SchID=" & oGlobal.SchID)
+        ' Lines are matched by InvoiceID in the current school, so every line of that invoice gets
+        ' the new status.
+        __DataBaseCore.ExecQuery("UPDATE PInvLines SET Status='" & NStatus & "' WHERE InvoiceID=" & InvoiceID & " AND SchID=" & oGlobal.SchID)
     End Sub
 
     ''' <summary>
@@ -108,13 +110,13 @@ Public Class _posManager
     End Sub
 
     ''' <summary>
-    ''' Removes an invoice and all its lines, matched by InvoiceID alone.
+    ''' Removes an invoice and all its lines, matched by InvoiceID in the current school.
     ''' </summary>
     Public Sub deleteInvoice(ByVal iInvId As Integer)
         ' Lines are deleted first. If the header delete then fails, a header is left without lines
         ' rather than lines without a header.
-        __DataBaseCore.ExecQuery("DELETE FROM PInvLines WHERE InvoiceID=" & iInvId)
-        __DataBaseCore.ExecQuery("DELETE FROM PInvHdr WHERE InvoiceID=" & iInvId)
+        __DataBaseCore.ExecQuery("DELETE FROM PInvLines WHERE InvoiceID=" & iInvId & " AND SchID=" & oGlobal.SchID)
+        __DataBaseCore.ExecQuery("DELETE FROM PInvHdr WHERE InvoiceID=" & iInvId & " AND SchID=" & oGlobal.SchID)
     End Sub
 End Class
 

@@ -336,20 +336,24 @@ Public Class InventoryPosTests
         Assert.Equal(5, OnHand(invID))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM PInvHdr") + DbInt("SELECT COUNT(*) FROM Trans"))
 
+        __DataBaseCore.ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvTotal, Status) VALUES (2, 1, 10000, 10, 'N')")
+        __DataBaseCore.ExecQuery("INSERT INTO PInvLines (SchID, InvoiceID, InvLineNo, InvID, Qty, Status) VALUES (2, 1, 1, ?, 1, 'N')", invID)
         Scan(pos, "LEO")
         Pay(pos, "26.50")
         Dim invoice As Integer = CInt(pos.InvoiceNo.Text)
+        Assert.Equal(1, invoice)
+        Assert.Equal("0|0", DbStr("SELECT PmtTotal || '|' || PmtID FROM PInvHdr WHERE SchID=2"))
         Ui.Run(AddressOf pos.DeleteInvoiceToolStripMenuItem.PerformClick, onForm:=Sub(f) ClickCell(DirectCast(f, POSInvList).InvoiceGrid, "Select", 0))
         Assert.True(pos.btnDeleteInvoice.Visible)
         Assert.Equal({"26.50", "0.00"}, {pos.InvPayment.Text, pos.InvChange.Text})
 
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='P' WHERE InvoiceID=?", invoice)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='P' WHERE InvoiceID=? AND SchID=1", invoice)
         Assert.Contains("posted", Ui.Run(AddressOf pos.btnDeleteInvoice.PerformClick).Single())
         Assert.Equal(4, OnHand(invID))
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='N' WHERE InvoiceID=?", invoice)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status='N' WHERE InvoiceID=? AND SchID=1", invoice)
         pos.btnDeleteInvoice.PerformClick()
         Assert.Equal(5, OnHand(invID))
-        Assert.Equal(0, DbInt("SELECT COUNT(*) FROM PInvHdr"))
+        Assert.Equal("2 2", DbStr("SELECT (SELECT GROUP_CONCAT(SchID) FROM PInvHdr) || ' ' || (SELECT GROUP_CONCAT(SchID) FROM PInvLines)"))
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM Trans WHERE Status<>'V'"))
     End Sub
 

@@ -68,15 +68,17 @@ Namespace DB_POSTableAdapters
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SchID, InvoiceID, AcctID, InvLineNo, InvID, ProdCode, Description, Qty, Price, Amount, Cost, "& _ 
-                "Tax, Department, ST1, ST2, Status FROM PInvLines WHERE (InvoiceID = ?) ORDER BY InvLineNo"
+                "Tax, Department, ST1, ST2, Status FROM PInvLines WHERE (InvoiceID = ?) AND (SchID = ?) ORDER BY InvLineNo"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("InvoiceID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "InvoiceID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SchID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SchID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As DB_POS.PInvLinesDataTable, ByVal InvoiceID As Integer) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(InvoiceID,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = oGlobal.SchID
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If

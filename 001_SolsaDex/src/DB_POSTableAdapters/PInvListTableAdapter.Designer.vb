@@ -69,13 +69,15 @@ Namespace DB_POSTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT PInvHdr.InvoiceID, Account.LName + ', ' + Account.FName AS AcctName, PInvHdr.InvDate, "& _ 
                 "PInvHdr.InvTotal, PInvHdr.AcctID FROM PInvHdr LEFT JOIN Account ON PInvHdr.AcctID = Account.AcctID "& _ 
-                "ORDER BY PInvHdr.InvoiceID DESC"
+                "WHERE (PInvHdr.SchID = ?) ORDER BY PInvHdr.InvoiceID DESC"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SchID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SchID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As DB_POS.PInvListDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = oGlobal.SchID
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
