@@ -8,10 +8,10 @@ Public Class Trans
     Private m_TDesc As String
     Private m_GLNo As String
     Private m_ChkNo As String
-    Private m_Amount As Single
-    Private m_Balance As Single
-    Private m_STax1 As Single
-    Private m_STax2 As Single
+    Private m_Amount As Decimal
+    Private m_Balance As Decimal
+    Private m_STax1 As Decimal
+    Private m_STax2 As Decimal
     Private m_Status As Char
     Private m_Type As Char
     Private m_Kind As Char
@@ -92,38 +92,38 @@ Public Class Trans
         End Set
     End Property
 
-    Public Property Amount() As Single
+    Public Property Amount() As Decimal
         Get
             Amount = m_Amount
         End Get
-        Set(ByVal Value As Single)
+        Set(ByVal Value As Decimal)
             m_Amount = Value
         End Set
     End Property
 
-    Public Property Balance() As Single
+    Public Property Balance() As Decimal
         Get
             Balance = m_Balance
         End Get
-        Set(ByVal Value As Single)
+        Set(ByVal Value As Decimal)
             m_Balance = Value
         End Set
     End Property
 
-    Public Property STax1() As Single
+    Public Property STax1() As Decimal
         Get
             STax1 = m_STax1
         End Get
-        Set(ByVal Value As Single)
+        Set(ByVal Value As Decimal)
             m_STax1 = Value
         End Set
     End Property
 
-    Public Property STax2() As Single
+    Public Property STax2() As Decimal
         Get
             STax2 = m_STax2
         End Get
-        Set(ByVal Value As Single)
+        Set(ByVal Value As Decimal)
             m_STax2 = Value
         End Set
     End Property

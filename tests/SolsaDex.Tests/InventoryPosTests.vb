@@ -357,6 +357,16 @@ Public Class InventoryPosTests
         Assert.Equal(0, DbInt("SELECT COUNT(*) FROM Trans WHERE Status<>'V'"))
     End Sub
 
+    ''' <summary>A charge read back for a payment keeps its cents, however large it is.</summary>
+    <Fact>
+    Public Sub ChargeReadBackForPaymentKeepsItsCents()
+        TestDb.NewSession()
+        Dim tid As Integer = New _transManager().addPOSCharge(10000, Today, "Costumes", "", 123456.78D, 0D, 0D, 1)
+        Dim chg As New Trans
+        Assert.True(New _transManager().getTransFromID(tid, chg))
+        Assert.Equal(123456.78D, chg.Balance)
+    End Sub
+
     ''' <summary>Cancelling a sale not yet recorded leaves alone the invoice another station stored under the number shown.</summary>
     <Fact>
     Public Sub CancellingAnUnrecordedSaleKeepsAnotherStationsInvoice()
