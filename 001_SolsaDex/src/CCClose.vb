@@ -240,8 +240,7 @@ Public Class CCClose
         Refresh()
 
         page.Page = 0
-        ' Only page 0, with a page size of 30, is requested. Nothing here asks for any further
-        ' pages.
+        ' Pages of 30 are requested from page 0 on.
         page.PageSize = 30
 
         Dim token As String = ""

@@ -132,7 +132,7 @@ Partial Public Class _transManager
     ''' The captured transactions the query selects, one row each for the "Transaction" band of the
     ''' captured-transactions grid (RECNO, CUST_NAME, CARD_NO, EXP_DATE, AMOUNT, CARD_TYPE, MERCHID,
     ''' TDATE). A return counts as a negative amount. An empty Token means the manager's own
-    ''' session.
+    ''' session. Pages are read from Paging's page on until one comes back short.
     ''' </summary>
     Public Function queryTransactionsSummary(ByVal Params As EvoDataServices.QueryTransactionsParameters, ByVal Paging As EvoDataServices.PagingParameters, ByVal Token As String) As DataTable
         Dim Table As New DataTable("Transaction")
@@ -148,21 +148,24 @@ Partial Public Class _transManager
         Dim Details() As EvoDataServices.SummaryDetail = Nothing
         Dim Msg As String = ""
         Params.CaptureStates = {EvoDataServices.CaptureState.Captured}
-        If Not EVOCall(Function(Tms As EvoDataServices.TMSOperationsClient, Session As String) Tms.QueryTransactionsSummary(If(Token <> "", Token, Session), Params, False, Paging), Details, Msg) Then
-            MsgBox("Unable to retrieve the captured transactions." & vbCr & Msg, MsgBoxStyle.Critical, "Captured Transactions")
-            Return Table
-        End If
-        If Details Is Nothing Then Return Table
+        Do
+            If Not EVOCall(Function(Tms As EvoDataServices.TMSOperationsClient, Session As String) Tms.QueryTransactionsSummary(If(Token <> "", Token, Session), Params, False, Paging), Details, Msg) Then
+                MsgBox("Unable to retrieve the captured transactions." & vbCr & Msg, MsgBoxStyle.Critical, "Captured Transactions")
+                Return Table
+            End If
+            If Details Is Nothing Then Return Table
 
-        For Each Detail As EvoDataServices.SummaryDetail In Details
-            Dim Info As EvoDataServices.TransactionInformation = Detail.TransactionInformation
-            If Info Is Nothing OrElse Info.CaptureState <> EvoDataServices.CaptureState.Captured Then Continue For
-            Dim Card As EvoDataServices.BankcardData = If(Info.BankcardData, New EvoDataServices.BankcardData)
-            Dim Amount As Decimal = Info.Amount
-            If Info.TransactionClassTypePair IsNot Nothing AndAlso InStr(Info.TransactionClassTypePair.TransactionType, "Return") = 1 Then Amount = -Amount
-            Table.Rows.Add(Table.Rows.Count + 1, Card.CardholderName, Info.MaskedPAN, Card.Expire, Amount, Card.CardType,
-                           Info.MerchantProfileId, Info.TransactionTimestamp.ToLocalTime.Date)
-        Next
+            For Each Detail As EvoDataServices.SummaryDetail In Details
+                Dim Info As EvoDataServices.TransactionInformation = Detail.TransactionInformation
+                If Info Is Nothing OrElse Info.CaptureState <> EvoDataServices.CaptureState.Captured Then Continue For
+                Dim Card As EvoDataServices.BankcardData = If(Info.BankcardData, New EvoDataServices.BankcardData)
+                Dim Amount As Decimal = Info.Amount
+                If Info.TransactionClassTypePair IsNot Nothing AndAlso InStr(Info.TransactionClassTypePair.TransactionType, "Return") = 1 Then Amount = -Amount
+                Table.Rows.Add(Table.Rows.Count + 1, Card.CardholderName, Info.MaskedPAN, Card.Expire, Amount, Card.CardType,
+                               Info.MerchantProfileId, Info.TransactionTimestamp.ToLocalTime.Date)
+            Next
+            Paging.Page += 1
+        Loop While Details.Length = Paging.PageSize
         Return Table
     End Function
 

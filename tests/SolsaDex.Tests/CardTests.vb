@@ -186,6 +186,13 @@ Public Class CardTests
         Assert.Equal("CNP-VIEW", First.Cells("MERCHID").Value)
         Assert.Equal("MasterCard", View.EVOGrid.Rows(1).Cells("CARD_TYPE").Value)
         Assert.Equal("19.75", View.Balance.Text)
+
+        For i As Integer = 1 To 29
+            Assert.True(New _transManager().EVOSale(Visa, Expiry, "123", 1D, "", "", "Fay", "Clark", "", "", "", "", "", "", "", "", 0D, ""))
+        Next
+        Ui.Run(Sub() View.btnLoad.PerformClick())
+        Assert.Equal(31, View.EVOGrid.Rows.Count)
+        Assert.Equal("48.75", View.Balance.Text)
     End Sub
 
     <Fact>
