@@ -76,7 +76,7 @@ Public Class _recitalManager
             oRecLine.ClID = dr("ClID")
             oRecLine.SongLen = dr("SongLen")
             oRecLine.SongNo = dr("SongNo")
-            ' Null text columns become empty strings and null dates become SqlDateTime.Null, so
+            ' Null text columns become empty strings and null dates become 1/1/1900, so
             ' addRecLine's Replace calls always get a string.
             If IsDBNull(dr("SongTitle")) Then
                 oRecLine.SongTitle = ""
@@ -84,12 +84,12 @@ Public Class _recitalManager
                 oRecLine.SongTitle = dr("SongTitle")
             End If
             If IsDBNull(dr("Picture")) Then
-                oRecLine.Picture = SqlTypes.SqlDateTime.Null
+                oRecLine.Picture = #1/1/1900#
             Else
                 oRecLine.Picture = dr("Picture")
             End If
             If IsDBNull(dr("Rehearsal")) Then
-                oRecLine.Rehearsal = SqlTypes.SqlDateTime.Null
+                oRecLine.Rehearsal = #1/1/1900#
             Else
                 oRecLine.Rehearsal = dr("Rehearsal")
             End If
