@@ -105,6 +105,7 @@ Public Class _recitalManager
             End If
             addRecLine(oRecLine)
         Loop
+        dr.Close()
     End Sub
     ''' <summary>
     ''' Removes the header and its running order lines for the recital.
