@@ -151,7 +151,7 @@ Public Class _recitalManager
         Return RecitalID
     End Function
     Public Function getRecitalsByStuID(ByVal StuID As Integer) As OleDb.OleDbDataReader
-        Dim dr As OleDb.OleDbDataReader = __DataBaseCore.ExecQueryReturnDR("Select RecName, RecDate, Seq, SongTitle from RecStudent inner join RecSong on RecStudent.SongID=RecSong.SongID inner join RecLines on RecSong.SongID=RecLines.SongID inner join RecHdr on RecLine.RecitalID=RecHdr.RecitalID where StuID=" & StuID & " order by RecDate,RecName,Seq")
+        Dim dr As OleDb.OleDbDataReader = __DataBaseCore.ExecQueryReturnDR("Select RecName, RecDate, Seq, SongTitle from RecStudent inner join RecSong on RecStudent.SongID=RecSong.SongID inner join RecLines on RecSong.SongID=RecLines.SongID inner join RecHdr on RecLines.RecitalID=RecHdr.RecitalID where StuID=" & StuID & " order by RecDate,RecName,Seq")
         Return dr
     End Function
     ''' <summary>
