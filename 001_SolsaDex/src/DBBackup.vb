@@ -129,8 +129,8 @@ Public Class DBBackup
                         'C:\Users\User name\AppData\Local\Microsoft\Windows\Burn\Burn\
                         curDrive = "C:\Users\" & strUser & "\AppData\Local\Microsoft\Windows\Burn\Burn\"
                     ElseIf oGlobal.WindowsVer = 2 Then 'Windows XP SP2
-                        'C:\Users\User name\AppData\Local\Microsoft\Windows\Burn\Burn\
-                        curDrive = "C:\Users\" & strUser & "\AppData\Local\Microsoft\Windows\Burn\Burn\"
+                        'C:\Documents and Settings\User\Local Settings\Application Data\Microsoft\CD Burning\
+                        curDrive = "C:\Documents and Settings\" & strUser & "\Local Settings\Application Data\Microsoft\CD Burning\"
                     ElseIf oGlobal.WindowsVer = 1 Then 'Windows XP SP1
                         'C:\Documents and Settings\User\Local Settings\Application Data\Microsoft\CD Burning\
                         curDrive = "C:\Documents and Settings\" & strUser & "\Local Settings\Application Data\Microsoft\CD Burning\"
