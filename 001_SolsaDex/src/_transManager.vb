@@ -192,11 +192,11 @@ Partial Public Class _transManager
     End Sub
 
     Public Sub updatePInvHdrStatus(ByVal InvoiceID As Integer, ByVal Status As String)
-        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status=? WHERE InvoiceID=?", Cut(Status, 1), InvoiceID)
+        __DataBaseCore.ExecQuery("UPDATE PInvHdr SET Status=? WHERE InvoiceID=? AND SchID=?", Cut(Status, 1), InvoiceID, oGlobal.SchID)
     End Sub
 
     Public Sub updatePInvLineStatus(ByVal InvoiceID As Integer, ByVal InvLineNo As Integer, ByVal Status As String)
-        __DataBaseCore.ExecQuery("UPDATE PInvLines SET Status=? WHERE InvoiceID=? AND InvLineNo=?", Cut(Status, 1), InvoiceID, InvLineNo)
+        __DataBaseCore.ExecQuery("UPDATE PInvLines SET Status=? WHERE InvoiceID=? AND InvLineNo=? AND SchID=?", Cut(Status, 1), InvoiceID, InvLineNo, oGlobal.SchID)
     End Sub
 
 #End Region

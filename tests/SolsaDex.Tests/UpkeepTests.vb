@@ -334,6 +334,8 @@ Public Class UpkeepTests
         Dim acct As Integer = New _accountManager().addAccount(oGlobal.SchID, "Ann", "Smith", 0)
         ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvDate, InvTotal, ST1, Status) VALUES (1, 7, ?, ?, 21.2, 1.2, 'N')", acct, Today)
         ExecQuery("INSERT INTO PInvLines (SchID, InvoiceID, AcctID, InvLineNo, Description, Qty, Amount, Cost, Department, Status) VALUES (1, 7, ?, 1, 'Ballet shoes', 2, 20, 4, 'None', 'N')", acct)
+        ExecQuery("INSERT INTO PInvHdr (SchID, InvoiceID, AcctID, InvDate, InvTotal, Status) VALUES (2, 7, ?, ?, 5, 'N')", acct, Today.AddYears(-1))
+        ExecQuery("INSERT INTO PInvLines (SchID, InvoiceID, AcctID, InvLineNo, Description, Qty, Amount, Cost, Department, Status) VALUES (2, 7, ?, 1, 'Tights', 1, 5, 2, 'None', 'N')", acct)
         ExecQueryI("UPDATE InvDepartment SET SalesGLNo='4100', CostGLNo='5000', InvGLNo='1300' WHERE Department='None'")
         oGlobal.School.ST1Acct = "2200"
         Dim q As QBTransfer = OpenTransfer(dir)
@@ -342,7 +344,7 @@ Public Class UpkeepTests
         Dim journal As String = "GENERAL JOURNAL," & Format(Today, "MM/dd/yyyy") & ","
         Assert.Equal({"TRNS," & journal & "1200,Ann Smith,21.20,7", "SPL," & journal & "2200,Ann Smith,-1.20,7", "SPL," & journal & "4100,Ann Smith,-20.00,7",
                       "SPL," & journal & "5000,Ann Smith,8.00,7", "SPL," & journal & "1300,Ann Smith,-8.00,7", "ENDTRNS"}, File.ReadAllLines(q.AccountingPath.Text).Skip(3))
-        Assert.Equal("PP", ExecScalarStr("SELECT Status FROM PInvHdr") & ExecScalarStr("SELECT Status FROM PInvLines"))
+        Assert.Equal("PP NN", ExecScalarStr("SELECT GROUP_CONCAT(s, ' ') FROM (SELECT h.Status || l.Status AS s FROM PInvHdr h JOIN PInvLines l ON l.SchID=h.SchID AND l.InvoiceID=h.InvoiceID ORDER BY h.SchID)"))
     End Sub
 
 #End Region

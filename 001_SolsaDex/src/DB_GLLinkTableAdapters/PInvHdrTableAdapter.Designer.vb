@@ -118,10 +118,11 @@ Namespace DB_GLLinkTableAdapters
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SchID, InvoiceID, AcctID, InvDate, ChgID, PmtID, PmtTotal, InvTotal, ST1,"& _ 
-                " ST2, Discount, Change, Status FROM PInvHdr WHERE (Status = ?) ORDER BY InvDate,"& _ 
+                " ST2, Discount, Change, Status FROM PInvHdr WHERE (Status = ?) AND (SchID = ?) ORDER BY InvDate,"& _ 
                 " InvoiceID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Status", Global.System.Data.OleDb.OleDbType.WChar, 1, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Status", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SchID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SchID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -135,6 +136,7 @@ Namespace DB_GLLinkTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Status,String)
             End If
+            Me.Adapter.SelectCommand.Parameters(1).Value = oGlobal.SchID
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If

@@ -122,9 +122,10 @@ Namespace DB_GLLinkTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT InvoiceID, AcctID, InvLineNo, InvID, ProdCode, Description, Qty, Price, A"& _ 
                 "mount, Cost, Tax, Department, ST1, ST2, Status, SchID FROM PInvLines WHERE (Invo"& _ 
-                "iceID = ?) ORDER BY InvLineNo"
+                "iceID = ?) AND (SchID = ?) ORDER BY InvLineNo"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("InvoiceID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "InvoiceID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SchID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SchID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -138,6 +139,7 @@ Namespace DB_GLLinkTableAdapters
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             End If
+            Me.Adapter.SelectCommand.Parameters(1).Value = oGlobal.SchID
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
